@@ -1,0 +1,53 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblStn1 As System.Windows.Forms.Label
+    Friend WithEvents picStn1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStn2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn2 As System.Windows.Forms.Label
+    Friend WithEvents picStn3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn3 As System.Windows.Forms.Label
+    Friend WithEvents picStn4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn4 As System.Windows.Forms.Label
+    Friend WithEvents picStn5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn5 As System.Windows.Forms.Label
+    Friend WithEvents picStn6 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn6 As System.Windows.Forms.Label
+    Friend WithEvents picStn7 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn7 As System.Windows.Forms.Label
+    Friend WithEvents picStn8 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn8 As System.Windows.Forms.Label
+    Friend WithEvents picStn9 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn9 As System.Windows.Forms.Label
+    Friend WithEvents picStn10 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn10 As System.Windows.Forms.Label
+    Friend WithEvents picStn11 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn11 As System.Windows.Forms.Label
+    Friend WithEvents picStn12 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn12 As System.Windows.Forms.Label
+    Friend WithEvents picStn13 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn13 As System.Windows.Forms.Label
+    Friend WithEvents picStn14 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn14 As System.Windows.Forms.Label
+    Friend WithEvents picStn19 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn19 As System.Windows.Forms.Label
+    Friend WithEvents picStn18 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn18 As System.Windows.Forms.Label
+    Friend WithEvents picStn17 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn17 As System.Windows.Forms.Label
+    Friend WithEvents picStn16 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn16 As System.Windows.Forms.Label
+    Friend WithEvents picStn15 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn15 As System.Windows.Forms.Label
+    Friend WithEvents picStn0 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn0 As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents fswDropBox As System.IO.FileSystemWatcher
+    Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuViewByName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuViewByNumber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuPhoneRightClick As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuImportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuSendProfiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlProgress As System.Windows.Forms.Panel
+    Friend WithEvents lblProgress As System.Windows.Forms.Label
+    Friend WithEvents pbarImport As System.Windows.Forms.ProgressBar
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelNoDevices As System.Windows.Forms.Panel
+    Friend WithEvents lblNoDevices As System.Windows.Forms.Label
+    Friend WithEvents LLabelCloudFolder As System.Windows.Forms.LinkLabel
+    Friend WithEvents LLabelLearnCloud As System.Windows.Forms.LinkLabel
+    Friend WithEvents cmnuTapRightClick As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuGetTapTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineGetTapTrans As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuDeleteTap As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuPhoneProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuTapProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents picStn39 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStn35 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStn34 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn39 As System.Windows.Forms.Label
+    Friend WithEvents picStn38 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStn37 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStn36 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn38 As System.Windows.Forms.Label
+    Friend WithEvents picStn25 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn37 As System.Windows.Forms.Label
+    Friend WithEvents lblStn29 As System.Windows.Forms.Label
+    Friend WithEvents lblStn36 As System.Windows.Forms.Label
+    Friend WithEvents lblStn35 As System.Windows.Forms.Label
+    Friend WithEvents picStn33 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStn34 As Windows.Forms.Label
+    Friend WithEvents picStn32 As Windows.Forms.PictureBox
+    Friend WithEvents picStn31 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn33 As Windows.Forms.Label
+    Friend WithEvents picStn30 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn32 As Windows.Forms.Label
+    Friend WithEvents picStn29 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn31 As Windows.Forms.Label
+    Friend WithEvents picStn28 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn30 As Windows.Forms.Label
+    Friend WithEvents lblStn28 As Windows.Forms.Label
+    Friend WithEvents picStn27 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn27 As Windows.Forms.Label
+    Friend WithEvents picStn26 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn26 As Windows.Forms.Label
+    Friend WithEvents picStn24 As Windows.Forms.PictureBox
+    Friend WithEvents lblStn25 As Windows.Forms.Label
+End Class

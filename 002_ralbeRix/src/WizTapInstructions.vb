@@ -1,0 +1,14 @@
+Public Class WizTapInstructions
+    ''' <summary>
+    ''' BtnNext gives the caller OK and btnExit gives Retry through DialogResult.
+    ''' </summary>
+    Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        Me.Close()
+    End Sub
+
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+End Class
