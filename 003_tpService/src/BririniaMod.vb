@@ -2345,7 +2345,7 @@ nogood:
             GlobalUDP.UDPClient.MulticastLoopback = False
             GlobalUDP.UDPClient.BeginReceive(AddressOf ReceiveCallBack, GlobalUDP)
 
-            GlobalUDP.UDPClient.Send(sendbuf, sendbuf.Length, New IPEndPoint(IPAddress.Parse("255.255.255.255"), 30303))
+            GlobalUDP.UDPClient.Send(sendbuf, sendbuf.Length, New IPEndPoint(IPAddress.Parse(My.Settings.BroadcastAddress), 30303))
             Sstr = "000000"
             FoundNew_F = False
 

@@ -65,6 +65,15 @@ Namespace My
                 Return CType(Me("tpNetworkConnectionString"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("255.255.255.255")>  _
+        Public ReadOnly Property BroadcastAddress() As String
+            Get
+                Return CType(Me("BroadcastAddress"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
