@@ -344,7 +344,12 @@ Public Class FrmMain
         ' Example: "D:\TA\Data" gives "D:\" and then "D:", the form WNetGetConnection expects for
         ' a local device name.
         Pvalue = Pvalue.Replace("\", "")
-        Dim Serial As Integer = WNetGetConnection(Pvalue, sDummy, iSize)
+        Dim Serial As Integer
+        Try
+            Serial = WNetGetConnection(Pvalue, sDummy, iSize)
+        Catch ex As DllNotFoundException
+            ' No mpr.dll on this machine: no network connection is found, the buffer stays blank.
+        End Try
         sDummy = Trim(sDummy)
         sDummy = TPTrimNull(sDummy)
         ' A local drive leaves the buffer as spaces, which trim to "". Any remaining text is a

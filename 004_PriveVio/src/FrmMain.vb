@@ -101,7 +101,7 @@ Public Class FrmMain
                     Select Case Res
                         Case "0x0"
                             tpJustCheckForUpdates = "Update Available"
-                        Case "0xE0000011"
+                        Case "0xE0000011", "0x11" ' Linux keeps only the low byte of an exit code.
                             tpJustCheckForUpdates = "Current"
                         Case Else
                             tpJustCheckForUpdates = Res
