@@ -62,7 +62,7 @@ Module tpCloudWizardMod
                         If tpSysInfo.Remote = False Then
                             ' Dropbox exists but holds no marker file. A non-remote install is
                             ' offered the detected folder.
-                            Dim CloudServiceDetected As New DiaCloudServiceDetected(CloudRoot, CloudType)
+                            Dim CloudServiceDetected As New DiaCloudDetected(CloudRoot)
 
                             CloudServiceDetected.ShowDialog()
                             If CloudServiceDetected.DialogResult = DialogResult.OK Then

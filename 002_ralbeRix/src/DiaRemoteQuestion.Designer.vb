@@ -1,0 +1,110 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class DiaRemoteQuestion
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.rbLocal = New System.Windows.Forms.RadioButton()
+        Me.rbRemote = New System.Windows.Forms.RadioButton()
+        Me.Cancel_Button = New System.Windows.Forms.Button()
+        Me.OK_Button = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(30, 20)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(220, 16)
+        Me.Label1.TabIndex = 3
+        Me.Label1.Text = "How is LanriLin used on this computer?"
+        '
+        'rbLocal
+        '
+        Me.rbLocal.AutoSize = True
+        Me.rbLocal.Checked = True
+        Me.rbLocal.Location = New System.Drawing.Point(40, 50)
+        Me.rbLocal.Name = "rbLocal"
+        Me.rbLocal.Size = New System.Drawing.Size(300, 20)
+        Me.rbLocal.TabIndex = 0
+        Me.rbLocal.TabStop = True
+        Me.rbLocal.Text = "Main location: the ZalvaRex database is on this network."
+        Me.rbLocal.UseVisualStyleBackColor = True
+        '
+        'rbRemote
+        '
+        Me.rbRemote.AutoSize = True
+        Me.rbRemote.Location = New System.Drawing.Point(40, 76)
+        Me.rbRemote.Name = "rbRemote"
+        Me.rbRemote.Size = New System.Drawing.Size(300, 20)
+        Me.rbRemote.TabIndex = 4
+        Me.rbRemote.Text = "Remote location: this computer connects through the ZalvaRex Cloud."
+        Me.rbRemote.UseVisualStyleBackColor = True
+        '
+        'Cancel_Button
+        '
+        Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Cancel_Button.Location = New System.Drawing.Point(30, 120)
+        Me.Cancel_Button.Name = "Cancel_Button"
+        Me.Cancel_Button.Size = New System.Drawing.Size(80, 28)
+        Me.Cancel_Button.TabIndex = 2
+        Me.Cancel_Button.Text = "Exit"
+        Me.Cancel_Button.UseVisualStyleBackColor = True
+        '
+        'OK_Button
+        '
+        Me.OK_Button.Location = New System.Drawing.Point(310, 120)
+        Me.OK_Button.Name = "OK_Button"
+        Me.OK_Button.Size = New System.Drawing.Size(80, 28)
+        Me.OK_Button.TabIndex = 1
+        Me.OK_Button.Text = "Next >>"
+        Me.OK_Button.UseVisualStyleBackColor = True
+        '
+        'DiaRemoteQuestion
+        '
+        Me.AcceptButton = Me.OK_Button
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.CancelButton = Me.Cancel_Button
+        Me.ClientSize = New System.Drawing.Size(424, 170)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.rbLocal)
+        Me.Controls.Add(Me.rbRemote)
+        Me.Controls.Add(Me.Cancel_Button)
+        Me.Controls.Add(Me.OK_Button)
+        Me.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "DiaRemoteQuestion"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "LanriLin Setup"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents rbLocal As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRemote As System.Windows.Forms.RadioButton
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+End Class
