@@ -369,6 +369,7 @@ Module BririniaMod
         BreakOUT = 9
         IgnoreIn = 10
         IgnoreOUT = 11
+        Plus1Start = 12
     End Enum
     Enum TP_TotalValues
         Dash = -1000000

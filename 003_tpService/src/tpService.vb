@@ -32,6 +32,10 @@ Public Class tpService
         System.ServiceProcess.ServiceBase.Run(ServicesToRun)
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'Required by the Component Designer
     Private components As System.ComponentModel.IContainer
 
@@ -94,6 +98,65 @@ Public Class tpService
     Friend WithEvents fswCloudExtreme As System.IO.FileSystemWatcher
     Friend WithEvents fswCloudPC As System.IO.FileSystemWatcher
     Friend WithEvents fswCloudTap As System.IO.FileSystemWatcher
+    Friend WithEvents tmrAckTimeOut As New System.Timers.Timer(9000)
+
+    ''' <summary>
+    ''' Reads the paths and flags that 001 copies to HKLM, points the databases at the data folder,
+    ''' loads the stations, opens the UDP clients and starts the server thread, the timers, the
+    ''' command-file watcher and, on a local install, cloud collection.
+    ''' </summary>
+    Protected Overrides Sub OnStart(ByVal args() As String)
+        Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
+        Dim ServicePath As String = GetRegEntry("LocalMachine", Key, "ServicePath", "", "String")
+
+        dbRoot = GetRegEntry("LocalMachine", Key, "DataPath", "", "String")
+        tpRemote_F = GetRegEntry("LocalMachine", Key, "Remote", "False", "Boolean")
+        tpCloudPath = GetRegEntry("LocalMachine", Key, "CloudPath", "", "String")
+        tpManagementCloudEnabled = GetRegEntry("LocalMachine", Key, "ManagementCloudEnabled", "False", "Boolean")
+        tpAutoCollectFromCloud = GetRegEntry("LocalMachine", Key, "Service Auto Collect", "False", "Boolean")
+        tpLocation = GetRegEntry("LocalMachine", Key, "Location", "", "String")
+
+        dbPath = dbRoot
+        TPDataPath.Root = dbRoot
+        TPDataPath.Database = dbRoot & "tpData.mdb"
+        My.Settings("tpDataConnectionString") = TPChangeDatabaseDataSource(My.Settings.tpDataConnectionString, TPDataPath.Database)
+        My.Settings("tpNetworkConnectionString") = TPChangeDatabaseDataSource(My.Settings.tpNetworkConnectionString, dbRoot & "tpNetwork.mdb")
+        VPath = Path.Combine(tpCloudPath, "ZalvaRex_Bririnia")
+        XPath = Path.Combine(tpCloudPath, "ZalvaRex_Extreme")
+        PCPath = Path.Combine(tpCloudPath, "ZalvaRex_PC")
+        TapPath = Path.Combine(tpCloudPath, "ZalvaRex_Tap")
+
+        tpCreateCommandResponseDirectory(ServicePath)
+        CommPath = Path.Combine(ServicePath, "Bririnia\Service\Command\")
+        ResponsePath = Path.Combine(ServicePath, "Bririnia\Service\Response\")
+        ConnectionPath = Path.Combine(ServicePath, "Bririnia\Connection")
+        Directory.CreateDirectory(ConnectionPath)
+        LogPath = Path.Combine(ServicePath, "tpServiceLog.txt")
+        WritetpActivityFile("OnStart: Service Started", True)
+
+        If tpRemote_F Then
+            GetBririniaClocksFromCloud()
+        Else
+            GetBririniaStations()
+        End If
+        SetDateTimeSync()
+
+        BririniaUDP.EP = New Net.IPEndPoint(Net.IPAddress.Any, 0)
+        BririniaUDP.UDPClient = New Net.Sockets.UdpClient(BririniaUDP.EP)
+        GlobalUDP.EP = New Net.IPEndPoint(Net.IPAddress.Any, 0)
+        GlobalUDP.UDPClient = New Net.Sockets.UdpClient(GlobalUDP.EP)
+        thdUDPServer.IsBackground = True
+        thdUDPServer.Start()
+
+        tmrCheckForData.Change(60000, 60000)
+        tmrConnection.Change(60000, 60000)
+        tmrConnDisplay.Change(60000, 60000)
+        tmrClockSync.Change(TxTime_Interval, TxTime_Interval)
+
+        fswCommand.Path = CommPath
+        fswCommand.EnableRaisingEvents = True
+        tpLocalCloudSetup()
+    End Sub
 
     Protected Overrides Sub OnCustomCommand(ByVal command As System.Int32)
 
@@ -117,6 +180,7 @@ Public Class tpService
                 fswCloudBririnia.EnableRaisingEvents = False
                 fswCloudExtreme.EnableRaisingEvents = False
                 fswCloudPC.EnableRaisingEvents = False
+                fswCloudTap.EnableRaisingEvents = False
                 tpLocalCloudSetup()
 
             Case 130
@@ -339,7 +403,7 @@ Public Class tpService
 
     End Sub
 
-    Private Sub tmrAckTimeOut_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)
+    Private Sub tmrAckTimeOut_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles tmrAckTimeOut.Elapsed
         TimeOut_F = True
     End Sub
 
