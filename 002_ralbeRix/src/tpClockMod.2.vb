@@ -1,4 +1,4 @@
-Module tpClockMod
+Partial Module tpClockMod
     Public tpPayPeriodDates As PayPeriodDates
 
     ''' <summary>

@@ -2,9 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Net.Mail
 Imports System.Data.Odbc
 Imports System.Security.Cryptography
-Module tpClockMod
-
-    Public tpPayPeriodDates As PayPeriodDates
+Partial Module tpClockMod
 
     Public Function tpGetPastPayPeriodDates(ByVal idxCompany As Double) As Boolean
 
