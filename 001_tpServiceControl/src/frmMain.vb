@@ -26,13 +26,13 @@ Public Class FrmMain
 
         RegPath = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\DataPath\", "0", "", "String")
 
-        ServicePath = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\Clock Manager\", "ServicePath", "", "String")
+        ServicePath = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin\", "ServicePath", "", "String")
 
         CloudPath = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\Cloud\", "CloudPath", "", "String")
 
         CloudEnabled = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\Cloud\", "ManagementCloudEnabled", "False", "Boolean")
 
-        AutoCollect = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\Clock Manager\", "Service Auto Collect", "False", "Boolean")
+        AutoCollect = tpGetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\", "Service Auto Collect", "False", "Boolean")
 
         If (ServiceRunning = False) Then
             If (IsDriveLocal(RegPath)) Then
