@@ -37,6 +37,7 @@ Partial Public Class alvovexNetwork
             Me.columnStnNotes = MyBase.Columns("StnNotes")
             Me.columnLocation = MyBase.Columns("Location")
             Me.columnCloud = MyBase.Columns("Cloud")
+            Me.columnEnableLocation = MyBase.Columns("EnableLocation")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -68,6 +69,8 @@ Partial Public Class alvovexNetwork
             MyBase.Columns.Add(Me.columnLocation)
             Me.columnCloud = New Global.System.Data.DataColumn("Cloud", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloud)
+            Me.columnEnableLocation = New Global.System.Data.DataColumn("EnableLocation", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEnableLocation)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPKey}, true))
             Me.columnPKey.AutoIncrement = true
             Me.columnPKey.AutoIncrementSeed = -1
@@ -538,6 +541,7 @@ Partial Public Class alvovexNetwork
             Me.columnSync_Interval = MyBase.Columns("Sync_Interval")
             Me.columnLocation = MyBase.Columns("Location")
             Me.columnCloud = MyBase.Columns("Cloud")
+            Me.columnEnableLocation = MyBase.Columns("EnableLocation")
         End Sub
         
     End Class

@@ -46,6 +46,8 @@ Partial Public Class alvovexNetwork
             MyBase.Columns.Add(Me.columnLocation)
             Me.columnCloud = New Global.System.Data.DataColumn("Cloud", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloud)
+            Me.columnEnableLocation = New Global.System.Data.DataColumn("EnableLocation", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEnableLocation)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPKey}, true))
             Me.columnPKey.AutoIncrement = true
             Me.columnPKey.AutoIncrementSeed = -1
