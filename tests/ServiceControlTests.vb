@@ -15,6 +15,7 @@ Public Class ServiceControlTests
         UserValues(root, "lanrilin", "ServicePath", "/srv/ta/service")
         UserValues(root, "", "Service Auto Collect", "True")
         UserValues(root, "cloud", "CloudPath", "/srv/ta/cloud", "ManagementCloudEnabled", "True")
+        PriveVioTests.MakeProgram(root, New Version(1, 0))
         PriveVioTests.RunningService(Path.Combine(root, "ZalvaRex Service.exe")).Kill()
         RunServiceControl(root)
         Dim machine As Dictionary(Of String, String) = MachineValues(root)

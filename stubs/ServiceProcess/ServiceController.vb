@@ -49,6 +49,7 @@ Namespace Global.System.ServiceProcess
         Public Sub Start()
             If Status <> ServiceControllerStatus.Stopped Then Throw New InvalidOperationException("An instance of the service '" & ServiceName & "' is already running.")
             Dim program As String = File.ReadAllText(Path.Combine(Folder, "program")).Trim()
+            If Not File.Exists(program) Then Throw New InvalidOperationException("Cannot start service " & ServiceName & ": " & program & " was not found.")
             Directory.CreateDirectory(Path.Combine(Folder, "commands"))
             For Each f As String In Directory.GetFiles(Path.Combine(Folder, "commands"))
                 File.Delete(f)
