@@ -45,7 +45,7 @@ Public Class PriveVioTests
                                           Loop
                                           received = File.ReadAllText(Directory.GetFiles(queue, "*.cmd")(0))
                                           service.Kill()
-                                      End Sub)
+                                      End Sub) With {.IsBackground = True}
         serviceSide.Start()
         Dim frm As PriveVio.FrmMain = FormFor(dir)
         frm.tpGetCurrentStatus()

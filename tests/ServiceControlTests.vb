@@ -83,6 +83,8 @@ Public Class ServiceControlTests
         si.EnvironmentVariables("HOME") = root
         si.EnvironmentVariables("MONO_REGISTRY_PATH") = Path.Combine(root, "machine")
         Dim p As Process = Process.Start(si)
-        Assert.True(p.WaitForExit(60000))
+        Dim ended As Boolean = p.WaitForExit(60000)
+        If Not ended Then p.Kill()
+        Assert.True(ended)
     End Sub
 End Class
