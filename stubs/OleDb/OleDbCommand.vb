@@ -170,7 +170,8 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Jet SQL that SQLite does not take, as SQLite statements: an autonumber key
-        ''' (COUNTER PRIMARY KEY), several columns in one ALTER TABLE ... ADD COLUMN, and
+        ''' (COUNTER PRIMARY KEY); a Yes/No column, which holds False where no value or Null is
+        ''' given (existing rows included), as in Jet; several columns in one ALTER TABLE ... ADD COLUMN; and
         ''' ALTER TABLE ... ALTER COLUMN, which only checks that the column exists (SQLite keeps any
         ''' value in any column, so a new width or type changes nothing). Other SQL passes as it is.
         ''' </summary>
@@ -178,6 +179,7 @@ Namespace Global.System.Data.OleDb
             Const opts As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
             Dim result As New List(Of String)
             Dim s As String = Regex.Replace(sql.Trim(), "\bCOUNTER\s+PRIMARY\s+KEY(\s+UNIQUE)?", "INTEGER PRIMARY KEY AUTOINCREMENT", opts)
+            If Regex.IsMatch(s, "^(CREATE|ALTER)\s+TABLE\b", opts) Then s = Regex.Replace(s, "\bYESNO\b", "YESNO DEFAULT 0 NOT NULL ON CONFLICT REPLACE", opts)
             Dim m As Match = Regex.Match(s, "^ALTER\s+TABLE\s+(\S+)\s+ALTER\s+COLUMN\s+(\S+)", opts)
             If m.Success Then
                 result.Add("SELECT " & m.Groups(2).Value & " FROM " & m.Groups(1).Value & " LIMIT 0")

@@ -120,7 +120,6 @@ Namespace alvovexNetworkTableAdapters
             tableMapping.ColumnMappings.Add("Location", "Location")
             tableMapping.ColumnMappings.Add("Cloud", "Cloud")
             tableMapping.ColumnMappings.Add("EnableLocation", "EnableLocation")
-            tableMapping.ColumnMappings.Add("EnableLocation", "EnableLocation")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -129,7 +128,7 @@ Namespace alvovexNetworkTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_PKey", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "PKey", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO tbl2830 ([LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation], [EnableLocation]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO tbl2830 ([LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("LogicalName", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "LogicalName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -144,10 +143,9 @@ Namespace alvovexNetworkTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Location", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Location", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Cloud", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cloud", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EnableLocation", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EnableLocation", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EnableLocation", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EnableLocation", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE tbl2830 SET [LogicalName] = ?, [SerialNumber] = ?, [CompanyName] = ?, [MfgDateTime] = ?, [FirmwareVersion] = ?, [ResetDateTime] = ?, [LastImportDateTime] = ?, [HeadValue] = ?, [TailValue] = ?, [StnNotes] = ?, [Location] = ?, [Cloud] = ?, [EnableLocation] = ?, [EnableLocation] = ? WHERE ([PKey] = ?)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE tbl2830 SET [LogicalName] = ?, [SerialNumber] = ?, [CompanyName] = ?, [MfgDateTime] = ?, [FirmwareVersion] = ?, [ResetDateTime] = ?, [LastImportDateTime] = ?, [HeadValue] = ?, [TailValue] = ?, [StnNotes] = ?, [Location] = ?, [Cloud] = ?, [EnableLocation] = ? WHERE ([PKey] = ?)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("LogicalName", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "LogicalName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -162,7 +160,6 @@ Namespace alvovexNetworkTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Location", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Location", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Cloud", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Cloud", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EnableLocation", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EnableLocation", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EnableLocation", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EnableLocation", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_PKey", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "PKey", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
         
@@ -172,11 +169,11 @@ Namespace alvovexNetworkTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(6) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation], [EnableLocation] FROM tbl2830"
+            Me._commandCollection(0).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation] FROM tbl2830"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation], [EnableLocation] FROM tbl2830 WHERE (SerialNumber = ?)"
+            Me._commandCollection(1).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [ResetDateTime], [LastImportDateTime], [HeadValue], [TailValue], [StnNotes], [Location], [Cloud], [EnableLocation] FROM tbl2830 WHERE (SerialNumber = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()

@@ -127,7 +127,6 @@ Namespace alvovexNetworkTableAdapters
             tableMapping.ColumnMappings.Add("Location", "Location")
             tableMapping.ColumnMappings.Add("Cloud", "Cloud")
             tableMapping.ColumnMappings.Add("EnableLocation", "EnableLocation")
-            tableMapping.ColumnMappings.Add("EnableLocation", "EnableLocation")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -137,11 +136,11 @@ Namespace alvovexNetworkTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(16) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [LastImportDateTime], [IPAddress], [SubnetMask], [MACaddress], [Password], [Ethernet_Enabled], [Gateway], [DHCP_Enabled], [Sync_Enabled], [Sync_Interval], [Location], [Cloud], [EnableLocation], [EnableLocation] FROM tbl4520"
+            Me._commandCollection(0).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [LastImportDateTime], [IPAddress], [SubnetMask], [MACaddress], [Password], [Ethernet_Enabled], [Gateway], [DHCP_Enabled], [Sync_Enabled], [Sync_Interval], [Location], [Cloud], [EnableLocation] FROM tbl4520"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [LastImportDateTime], [IPAddress], [SubnetMask], [MACaddress], [Password], [Ethernet_Enabled], [Gateway], [DHCP_Enabled], [Sync_Enabled], [Sync_Interval], [Location], [Cloud], [EnableLocation], [EnableLocation] FROM tbl4520 WHERE (SerialNumber = ?)"
+            Me._commandCollection(1).CommandText = "SELECT [PKey], [LogicalName], [SerialNumber], [CompanyName], [MfgDateTime], [FirmwareVersion], [LastImportDateTime], [IPAddress], [SubnetMask], [MACaddress], [Password], [Ethernet_Enabled], [Gateway], [DHCP_Enabled], [Sync_Enabled], [Sync_Interval], [Location], [Cloud], [EnableLocation] FROM tbl4520 WHERE (SerialNumber = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
