@@ -15,9 +15,9 @@ Public Class Clock
     Public Name As String = "Bririnia Clock"
     Public Company As String = ""
     Public Password As String = ""
-    ' As the service reads them from 72: location, up, in text, out text, daylight start (MMDD),
-    ' daylight end (HHMM), daylight saving On/Off, ID, pay type.
-    Public Settings() As String = {"Main", "1", "IN", "OUT", "0310", "0200", "On", "1", "Hourly"}
+    ' Location, in text, out text, daylight start (MMDD), daylight end (HHMM), daylight saving
+    ' On/Off, pay type: sent in 72: as the service reads them, with the password and serial.
+    Public Settings() As String = {"Main", "IN", "OUT", "0310", "0200", "On", "Hourly"}
     Public Users As New List(Of User)
     ' Punches not yet collected, each as its 71: packet.
     Public Punches As New List(Of String)
@@ -144,7 +144,8 @@ Public Class Clock
     End Function
 
     Private Function SettingsPacket() As String
-        Return "72:" & Serial & "+" & Name & "+" & String.Join("+", Settings)
+        Dim st() As String = Settings
+        Return "72:" & Serial & "+" & Name & "+" & st(0) & "+" & Password & "+" & st(1) & "+" & st(2) & "+" & st(3) & "+" & st(4) & "+" & st(5) & "+" & Serial & "+" & st(6)
     End Function
 
     Public Sub Send(ByVal s As String)
