@@ -15,26 +15,6 @@ Partial Public Class dsOldNetwork
     Partial Public Class _2830DataTable
         Inherits Global.System.Data.TypedTableBase(Of _2830Row)
         
-        Private columnLogicalName As Global.System.Data.DataColumn
-        
-        Private columnSerialNumber As Global.System.Data.DataColumn
-        
-        Private columnCompanyName As Global.System.Data.DataColumn
-        
-        Private columnMfgDateTime As Global.System.Data.DataColumn
-        
-        Private columnFirmwareVersion As Global.System.Data.DataColumn
-        
-        Private columnResetDateTime As Global.System.Data.DataColumn
-        
-        Private columnLastImportDateTime As Global.System.Data.DataColumn
-        
-        Private columnHeadValue As Global.System.Data.DataColumn
-        
-        Private columnTailValue As Global.System.Data.DataColumn
-        
-        Private columnStnNotes As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -47,59 +27,25 @@ Partial Public Class dsOldNetwork
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As _2830DataTable = CType(MyBase.Clone,_2830DataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New _2830DataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Sub InitVars()
-            Me.columnLogicalName = MyBase.Columns("LogicalName")
-            Me.columnSerialNumber = MyBase.Columns("SerialNumber")
-            Me.columnCompanyName = MyBase.Columns("CompanyName")
-            Me.columnMfgDateTime = MyBase.Columns("MfgDateTime")
-            Me.columnFirmwareVersion = MyBase.Columns("FirmwareVersion")
-            Me.columnResetDateTime = MyBase.Columns("ResetDateTime")
-            Me.columnLastImportDateTime = MyBase.Columns("LastImportDateTime")
-            Me.columnHeadValue = MyBase.Columns("HeadValue")
-            Me.columnTailValue = MyBase.Columns("TailValue")
-            Me.columnStnNotes = MyBase.Columns("StnNotes")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnLogicalName = New Global.System.Data.DataColumn("LogicalName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLogicalName)
-            Me.columnSerialNumber = New Global.System.Data.DataColumn("SerialNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSerialNumber)
-            Me.columnCompanyName = New Global.System.Data.DataColumn("CompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCompanyName)
-            Me.columnMfgDateTime = New Global.System.Data.DataColumn("MfgDateTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMfgDateTime)
-            Me.columnFirmwareVersion = New Global.System.Data.DataColumn("FirmwareVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFirmwareVersion)
-            Me.columnResetDateTime = New Global.System.Data.DataColumn("ResetDateTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnResetDateTime)
-            Me.columnLastImportDateTime = New Global.System.Data.DataColumn("LastImportDateTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLastImportDateTime)
-            Me.columnHeadValue = New Global.System.Data.DataColumn("HeadValue", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHeadValue)
-            Me.columnTailValue = New Global.System.Data.DataColumn("TailValue", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTailValue)
-            Me.columnStnNotes = New Global.System.Data.DataColumn("StnNotes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStnNotes)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerialNumber}, true))
-            Me.columnSerialNumber.AllowDBNull = false
-            Me.columnSerialNumber.Unique = true
+            MyBase.Columns.Add("LogicalName", GetType(String))
+            MyBase.Columns.Add("SerialNumber", GetType(String))
+            MyBase.Columns.Add("CompanyName", GetType(String))
+            MyBase.Columns.Add("MfgDateTime", GetType(String))
+            MyBase.Columns.Add("FirmwareVersion", GetType(String))
+            MyBase.Columns.Add("ResetDateTime", GetType(String))
+            MyBase.Columns.Add("LastImportDateTime", GetType(String))
+            MyBase.Columns.Add("HeadValue", GetType(Integer))
+            MyBase.Columns.Add("TailValue", GetType(Integer))
+            MyBase.Columns.Add("StnNotes", GetType(String))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {MyBase.Columns("SerialNumber")}, true))
+            MyBase.Columns("SerialNumber").AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
