@@ -2,8 +2,8 @@ Option Strict Off
 Option Explicit On
 
 ' Generated-style TableAdapter for the tbl4520 table of tpNetwork.mdb (DataSet alvovexNetwork).
-' SetClockSettings keeps the location the clock reports; the table has no column for its
-' other settings.
+' SetClockSettings keeps the location and password the clock reports; the table has no column
+' for its other settings.
 Namespace alvovexNetworkTableAdapters
     
     '''<summary>
@@ -252,9 +252,10 @@ Namespace alvovexNetworkTableAdapters
             Me._commandCollection(15).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(16) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(16).Connection = Me.Connection
-            Me._commandCollection(16).CommandText = "UPDATE tbl4520 SET Location = ? WHERE (SerialNumber = ?)"
+            Me._commandCollection(16).CommandText = "UPDATE tbl4520 SET Location = ?, [Password] = ? WHERE (SerialNumber = ?)"
             Me._commandCollection(16).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(16).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Location", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Location", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(16).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Password", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Password", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(16).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SerialNumber", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SerialNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
@@ -824,17 +825,22 @@ Namespace alvovexNetworkTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function SetClockSettings(ByVal Location As String, ByVal InStatus As String, ByVal UnitPassword As String, ByVal LongDaylight As String, ByVal ShortDaylight As String, ByVal DaylightSavings As Boolean, ByVal SerialNumber As String, ByVal PayType As String, ByVal OutStatus As String) As Integer
+        Public Overloads Overridable Function SetClockSettings(ByVal Location As String, ByVal InStatus As String, ByVal Password As String, ByVal LongDaylight As String, ByVal ShortDaylight As String, ByVal DaylightSavings As Boolean, ByVal SerialNumber As String, ByVal PayType As String, ByVal OutStatus As String) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(16)
             If (Location Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
                 command.Parameters(0).Value = CType(Location,String)
             End If
-            If (SerialNumber Is Nothing) Then
+            If (Password Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(SerialNumber,String)
+                command.Parameters(1).Value = CType(Password,String)
+            End If
+            If (SerialNumber Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(SerialNumber,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
