@@ -705,7 +705,7 @@ Module TPUtilityMod
     ''' </summary>
     Sub tpWriteEmployeeSetupFileFromCloud(ByVal FN As String)
         Dim S As New Text.StringBuilder
-        Dim User As tpRemoteUser_Rec
+        Dim User As New tpRemoteUser_Rec
         For Each F As String In IO.Directory.GetFiles(tpCloudPath.Root, "*.CSV")
             If tpGetUserCloudRecordByUserID(IO.Path.GetFileNameWithoutExtension(F), User) Then
                 S.Append(tpEmployeeSetupLine(User.IDEnable, User.UserID, User.iButton, User.DisplayName))
