@@ -1319,7 +1319,7 @@ nogood:
                 LB = iB.Substring(iB.Length - 2, 2)
                 iB = iB.Substring(2, 12)
 
-                taprofile.SetiButtonByUserID(iB, LB, FB, UIDInt)
+                taprofile.SetiButtonByUserID(iB, FB, LB, UIDInt)
                 Return True
             Else
                 Return False        '---Not Found---
