@@ -8,21 +8,16 @@ Partial Module tpMod
     ''' </summary>
     Public Sub tpCalcProfile(ByVal idxProfile As Double)
         Dim taPro As New alvovexDataTableAdapters.tblProfileTableAdapter
+        Dim taOT As New alvovexDataTableAdapters.tblOvertimeTableAdapter
         Dim taTrans As New alvovexDataTableAdapters.tblTransactionsTableAdapter
-        Dim dtPro As DataTable
+        Dim dtPro As DataTable = taPro.GetDataByIdx(idxProfile)
 
-        dtPro = taPro.GetDataByIdx(idxProfile)
         If dtPro.Rows.Count = 0 Then Exit Sub
         rowProfile = dtPro.Rows(0)
-        rowOT = tpGetOvertimeRow(rowProfile("ptrOvertime"))
+        rowOT = taOT.GetDataByIdx(rowProfile("ptrOvertime")).Rows(0)
         tpGetCurrentPayPeriodDates(rowProfile("ptrCompany"))
-
-        dsTransCalc = New alvovexData
-        dtTrans = dsTransCalc.tblTransactions
-        ' Rows are imported in time order with their saved state, so Update below writes changes.
-        For Each r As DataRow In taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd).Select("", "CalcAsTransDate, TransDate")
-            dtTrans.ImportRow(r)
-        Next
+        ' The period's rows come in CalcAsTransDate order, which every step below relies on.
+        dtTrans = taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd)
 
         tpCalcTransTotals()
         TPInsertNonQualifyingRegTime()
@@ -30,27 +25,8 @@ Partial Module tpMod
         tpCalcOvertime()
         tpCalcWeekTotals()
         tpCalcOvertimeTotals()
-        taTrans.Update(dsTransCalc.tblTransactions)
+        taTrans.Update(dtTrans)
     End Sub
-
-    ''' <summary>
-    ''' The pay type's overtime rules (tblPayType.ptrOvertime); every rate is off when none is found.
-    ''' </summary>
-    Function tpGetOvertimeRow(ByVal ptrOvertime As Object) As DataRow
-        Dim dt As New DataTable
-        Dim da As New OleDb.OleDbDataAdapter
-        Dim p As New OleDb.OleDbParameter
-        da.SelectCommand = New OleDb.OleDbCommand("SELECT * FROM tblOvertime WHERE idxOvertime = ?", New OleDb.OleDbConnection(My.Settings.tpDataConnectionString))
-        p.Value = If(IsDBNull(ptrOvertime), 0, ptrOvertime)
-        da.SelectCommand.Parameters.Add(p)
-        da.Fill(dt)
-        If dt.Rows.Count > 0 Then Return dt.Rows(0)
-        Dim row As DataRow = dt.NewRow
-        For Each c As DataColumn In dt.Columns
-            row(c) = 0
-        Next
-        Return row
-    End Function
 
     ''' <summary>
     ''' Clears the calculated fields, then gives each clock-out after a clock-in its minutes as
@@ -60,10 +36,6 @@ Partial Module tpMod
     Sub tpCalcTransTotals()
         Dim rowPrev As DataRow = Nothing
         For Each rowT As DataRow In dtTrans.Rows
-            For Each c As String In New String() {"OT1", "OT2", "OT3", "PR4", "PR5", "PR6", "RegularTime", "TimeAmount"}
-                If IsDBNull(rowT(c)) Then rowT(c) = 0
-            Next
-            If IsDBNull(rowT("Ignore")) Then rowT("Ignore") = False
             rowT("RegularTime") = 0
             rowT("TransTotal") = TPTotalContants.Blank
             rowT("DailyTotal") = TPTotalContants.Blank
@@ -71,7 +43,7 @@ Partial Module tpMod
             If Not rowT("Ignore") Then
                 If rowT("Status") = TPStatus.ClockOut Then
                     If rowPrev IsNot Nothing AndAlso rowPrev("Status") = TPStatus.ClockIn Then
-                        rowT("TransTotal") = DateDiff(DateInterval.Minute, rowPrev("CalcAsTransDate"), rowT("CalcAsTransDate"))
+                        rowT("TransTotal") = DateDiff(DateInterval.Minute, CDate(rowPrev("CalcAsTransDate")), CDate(rowT("CalcAsTransDate")))
                         If rowProfile("Hourly") Then rowT("RegularTime") = rowT("TransTotal")
                     Else
                         rowT("TransTotal") = TPTotalContants.Exception
@@ -108,11 +80,11 @@ Partial Module tpMod
     End Sub
 
     ''' <summary>
-    ''' OTQualify holds the transaction type whose inserted time the pay type counts as overtime
-    ''' rather than regular time.
+    ''' True when the pay type's OTQualify (Yes/No) counts inserted time of a qualifying type as
+    ''' overtime rather than regular time.
     ''' </summary>
     Function tpOTQualify(ByVal OTQualify As Object, ByVal TransType As Object) As Boolean
-        Return Not IsDBNull(OTQualify) AndAlso CInt(OTQualify) = CInt(TransType)
+        Return CBool(OTQualify)
     End Function
 
     Public Sub tpCalcOTHoliday(ByRef rowTrans As DataRow)

@@ -57,31 +57,31 @@ Public Class tpService
         '
         'fswCommand
         '
-        Me.fswCommand.Path = "C:\"
+        Me.fswCommand.Path = "\"
         '
         'fswCloudBririnia
         '
         Me.fswCloudBririnia.IncludeSubdirectories = True
         Me.fswCloudBririnia.NotifyFilter = CType((System.IO.NotifyFilters.LastWrite Or System.IO.NotifyFilters.CreationTime), System.IO.NotifyFilters)
-        Me.fswCloudBririnia.Path = "C:\"
+        Me.fswCloudBririnia.Path = "\"
         '
         'fswCloudExtreme
         '
         Me.fswCloudExtreme.IncludeSubdirectories = True
         Me.fswCloudExtreme.NotifyFilter = CType((System.IO.NotifyFilters.LastWrite Or System.IO.NotifyFilters.CreationTime), System.IO.NotifyFilters)
-        Me.fswCloudExtreme.Path = "C:\"
+        Me.fswCloudExtreme.Path = "\"
         '
         'fswCloudPC
         '
         Me.fswCloudPC.IncludeSubdirectories = True
         Me.fswCloudPC.NotifyFilter = CType((System.IO.NotifyFilters.LastWrite Or System.IO.NotifyFilters.CreationTime), System.IO.NotifyFilters)
-        Me.fswCloudPC.Path = "C:\"
+        Me.fswCloudPC.Path = "\"
         '
         'fswCloudTap
         '
         Me.fswCloudTap.IncludeSubdirectories = True
         Me.fswCloudTap.NotifyFilter = CType((System.IO.NotifyFilters.LastWrite Or System.IO.NotifyFilters.CreationTime), System.IO.NotifyFilters)
-        Me.fswCloudTap.Path = "C:\"
+        Me.fswCloudTap.Path = "\"
         '
         'tpService
         '
@@ -127,9 +127,9 @@ Public Class tpService
         TapPath = Path.Combine(tpCloudPath, "ZalvaRex_Tap")
 
         tpCreateCommandResponseDirectory(ServicePath)
-        CommPath = Path.Combine(ServicePath, "Bririnia\Service\Command\")
-        ResponsePath = Path.Combine(ServicePath, "Bririnia\Service\Response\")
-        ConnectionPath = Path.Combine(ServicePath, "Bririnia\Connection")
+        CommPath = Path.Combine(ServicePath, "Bririnia", "Service", "Command")
+        ResponsePath = Path.Combine(ServicePath, "Bririnia", "Service", "Response")
+        ConnectionPath = Path.Combine(ServicePath, "Bririnia", "Connection")
         Directory.CreateDirectory(ConnectionPath)
         LogPath = Path.Combine(ServicePath, "tpServiceLog.txt")
         WritetpActivityFile("OnStart: Service Started", True)
