@@ -1,7 +1,7 @@
 Public Class DiaExtremeSettings
     Dim XStn As New ExtremeStnRec
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Close()
     End Sub
 

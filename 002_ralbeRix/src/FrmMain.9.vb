@@ -404,7 +404,7 @@ Partial Public Class FrmMain
         System.Diagnostics.Process.Start("http://www.vendor.example/smartphone/iPhone.htm")
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLabelCloudFolder.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim dlgCloud As New DiaCloudPathLocate(tpCloudPath.Root)
         Dim taRegistry As RegistryKey
         Dim strKey As String

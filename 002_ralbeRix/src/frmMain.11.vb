@@ -256,7 +256,7 @@ Partial Public Class FrmMain
                 End If
             End If
             i = i + 1
-        Loop Until i > 249
+        Loop Until i > lblConnLst.GetUpperBound(0)
     End Sub
 
     'Timer that handles refreshing display after incoming file arrives
@@ -569,7 +569,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub mnuChangeCloudFolder_Click (sender As Object, e As System.EventArgs)
+    Private Sub mnuChangeCloudFolder_Click (sender As Object, e As System.EventArgs) Handles LLabelCloudFolder.LinkClicked
 
         Dim SetupDlg As DiaCloudPathLocate = New DiaCloudPathLocate(tpCloudPath.Root)
         SetupDlg.ShowDialog()

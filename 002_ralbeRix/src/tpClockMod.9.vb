@@ -37,7 +37,7 @@ Partial Module tpClockMod
                             Dim nr As DataRow
                             If s(1).Contains("Eval") Then
                                 Dim registerdate As Date = DecypherRegDate(s(1))
-                                If DateDiff(DateInterval.Day, Now, registerdate) > 30 Then
+                                If DateDiff(DateInterval.Day, registerdate, Now) > 30 Then
                                     nr = dt.NewRow
                                     ' pcs(1) to pcs(4) are read, so the license string needs at
                                     ' least five dash-separated parts.

@@ -1,0 +1,92 @@
+Imports System.IO
+Imports Xunit
+Imports ralbeRix
+Imports ralbeRix.tpClockMod
+
+' 002's station settings, network functions, service, system settings and PC licence, each opened
+' as the main window's handlers open them, on databases and a cloud folder made in a temp folder.
+Public Class SettingsTests
+    Implements IDisposable
+
+    Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "Settings" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "002_ralbeRix", "src", "bin", "Debug", "net48"))
+    ' The texts of the message boxes the code showed; each is answered with its default button.
+    Private ReadOnly Messages As New List(Of String)
+    Private WithEvents Answerer As New Timer With {.Interval = 50, .Enabled = True}
+
+    Public Sub New()
+        Directory.CreateDirectory(Root)
+        TPUtilityMod.tpAppPath.Root = Bin
+        TPRegistryMod.TPDataPath.Root = Root
+        File.Copy(Path.Combine(Bin, "Database", "tpData.mdb"), Path.Combine(Root, "tpData.mdb"))
+        Global.ralbeRix.My.MySettings.Default.TPDataConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Root, "tpData.mdb")
+        UpdatetpNetworkDatabase()
+        Dim net As String = Global.ralbeRix.My.MySettings.Default.tpNetworkConnectionString
+        taPC.Connection.ConnectionString = net : taExtreme.Connection.ConnectionString = net
+        taBririnia.Connection.ConnectionString = net : taPhone.Connection.ConnectionString = net
+        taTap.Connection.ConnectionString = net
+        taLocation.Connection.ConnectionString = Global.ralbeRix.My.MySettings.Default.TPDataConnectionString
+        taLocation.InsertLocation(1, "Front Desk", 0, False)
+        tpSysInfo = New tpSystemInfo_Rec
+        tpCloudPath = New TPCloudPath_Rec With {.Root = Path.Combine(Root, "cloud")}
+        tpCloudWizardMod.GetProductCloudPaths()
+        ClockStns = New ClockRec(ClockCapacity) {}
+        ClkIndex = 0
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answerer.Dispose()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        Directory.Delete(Root, True)
+    End Sub
+
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                If f.AcceptButton IsNot Nothing Then CType(f.AcceptButton, Button).PerformClick() Else f.Close()
+            End If
+        Next
+    End Sub
+
+    ' Shows a dialog as its menu handler does, without waiting: its Load runs.
+    Private Shared Function Opened(Of T As Form)(dialog As T) As T
+        dialog.Show()
+        Return dialog
+    End Function
+
+    Private Shared Function Control(Of T As Windows.Forms.Control)(form As Form, name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(form As Form, name As String)
+        Control(Of Button)(form, name).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub PhoneLocationAndProfilesAreSavedAndShownAgain()
+        taPhone.InsertPhone("5550101", "XBlue Android", "Lobby phone", False, "")
+        Dim phones As Object = taPhone.GetData()
+        ClockStns(0) = New ClockRec With {.Type = "XBlue Android", .Number = "5550101", .idx = phones.Rows(0)("PKey"), .Visible = True, .Cloud = True}
+        File.WriteAllText(Path.Combine(tpCloudPath.Root, "7.CSV"), "")
+
+        Dim settings As DiaPhoneSettings = Opened(New DiaPhoneSettings)
+        Control(Of ComboBox)(settings, "cboxLocation").Text = "Front Desk"
+        Control(Of CheckBox)(settings, "chkEnableLocation").Checked = True
+        Click(settings, "btnSave")
+        settings = Opened(New DiaPhoneSettings)
+        Assert.Equal("Front Desk", Control(Of ComboBox)(settings, "cboxLocation").Text)
+        Assert.True(Control(Of CheckBox)(settings, "chkEnableLocation").Checked)
+        settings.Close()
+        Dim folder As String = Path.Combine(tpCloudPath.aXPhonePath, "aP5550101")
+        Assert.Equal({"Front Desk", "True"}, File.ReadAllLines(Path.Combine(folder, "Location.txt")))
+
+        Dim profiles As DiaPhoneProfileList = Opened(New DiaPhoneProfileList)
+        Click(profiles, "OK_Button")
+        Dim lines() As String = File.ReadAllLines(Path.Combine(folder, "Profiles.csv"))
+        Assert.Equal("PROFILES: All", lines(0))
+        Assert.Equal("0007", lines(1).Split(","c)(1))
+    End Sub
+End Class
