@@ -65,6 +65,11 @@ Public Class SettingsTests
         Control(Of Button)(form, name).PerformClick()
     End Sub
 
+    ' A typed table's first row (the typed tables are taken as Object here).
+    Private Shared Function First(table As Object) As Object
+        Return table.Rows(0)
+    End Function
+
     <Fact>
     Public Sub PhoneLocationAndProfilesAreSavedAndShownAgain()
         taPhone.InsertPhone("5550101", "XBlue Android", "Lobby phone", False, "")
@@ -88,5 +93,61 @@ Public Class SettingsTests
         Dim lines() As String = File.ReadAllLines(Path.Combine(folder, "Profiles.csv"))
         Assert.Equal("PROFILES: All", lines(0))
         Assert.Equal("0007", lines(1).Split(","c)(1))
+    End Sub
+    ' Job 7: a key that ValidatePCSerialNumber refuses leaves OK off; no key is accepted here.
+    <Fact>
+    Public Sub PCLicenceRefusesAKeyThatDoesNotValidate()
+        ClockStns(0) = New ClockRec With {.Type = "PC", .Number = SystemInformation.ComputerName, .Visible = True}
+        Dim lic As DiaPCLicense = Opened(New DiaPCLicense)
+        For Each box In {"txtSN1:2701", "txtSN2:00010", "txtSN3:C1524", "txtSN4:T999", "txtSN5:0A00D0"}
+            Control(Of TextBox)(lic, box.Split(":"c)(0)).Text = box.Split(":"c)(1)
+        Next
+        lic.SetValidStatus()
+        Assert.False(Control(Of Button)(lic, "btnOK").Enabled)
+        Assert.True(Control(Of Label)(lic, "lblInValid").Visible)
+        Assert.Equal("Invalid", ValidatePCSerialNumber("2701-00010-C1524-T999-0A00D0"))
+        Assert.Equal("Invalid", tpValidatePCSerialNumber("2701-00010-C1524-T999-0A00D0"))
+        Assert.Equal("Invalid", ValidatePCSerialNumber("Eval"))
+        Assert.Equal("Eval", ValidatePCSerialNumber("Eval-00000-A0000-T000-0A00A0"))
+    End Sub
+
+    ' Job 7: Evaluate starts the 30 days once; pressing it again keeps the first date; after 30
+    ' days the count ends and the dialog offers no new evaluation. The hidden spot shows the
+    ' stored key and changes nothing.
+    <Fact>
+    Public Sub PCEvaluationStartsOnceAndEnds()
+        Dim name As String = SystemInformation.ComputerName
+        ClockStns(0) = New ClockRec With {.Type = "PC", .Number = name, .Visible = True}
+        Click(Opened(New DiaPCLicense), "btnEvaluate")
+        Assert.Equal(30, tpPCExpirationDays(name))
+        Dim rows As Object = taPC.GetDataByComputerName(name)
+        rows.Rows(0)("RegisterDate") = Now.AddDays(-31)
+        CObj(taPC).Update(rows)
+        Click(Opened(New DiaPCLicense), "btnEvaluate")
+        rows = taPC.GetDataByComputerName(name)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("Eval", rows.Rows(0)("ProductNumber"))
+        Assert.Equal(-1, tpPCExpirationDays(name))
+        Dim lic As DiaPCLicense = Opened(New DiaPCLicense)
+        Assert.False(Control(Of Button)(lic, "btnEvaluate").Visible)
+        Assert.Equal("The evaluation period has ended.", Control(Of Label)(lic, "lblEvaluation").Text)
+        Dim label As Label = Control(Of Label)(lic, "lblSecret")
+        label.GetType().GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
+        Assert.Contains("Eval-00000-", Messages.Last())
+        Assert.Equal(-1, tpPCExpirationDays(name))
+    End Sub
+
+    ' Job 7: a cloud PC clock's evaluation line older than 30 days is entered as expired ("Ex"),
+    ' a newer one keeps its date code.
+    <Fact>
+    Public Sub CloudEvaluationOlderThan30DaysIsEnteredExpired()
+        Directory.CreateDirectory(tpCloudPath.PCPath)
+        File.WriteAllText(Path.Combine(tpCloudPath.PCPath, "PCL"),
+                          "OLDPC,Eval-00000-" & EncryptDate(Now.AddDays(-40)) & "-T000-0A00A0" & vbCrLf &
+                          "NEWPC,Eval-00000-" & EncryptDate(Now.AddDays(-10)) & "-T000-0A00A0" & vbCrLf)
+        UpdateNetworkPCCloudLicenses()
+        Assert.Equal("Ex", First(taPC.GetDataByComputerName("OLDPC"))("DateNumber"))
+        Assert.Equal(EncryptDate(Now.AddDays(-10)), First(taPC.GetDataByComputerName("NEWPC"))("DateNumber"))
+        Assert.Equal(20, tpPCCloudExpirationDays(File.ReadAllLines(Path.Combine(tpCloudPath.PCPath, "PCL"))(1).Split(","c)(1)))
     End Sub
 End Class

@@ -507,6 +507,23 @@ Public Class DiaPCLicense
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' The hidden spot shows the name and key this station is registered under, as the database or
+    ''' the PCL file holds them, for the user to quote; it changes neither.
+    ''' </summary>
+    Private Sub lblSecret_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblSecret.DoubleClick
+        Dim key As String = ""
+        If Not ClockStns(ClkIndex).Cloud Then
+            dt2700 = ta2700.GetDataByComputerName(ClockStns(ClkIndex).Number)
+            If dt2700.Rows.Count > 0 Then key = GetPCSNFromDatabase(dt2700.Rows(0))
+        ElseIf IO.File.Exists(IO.Path.Combine(tpCloudPath.PCPath, "PCL")) Then
+            For Each line As String In IO.File.ReadAllLines(IO.Path.Combine(tpCloudPath.PCPath, "PCL"))
+                If line.Split(",")(0).Trim = ClockStns(ClkIndex).Number Then key = line.Split(",")(1).Trim
+            Next
+        End If
+        MsgBox(ClockStns(ClkIndex).Number & vbCrLf & key, vbInformation)
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
