@@ -150,4 +150,48 @@ Public Class SettingsTests
         Assert.Equal(EncryptDate(Now.AddDays(-10)), First(taPC.GetDataByComputerName("NEWPC"))("DateNumber"))
         Assert.Equal(20, tpPCCloudExpirationDays(File.ReadAllLines(Path.Combine(tpCloudPath.PCPath, "PCL"))(1).Split(","c)(1)))
     End Sub
+    Private Shared Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' Job 4: the status poll reads the service manager's state; auto-collect on and off sends 128
+    ' and 129 to the running service and keeps the choice where 001 copies it from; the log shows
+    ' the service's log file and Clear empties it.
+    <Fact>
+    Public Sub ServicePollAutoCollectAndLog()
+        Dim state As String = Path.Combine(Root, "state", "ZalvaRex Service")
+        Directory.CreateDirectory(Path.Combine(state, "commands"))
+        File.WriteAllText(Path.Combine(state, "program"), Path.Combine(Bin, "ralbeRix.exe"))
+        File.WriteAllText(Path.Combine(state, "status"), "Running " & Process.GetCurrentProcess().Id)
+        Dim oldState As String = Environment.GetEnvironmentVariable("SERVICEPROCESS_STATE")
+        Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\")
+        Dim oldCollect As Object = key.GetValue("Service Auto Collect")
+        Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Path.Combine(Root, "state"))
+        Try
+            SC = Activator.CreateInstance(GetType(FrmMain).Assembly.GetType("System.ServiceProcess.ServiceController"), "ZalvaRex Service")
+            Dim main As New FrmMain
+            tpCheckNetwork_F = False
+            Handler(main, "tmrServiceStatus_Tick")
+            Assert.Equal("Running", Control(Of Label)(main, "lblServiceStatus").Text)
+            Handler(main, "mnuEnableCloudAutoCollection_Click")
+            Assert.True(tpCloudWizardMod.tpGetServiceAutoCloudCollect("CurrentUser"))
+            Handler(main, "mnuEnableCloudAutoCollection_Click")
+            Assert.False(tpCloudWizardMod.tpGetServiceAutoCloudCollect("CurrentUser"))
+            Assert.Equal({"128", "129"}, Directory.GetFiles(Path.Combine(state, "commands"), "*.cmd").OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray())
+            File.Delete(Path.Combine(state, "status"))
+            Handler(main, "tmrServiceStatus_Tick")
+            Assert.Equal("Stopped", Control(Of Label)(main, "lblServiceStatus").Text)
+
+            tpSysInfo.ServicePath = Root
+            File.WriteAllText(Path.Combine(Root, "tpServiceLog.txt"), "Command: REFRESH was received.")
+            Handler(main, "mnuViewServiceLog2_Click")
+            Dim log As DiaServiceLog = Application.OpenForms.OfType(Of DiaServiceLog)().Single()
+            Assert.Equal("Command: REFRESH was received.", Control(Of TextBox)(log, "txtServiceLog").Text)
+            Click(log, "btnClear")
+            Assert.Equal("", File.ReadAllText(Path.Combine(Root, "tpServiceLog.txt")))
+        Finally
+            Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", oldState)
+            If oldCollect Is Nothing Then key.DeleteValue("Service Auto Collect", False) Else key.SetValue("Service Auto Collect", oldCollect)
+        End Try
+    End Sub
 End Class

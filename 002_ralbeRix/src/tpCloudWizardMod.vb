@@ -485,11 +485,11 @@ Module tpCloudWizardMod
     End Function
 
     ''' <summary>
-    ''' Writes under the LanriLin subkey, creating it first if needed.
+    ''' Writes where tpGetServiceAutoCloudCollect, 001 and the service read it, creating the key first if needed.
     ''' </summary>
     Public Sub tpSetServiceAutoCloudCollect(ByVal V As Boolean)
 
-        Dim AppKey As String = "Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin\"
+        Dim AppKey As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
         Dim objAppKey As RegistryKey
         CreateRegistryPathKeys(AppKey, "CurrentUser")
 
