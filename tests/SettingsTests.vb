@@ -194,4 +194,71 @@ Public Class SettingsTests
             If oldCollect Is Nothing Then key.DeleteValue("Service Auto Collect", False) Else key.SetValue("Service Auto Collect", oldCollect)
         End Try
     End Sub
+    ' The main window with its station controls listed as its start lists them.
+    Private Shared Function MainWindow() As FrmMain
+        Dim main As New FrmMain
+        For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
+            Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
+            For i As Integer = 0 To 39
+                items.SetValue(main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
+            Next
+            field.SetValue(main, items)
+        Next
+        Return main
+    End Function
+
+    ' Job 3: each kind of clock is removed from the right-click menu: its row goes from
+    ' tpNetwork.mdb and its cloud folder from the cloud.
+    <Fact>
+    Public Sub RemoveAClockOfEachKind()
+        taPhone.InsertPhone("5550101", "iPhone", "Lobby phone", False, "")
+        taTap.InsertTap("Tap 1", "2880-1234", "", "", "", "", False, False, False, False, True)
+        taExtreme.InsertExtreme("Dock", "2830-12345", "", "", "", "", "", 0, 0, "", "", False)
+        taBririnia.InsertBririnia("Door", "4520-001234", "", "", "", "", "", "", "", "", False, "", False, False, 0, False, "", False)
+        Dim pc As Object = taPC.GetDataByComputerName("OFFICE")
+        Dim row As Object = pc.NewRow()
+        row("ComputerName") = "OFFICE" : row("ProductNumber") = "Eval" : row("RegisterDate") = Now
+        pc.Rows.Add(row)
+        CObj(taPC).Update(pc)
+        Directory.CreateDirectory(Path.Combine(tpCloudPath.iPhonePath, "iP5550101"))
+        Directory.CreateDirectory(Path.Combine(tpCloudPath.TapPath, "tap1234"))
+        Dim main As FrmMain = MainWindow()
+        For Each clock In {"iPhone:5550101:cmnDelete_Click", "Tap:2880-1234:cmnuDeleteTap_Click", "Extreme:2830-12345:cmnuDeleteExtreme_Click",
+                           "PC:OFFICE:cmnuRemovePCClock_Click", "Bririnia:4520-001234:cmnuDeleteClock_Click"}
+            Dim c() As String = clock.Split(":"c)
+            ClockStns(0) = New ClockRec With {.Type = c(0), .Number = c(1), .Visible = True}
+            ClkIndex = 0
+            Handler(main, c(2))
+        Next
+        Assert.Equal(0, taPhone.PhoneCount("5550101"))
+        Assert.Equal(0, taTap.TapCount("2880-1234"))
+        Assert.Equal(0, taExtreme.ExtremeCount("2830-12345"))
+        Assert.Equal(0, taBririnia.GetBririniaCountBySN("4520-001234"))
+        Assert.Equal(0, CObj(taPC.GetDataByComputerName("OFFICE")).Rows.Count)
+        Assert.False(Directory.Exists(Path.Combine(tpCloudPath.iPhonePath, "iP5550101")))
+        Assert.False(Directory.Exists(Path.Combine(tpCloudPath.TapPath, "tap1234")))
+        Assert.Equal(5, Messages.Count)
+    End Sub
+    ' Job 1 (Bririnia) and the properties file: a cloud clock's settings go to tpNetwork.mdb and to
+    ' its cloud properties file, which a remote install reads back into the same dialog.
+    <Fact>
+    Public Sub BririniaSettingsRoundTripThroughDatabaseAndPropertiesFile()
+        taBririnia.InsertBririnia("Door", "4520-001234", "Acme", "2012-01-01", "0107", "", "127.0.0.1", "255.0.0.0", "00-04-A3-00-12-34", "123456", True, "", False, False, 0, True, "", False)
+        ClockStns(0) = New ClockRec With {.Type = "Bririnia", .Number = "4520-001234", .Visible = True, .Cloud = True}
+        Dim settings As DiaBririniaSettings = Opened(New DiaBririniaSettings)
+        Assert.Equal("01.07", Control(Of Label)(settings, "lblVersionText").Text)
+        Control(Of ComboBox)(settings, "cboxLocation").Text = "Front Desk"
+        Control(Of CheckBox)(settings, "chkEnableLocation").Checked = True
+        Click(settings, "btnSave")
+        Assert.Equal("Front Desk", taBririnia.GetLocation("4520-001234"))
+
+        tpSysInfo.Remote = True
+        settings = Opened(New DiaBririniaSettings)
+        Assert.Equal("Door", Control(Of Label)(settings, "lblClockNameText").Text)
+        Assert.Equal("123456", Control(Of Label)(settings, "lblPasswordText").Text)
+        Assert.Equal("Front Desk", Control(Of ComboBox)(settings, "cboxLocation").Text)
+        Assert.True(Control(Of CheckBox)(settings, "chkEnableLocation").Checked)
+        Assert.True(Control(Of CheckBox)(settings, "chkNetworkEnabled").Checked)
+    End Sub
 End Class
