@@ -42,14 +42,39 @@ Public Class SettingsTests
         Directory.Delete(Root, True)
     End Sub
 
+    ' What to do in a dialog that the code shows and waits for, by the dialog's type.
+    Private ReadOnly Answers As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly Answered As New HashSet(Of Form)
+
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Answers.ContainsKey(f.GetType()) AndAlso f.Visible AndAlso Answered.Add(f) Then Answers(f.GetType())(f)
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 If f.AcceptButton IsNot Nothing Then CType(f.AcceptButton, Button).PerformClick() Else f.Close()
             End If
         Next
     End Sub
+
+    ' Keeps the values of the user's keys Time and Attendance IV\<name> and gives what puts them back.
+    Private Shared Function Keep(ParamArray names() As String) As Action
+        Dim restores As New List(Of Action)
+        For Each name As String In names
+            Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\" & name)
+            Dim values As Dictionary(Of String, Object) = key.GetValueNames().ToDictionary(Function(v) v, Function(v) key.GetValue(v))
+            restores.Add(Sub()
+                             ' The code may have deleted and made the key again.
+                             Dim again As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\" & name)
+                             For Each v As String In again.GetValueNames().Where(Function(n) Not values.ContainsKey(n))
+                                 again.DeleteValue(v)
+                             Next
+                             For Each kv As KeyValuePair(Of String, Object) In values
+                                 again.SetValue(kv.Key, kv.Value)
+                             Next
+                         End Sub)
+        Next
+        Return Sub() restores.ForEach(Sub(r) r())
+    End Function
 
     ' Shows a dialog as its menu handler does, without waiting: its Load runs.
     Private Shared Function Opened(Of T As Form)(dialog As T) As T
@@ -164,8 +189,7 @@ Public Class SettingsTests
         File.WriteAllText(Path.Combine(state, "program"), Path.Combine(Bin, "ralbeRix.exe"))
         File.WriteAllText(Path.Combine(state, "status"), "Running " & Process.GetCurrentProcess().Id)
         Dim oldState As String = Environment.GetEnvironmentVariable("SERVICEPROCESS_STATE")
-        Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\")
-        Dim oldCollect As Object = key.GetValue("Service Auto Collect")
+        Dim restore As Action = Keep("")
         Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Path.Combine(Root, "state"))
         Try
             SC = Activator.CreateInstance(GetType(FrmMain).Assembly.GetType("System.ServiceProcess.ServiceController"), "ZalvaRex Service")
@@ -191,7 +215,7 @@ Public Class SettingsTests
             Assert.Equal("", File.ReadAllText(Path.Combine(Root, "tpServiceLog.txt")))
         Finally
             Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", oldState)
-            If oldCollect Is Nothing Then key.DeleteValue("Service Auto Collect", False) Else key.SetValue("Service Auto Collect", oldCollect)
+            restore()
         End Try
     End Sub
     ' The main window with its station controls listed as its start lists them.
@@ -260,5 +284,33 @@ Public Class SettingsTests
         Assert.Equal("Front Desk", Control(Of ComboBox)(settings, "cboxLocation").Text)
         Assert.True(Control(Of CheckBox)(settings, "chkEnableLocation").Checked)
         Assert.True(Control(Of CheckBox)(settings, "chkNetworkEnabled").Checked)
+    End Sub
+    ' Job 5: system settings turn cloud collection on; with no cloud folder saved yet, the cloud
+    ' wizard shows its check list and asks for the folder, which is saved and used.
+    <Fact>
+    Public Sub SystemSettingsTurnOnTheCloudThroughTheWizard()
+        Dim restore As Action = Keep("Cloud", "Extreme")
+        Try
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Cloud").DeleteValue("CloudPath", False)
+            Dim cloud As String = Path.Combine(Root, "MyCloud")
+            Directory.CreateDirectory(cloud)
+            Answers(GetType(DiaSettings)) = Sub(f)
+                                                Control(Of CheckBox)(f, "chkCollectDataFromCloud").Checked = True
+                                                Control(Of CheckBox)(f, "ChkDiscardInvalidiButtons").Checked = True
+                                                Click(f, "OK_Button")
+                                            End Sub
+            Answers(GetType(DiaCloudCheckList)) = Sub(f) Click(f, "btnContinue")
+            Answers(GetType(DiaCloudLocate)) = Sub(f)
+                                                   Control(Of TextBox)(f, "txtCloudPath").Text = cloud
+                                                   Click(f, "OK_Button")
+                                               End Sub
+            Handler(MainWindow(), "mnuSysSettings_Click")
+            Assert.Equal(cloud, tpCloudWizardMod.GetCloudPath())
+            Assert.Equal(Path.Combine(cloud, "ZalvaRex_PC"), tpCloudPath.PCPath)
+            Assert.True(CBool(New alvovexDataTableAdapters.tblSystemTableAdapter().GetEnableCloudConnection()))
+            Assert.Equal(True, CBool(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Extreme").GetValue("DiscardOrphans")))
+        Finally
+            restore()
+        End Try
     End Sub
 End Class

@@ -23,8 +23,9 @@ Public Class DiaSettings
 
         If tpClockMod.tpSettings.DaylightManual = False Then
             ChkDayLightManualSet.Checked = False
-            DTPDayLightStart.Value = Use_Daylight.Start
-            DTPDayLightEnds.Value = Use_Daylight.End
+            ' A zone without daylight saving gives Date.MinValue, below the pickers' range: they keep their dates.
+            If Use_Daylight.Start > DTPDayLightStart.MinDate Then DTPDayLightStart.Value = Use_Daylight.Start
+            If Use_Daylight.End > DTPDayLightEnds.MinDate Then DTPDayLightEnds.Value = Use_Daylight.End
             DTPDayLightEnds.Enabled = False
             DTPDayLightStart.Enabled = False
         Else
@@ -201,8 +202,8 @@ Public Class DiaSettings
 
         ' Turning manual off replaces any hand-entered dates with this year's system dates.
         If ChkDayLightManualSet.Checked = False Then
-            DTPDayLightStart.Value = Use_Daylight.Start
-            DTPDayLightEnds.Value = Use_Daylight.End
+            If Use_Daylight.Start > DTPDayLightStart.MinDate Then DTPDayLightStart.Value = Use_Daylight.Start
+            If Use_Daylight.End > DTPDayLightEnds.MinDate Then DTPDayLightEnds.Value = Use_Daylight.End
             DTPDayLightEnds.Enabled = False
             DTPDayLightStart.Enabled = False
         Else
