@@ -313,4 +313,17 @@ Public Class SettingsTests
             restore()
         End Try
     End Sub
+    ' Job 6: About shows the program's version and the cloud folder in use.
+    <Fact>
+    Public Sub AboutShowsVersionAndCloudFolder()
+        Dim shown As New List(Of String)
+        Answers(GetType(DiaAbout)) = Sub(f)
+                                         shown.Add(Control(Of Label)(f, "lblVersion").Text)
+                                         shown.Add(Control(Of Label)(f, "lblCloudPathValue").Text)
+                                         Click(f, "OK_Button")
+                                     End Sub
+        Handler(MainWindow(), "mnuAbout_Click")
+        Dim v As Version = GetType(FrmMain).Assembly.GetName().Version
+        Assert.Equal({"Version: " & v.Major & "." & v.Minor & "     Build:" & v.Build, tpCloudPath.Root}, shown.ToArray())
+    End Sub
 End Class
