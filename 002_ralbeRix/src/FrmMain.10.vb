@@ -822,7 +822,7 @@ CancelExtremeWizard:
             End If
 
         Else
-            cmnuGetPCTransactions.Visible = False
+            cmnuGetExtremeTrans.Visible = False
             LineGetExtremeTrans.Visible = False
         End If
 

@@ -147,7 +147,7 @@ Partial Public Class FrmMain
                     End If
                 Next
 
-                UpdateNetworkWithCloudiPhones()
+                UpdateNetworkWithCloudaPhones()
 
             Case "XBlue Android"
 
@@ -195,7 +195,7 @@ Partial Public Class FrmMain
                 Next
 
 
-                UpdateNetworkWithCloudiPhones()
+                UpdateNetworkWithCloudaXPhones()
 
             Case "XBlue iPhone"
                 Dim [Cstr] As String = tpCloudPath.iXPhonePath + "\iP" + ClockStns(ClkIndex).Number
@@ -235,7 +235,7 @@ Partial Public Class FrmMain
 
                 Next
 
-                UpdateNetworkWithCloudiPhones()
+                UpdateNetworkWithCloudiXPhones()
 
         End Select
 

@@ -370,7 +370,7 @@ Partial Public Class FrmMain
                 SetupType = ""
                 If IsBririniaSetupFile(strFiles(k), SetupType) Then
                     Dest = IO.Path.Combine(tpDataPath.Root, "Bririnia")
-                    ArchiveFile(S, Dest)
+                    ArchiveFile(strFiles(k), Dest)
                 End If
 
             Next
