@@ -676,6 +676,12 @@ Partial Public Class alvovexData
             MyBase.Columns.Add("ptrDayPart4", GetType(Double))
             MyBase.Columns.Add("ptrDayPart5", GetType(Double))
             MyBase.Columns.Add("ptrDayPart6", GetType(Double))
+            MyBase.Columns.Add("EnableDayPart1", GetType(Boolean))
+            MyBase.Columns.Add("EnableDayPart2", GetType(Boolean))
+            MyBase.Columns.Add("EnableDayPart3", GetType(Boolean))
+            MyBase.Columns.Add("EnableDayPart4", GetType(Boolean))
+            MyBase.Columns.Add("EnableDayPart5", GetType(Boolean))
+            MyBase.Columns.Add("EnableDayPart6", GetType(Boolean))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {MyBase.Columns("idxOvertime")}, true))
             MyBase.Columns("idxOvertime").AllowDBNull = false
         End Sub

@@ -144,6 +144,12 @@ Namespace alvovexDataTableAdapters
             tableMapping.ColumnMappings.Add("ptrDayPart4", "ptrDayPart4")
             tableMapping.ColumnMappings.Add("ptrDayPart5", "ptrDayPart5")
             tableMapping.ColumnMappings.Add("ptrDayPart6", "ptrDayPart6")
+            tableMapping.ColumnMappings.Add("EnableDayPart1", "EnableDayPart1")
+            tableMapping.ColumnMappings.Add("EnableDayPart2", "EnableDayPart2")
+            tableMapping.ColumnMappings.Add("EnableDayPart3", "EnableDayPart3")
+            tableMapping.ColumnMappings.Add("EnableDayPart4", "EnableDayPart4")
+            tableMapping.ColumnMappings.Add("EnableDayPart5", "EnableDayPart5")
+            tableMapping.ColumnMappings.Add("EnableDayPart6", "EnableDayPart6")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -153,7 +159,7 @@ Namespace alvovexDataTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [idxOvertime], [NameOvertime], [Rate1WeekEnable], [Rate1WeekHours], [Rate1DayEnable], [Rate1DayHours], [Rate16thDayEnable], [Rate16thDayHours], [Rate17thDayEnable], [Rate17thDayHours], [Rate1SunEnable], [Rate1SunHours], [Rate2WeekEnable], [Rate2WeekHours], [Rate2DayEnable], [Rate2DayHours], [Rate26thDayEnable], [Rate26thDayHours], [Rate27thDayEnable], [Rate27thDayHours], [Rate2SunEnable], [Rate2SunHours], [Rate3WeekEnable], [Rate3WeekHours], [Rate3DayEnable], [Rate3DayHours], [Rate36thDayEnable], [Rate36thDayHours], [Rate37thDayEnable], [Rate37thDayHours], [Rate3SunEnable], [Rate3SunHours], [ptrDayPart1], [ptrDayPart2], [ptrDayPart3], [ptrDayPart4], [ptrDayPart5], [ptrDayPart6] FROM tblOvertime WHERE (idxOvertime = ?)"
+            Me._commandCollection(0).CommandText = "SELECT [idxOvertime], [NameOvertime], [Rate1WeekEnable], [Rate1WeekHours], [Rate1DayEnable], [Rate1DayHours], [Rate16thDayEnable], [Rate16thDayHours], [Rate17thDayEnable], [Rate17thDayHours], [Rate1SunEnable], [Rate1SunHours], [Rate2WeekEnable], [Rate2WeekHours], [Rate2DayEnable], [Rate2DayHours], [Rate26thDayEnable], [Rate26thDayHours], [Rate27thDayEnable], [Rate27thDayHours], [Rate2SunEnable], [Rate2SunHours], [Rate3WeekEnable], [Rate3WeekHours], [Rate3DayEnable], [Rate3DayHours], [Rate36thDayEnable], [Rate36thDayHours], [Rate37thDayEnable], [Rate37thDayHours], [Rate3SunEnable], [Rate3SunHours], [ptrDayPart1], [ptrDayPart2], [ptrDayPart3], [ptrDayPart4], [ptrDayPart5], [ptrDayPart6], [EnableDayPart1], [EnableDayPart2], [EnableDayPart3], [EnableDayPart4], [EnableDayPart5], [EnableDayPart6] FROM tblOvertime WHERE (idxOvertime = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("idxOvertime", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idxOvertime", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
