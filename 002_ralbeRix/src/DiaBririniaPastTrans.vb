@@ -96,7 +96,11 @@ Public Class DiaBririniaPastTrans
     End Sub
 
     Private Sub DiaBririniaPastTrans_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
     End Sub
 
     <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="RegisterWindowMessage", CharSet:=System.Runtime.InteropServices.CharSet.Unicode, SetLastError:=True)> _

@@ -44,7 +44,11 @@ Public Class DiaBririniaUSBChangeSettings
 
         ' The same name always yields the same message id, so this matches the shell's
         ' QueryCancelAutoPlay message while the dialog is open.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
 
     End Sub
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click

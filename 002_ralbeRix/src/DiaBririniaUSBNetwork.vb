@@ -98,7 +98,11 @@ Public Class DiaBririniaUSBNetwork
         gbStatic.Enabled = Not (VStn.DHCPEnabled)
         ' The message ID is assigned by Windows at run time, so WndProc can only match it after
         ' this call.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
 
     End Sub
 

@@ -28,7 +28,11 @@ Public Class DiaBririniaUSBTransferSteps
     Private Sub DiaBririniaUSBTransferSteps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Registered message IDs differ per session, so the ID is fetched at load rather than
         ' hard-coded.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
         Complete_F = False
     End Sub
     Private Sub tmrDrive_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrDrive.Tick

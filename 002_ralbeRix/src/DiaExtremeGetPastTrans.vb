@@ -73,7 +73,11 @@ Public Class DiaExtremeGetPastTrans
     Private Sub DiaGetPastExtremeTrans_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Listen for the message to make the autoplay dialog close itself.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
         ' This flag is set True only by the Next button, so Cancel leaves it False.
         tpBririniaWizardMod.tpExtremeGetPastSetting_F = False
 

@@ -34,7 +34,11 @@ Public Class DiaExtremeGetPastTransfer
     Private Sub DiaExtremeGetPastTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same string yields the same ID system-wide, which is how Explorer's query is
         ' recognised.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
         Complete_F = False
         Done_F = False
     End Sub

@@ -60,7 +60,11 @@ Partial Public Class DiaExtremeSetDateAndTime
     Private Sub DiaSetDateAndTime_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LblNow.Text = Now.ToString("MMM d, yyyy  h:mm:ss")
         ' Avoiding AutoPlay feature of CD/DVD
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
 
         If ClockStns(ClkIndex).Number.Contains("2835-") Then
             ' Use new icon

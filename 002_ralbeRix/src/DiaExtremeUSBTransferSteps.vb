@@ -26,7 +26,11 @@ Public Class DiaExtremeUSBTransferSteps
     Private Sub DiaExtremeUSBTransferSteps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same string yields the same message ID in every process, so this matches what the
         ' shell sends.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
         Complete_F = False
         If ClockStns(ClkIndex).Number.Contains("2835-") = True Then
             picIcon.Image = My.Resources.Resources.Extreme_Blue_Icon
