@@ -380,3 +380,6 @@ CREATE TABLE tblTransactions (
     [ModifiedDate] DATETIME,
     [Deleted] YESNO DEFAULT 0 NOT NULL ON CONFLICT REPLACE,
     [Ignore] YESNO DEFAULT 0 NOT NULL ON CONFLICT REPLACE);
+
+-- The shipped database's one system row: the defaults GetSystemInformation writes (the start reads EnableCloudConnection from it).
+INSERT INTO tblSystem (idxSystem, UserIDLength, TimeBeforeAutoLunch, InBuffer, OutBuffer, AMPM, EnableCloudConnection) VALUES (1, 4, 300, 0, 0, 1, 0);

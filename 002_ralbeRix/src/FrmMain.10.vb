@@ -16,7 +16,12 @@ Partial Public Class FrmMain
         Dim VName As String = ""        '4/26/13
 
         Dim ActiveWindow As IntPtr
-        ActiveWindow = GetForegroundWindow
+        Try
+            ActiveWindow = GetForegroundWindow
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): this form is taken as foreground while it holds the focus.
+            If Me.ContainsFocus Then ActiveWindow = Me.Handle
+        End Try
         ' Scanning runs only while this form is the foreground window, so dialogs shown during an
         ' import keep the timer from starting a second pass.
         If ActiveWindow = Me.Handle Then

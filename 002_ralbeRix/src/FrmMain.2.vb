@@ -28,7 +28,7 @@ Partial Public Class FrmMain
 
 #End Region
 
-    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' End stops the process at once. No FormClosing or cleanup code runs.
         If IsProcessRunning("LanriLin") = True Then
             MsgBox("ZalvaRex LanriLin is already running." & vbCrLf & vbCrLf _
@@ -228,7 +228,11 @@ Partial Public Class FrmMain
 
         ' The same string always gets the same id within a session, so this matches the id that
         ' Windows uses when it asks about AutoPlay.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
 
         GetDisplayViewSettings()
         ' Any view value other than "Icon" is shown as list view. The sort-by menu items apply

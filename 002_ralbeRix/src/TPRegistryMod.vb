@@ -424,7 +424,12 @@ GetStatus:
             ' GetPathRoot("X:\TP\") gives "X:\", and removing the backslash leaves "X:", the form
             ' WNetGetConnection expects.
             .Drive = System.IO.Path.GetPathRoot(.Root).Replace("\", "")
-            Dim lRet As Integer = WNetGetConnection(.Drive, lpBuffer, cbBuffer)
+            Dim lRet As Integer
+            Try
+                lRet = WNetGetConnection(.Drive, lpBuffer, cbBuffer)
+            Catch ex As DllNotFoundException
+                ' No mpr.dll on this machine: no network connection is found, the buffer stays blank.
+            End Try
             ' Blank padding is trimmed first. TPTrimNull then handles the terminating null that
             ' the API writes.
             lpBuffer = Trim$(lpBuffer)
@@ -504,7 +509,12 @@ GetStatus:
         ' A blank path is reported as not local.
         If P.Trim = "" Then Return False
         drive = System.IO.Path.GetPathRoot(P).Replace("\", "")
-        Dim lRet As Integer = WNetGetConnection(drive, lpBuffer, cbBuffer)
+        Dim lRet As Integer
+        Try
+            lRet = WNetGetConnection(drive, lpBuffer, cbBuffer)
+        Catch ex As DllNotFoundException
+            ' No mpr.dll on this machine: no network connection is found, the buffer stays blank.
+        End Try
         lpBuffer = Trim$(lpBuffer)
         lpBuffer = TPTrimNull(lpBuffer)
         ' A drive with no network connection leaves the name empty and counts as local. A mapped
