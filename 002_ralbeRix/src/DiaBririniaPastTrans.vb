@@ -129,7 +129,7 @@ Public Class DiaBririniaPastTrans
         DriveLetter = ""
         For x = 0 To DriveList.GetUpperBound(0)
             Try
-                s = DriveList(x)
+                s = DriveList(x).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                 If s <> "A:\" And s <> "B:\" Then
                     If TPUtilityMod.isRemoveableDrive(s) Then
                         If IO.File.Exists(s & "V4520") Then

@@ -114,7 +114,7 @@ Public Class DiaBririniaUSBTransferSteps
         For i = 0 To ListOfDrives.GetUpperBound(0)
             ' A drive that throws, such as an empty card reader, is skipped and the scan goes on.
             Try
-                DriveName = ListOfDrives(i)
+                DriveName = ListOfDrives(i).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                 If (Not DriveName = "A:\") And (Not DriveName = "B:\") Then
                     If isRemoveableDrive(DriveName) Then
                         ' A drive counts only if it is removable and has a file named V4520 at its

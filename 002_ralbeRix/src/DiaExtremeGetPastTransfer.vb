@@ -138,7 +138,7 @@ Public Class DiaExtremeGetPastTransfer
         For Each drv As String In Directory.GetLogicalDrives()
             Try
 
-                TmpDRV = drv
+                TmpDRV = drv.TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                 If TmpDRV <> "A:\" And TmpDRV <> "B:\" Then
                     If isRemoveableDrive(TmpDRV) Then
                         If (File.Exists(TmpDRV & "V4520") = True) Then

@@ -128,7 +128,7 @@ Public Class DiaExtremeUSBTransferSteps
         DriveLetter = ""
         For i = 0 To drives.GetUpperBound(0)
             Try
-                s_drive = drives(i)
+                s_drive = drives(i).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                 ' A and B are skipped, so floppy drives are never probed.
                 If s_drive <> "A:\" And s_drive <> "B:\" Then
                     If isRemoveableDrive(s_drive) Then
