@@ -16,7 +16,11 @@ End Sub
 Private Sub ExtremeNewClkQuestion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' This returns the same number for this string in every process, so it matches what the shell
     ' sends.
-    g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+    Try
+        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+    Catch ex As TypeLoadException
+        ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+    End Try
     LblCompanyName.Text = tpXStn.CompanyName
     LblStnName.Text = tpXStn.Name
     LblStnID.Text = tpXStn.SN

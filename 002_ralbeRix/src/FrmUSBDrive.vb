@@ -46,7 +46,7 @@ System.Runtime.InteropServices.CharSet.Unicode, SetLastError:=True)> _
                 If Not Found Then
                     ' GetLogicalDrives yields roots such as "E:\", so the label holds a path the
                     ' marker file name can be appended to.
-                    Me.LblUSBDriveLetter.Text = EndDriveList(i)
+                    Me.LblUSBDriveLetter.Text = EndDriveList(i).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                     LblUSBDriveLetter.Visible = True
                     LblUSBDetected.Visible = True
                     btnInitialize.Enabled = True
@@ -78,7 +78,11 @@ System.Runtime.InteropServices.CharSet.Unicode, SetLastError:=True)> _
         DriveCount = DriveList.GetUpperBound(0)
         btnInitialize.Enabled = False
         'Get QueryCancelAutoPlay message for supressing autoplay
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
     End Sub
 
     Private Sub btnInitialize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInitialize.Click

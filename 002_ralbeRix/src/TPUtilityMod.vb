@@ -590,15 +590,17 @@ Module TPUtilityMod
     End Function
 
     Function isRemoveableDrive(ByVal D As String) As Boolean
-        Return New IO.DriveInfo(D).DriveType = IO.DriveType.Removable
+        Dim T As IO.DriveType = New IO.DriveInfo(D).DriveType
+        Return T = IO.DriveType.Removable OrElse T = IO.DriveType.Ram
     End Function
 
     ''' <summary>
     ''' Returns the root of the first removable drive, other than A or B, that holds the V4520 marker
-    ''' file, or "" when there is none.
+    ''' file, or "" when there is none. The root ends with a separator (Mono gives "/media/x").
     ''' </summary>
     Function tpGetUSBDrive() As String
-        For Each D As String In IO.Directory.GetLogicalDrives()
+        For Each R As String In IO.Directory.GetLogicalDrives()
+            Dim D As String = R.TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
             Try
                 If D <> "A:\" And D <> "B:\" AndAlso isRemoveableDrive(D) AndAlso IO.File.Exists(D & "V4520") Then Return D
             Catch

@@ -59,7 +59,11 @@ Public Class WizBririnia4NewStationSteps
     Private Sub WizBririnia4NewStationSteps_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same string yields the same message id system-wide, so this matches what the shell
         ' sends.
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
     End Sub
 
     ' --------------------------------------------------------------------------------------------------------
@@ -229,7 +233,7 @@ Public Class WizBririnia4NewStationSteps
         For DriveLetterNdx = 0 To Drives.GetUpperBound(0)
             ' An exception while probing one drive skips that drive and the scan goes on.
             Try
-                Drive = Drives(DriveLetterNdx)
+                Drive = Drives(DriveLetterNdx).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
                 ' A:\ and B:\ are skipped without probing; only removable drives with a root file
                 ' named V4520 count, and the first in drive order wins.
                 If Drive <> "A:\" And Drive <> "B:\" Then

@@ -76,7 +76,11 @@ Public Class WizExtreme3Final
     End Sub
 
     Private Sub DiaWizFour_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Try
+            g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
+        Catch ex As TypeLoadException
+            ' No user32.dll here (DllNotFound or EntryPointNotFound): no message is registered, the id stays 0.
+        End Try
 
         If tpExtremeBlueWiz_F Then
             picIcon.Image = My.Resources.Extreme_Cloud_Blue_Icon
@@ -228,7 +232,7 @@ Public Class WizExtreme3Final
         DriveLetter = ""
         For i As Integer = 0 To objDrives.GetUpperBound(0)
             Try
-                tpDrives = objDrives(i)
+                tpDrives = objDrives(i).TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
 
                 If tpDrives <> "A:\" And tpDrives <> "B:\" Then
                     If isRemoveableDrive(tpDrives) Then

@@ -387,11 +387,10 @@ Partial Module tpClockMod
             Dim i As Integer
             For i = 0 To files.GetUpperBound(0)
                 Dim F As String = files(i)
-                ' F is the full path from GetFiles, so both the length test and the offsets depend
-                ' on P. With P = "E:\", the file name must be 12 characters, and positions 4–8 are
-                ' its 2nd to 6th characters. The ".DAT" match is case-sensitive.
-                If F.Length = 15 Then
-                    If F.Substring(4, 5) = strSN And F.Contains(".DAT") Then
+                ' The file name must be 12 characters, its 2nd to 6th the serial. The ".DAT" match
+                ' is case-sensitive.
+                If Path.GetFileName(F).Length = 12 Then
+                    If Path.GetFileName(F).Substring(1, 5) = strSN And F.Contains(".DAT") Then
                         Dim L() As String = File.ReadAllLines(F)
                         ' Each file adds Length - 8, so a 20-line file adds 12.
                         lngRecs = lngRecs + L.GetUpperBound(0) - 8 + 1
