@@ -144,18 +144,20 @@ Public Class ImportTests
         Assert.Single(Directory.GetFiles(Root & "Tap/Archive"))
     End Sub
 
-    ' Android: a user on the phone but not in the database is offered for adding (declined here,
-    ' so that user's punch is an orphan); a punch imported once is counted as a duplicate when
-    ' it comes again, not stored twice; the phone's cloud folder becomes an Android station.
+    ' Android: a user on the phone but not in the database is offered for adding (yes, and the
+    ' profile form saved), so that user's punch is matched too; a punch imported once is counted as
+    ' a duplicate when it comes again, not stored twice; the phone's folder becomes a station.
     <Fact>
-    Public Sub AndroidImportCountsDuplicates()
+    Public Sub AndroidImportAddsPhoneUserAndCountsDuplicates()
         tpCloudPath.aPhonePath = Root & "aPhone"
+        tpCloudPath.Root = Root
         Dim dir As String = Root & "aPhone/aP5551234/"
         Directory.CreateDirectory(dir)
         File.WriteAllText(dir & "name.txt", "Van phone")
         File.WriteAllText(dir & "9.csv", "1,Sam,9,0000000000000000," & Today("08:00") & ",0,0,0,0,0,0,0,Co,Main,Dept,Day,Hourly,Van,,1,0,0,0,0,0,0,0,0")
         ClockStns(0) = New ClockRec With {.Name = "Van phone", .Location = "", .Number = "5551234", .Type = "Android"}
-        Reply = DialogResult.No
+        Reply = DialogResult.Yes
+        Press = "btnSave"
 
         File.WriteAllLines(dir & "Trans-aP5551234.csv", {"1,x,7," & Today("08:20"), "1,x,9," & Today("08:00")})
         Dim first = Answering(Sub() Click("cmnuImportData_Click"))
@@ -163,9 +165,12 @@ Public Class ImportTests
         Dim second = Answering(Sub() Click("cmnuImportData_Click"))
 
         Assert.Contains("in the phone but not in ZalvaRex Central", first(0))
-        Assert.Contains("1 imported transactions" & vbCrLf & "1 orphan transactions" & vbCrLf & "0 duplicate", first(1))
-        Assert.Contains("0 imported transactions" & vbCrLf & "0 orphan transactions" & vbCrLf & "1 duplicate", second(1))
-        Assert.Equal({"1," & Today("08:20:00") & "," & Today("08:15:00") & ",2,20,-1000000,26,Van phone"}, Punches())
+        Assert.Equal("FrmProfile", first(1))
+        Assert.Contains("2 imported transactions" & vbCrLf & "0 orphan transactions" & vbCrLf & "0 duplicate", first(2))
+        Assert.Contains("0 imported transactions" & vbCrLf & "0 orphan transactions" & vbCrLf & "1 duplicate", second(0))
+        Assert.Equal({"1," & Today("08:00:00") & "," & Today("08:00:00") & ",0,0,-1000000,26,Van phone",
+                      "1," & Today("08:20:00") & "," & Today("08:15:00") & ",2,20,-1000000,26,Van phone"}, Punches())
+        Assert.Equal("Sam", Sql(Data, "SELECT NameDisplay FROM tblProfile WHERE UserID = 9;"))
         Assert.Equal("Van phone", taPhone.GetName("5551234").Trim())
     End Sub
 
