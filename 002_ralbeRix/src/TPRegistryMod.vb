@@ -291,8 +291,8 @@ GetStatus:
             End If
             Return False
         Else
-            ' Registry value names are case-insensitive, so "remote" finds "Remote".
-            If R.GetValue("remote") Is Nothing Then
+            ' Read under the name it is written with: Mono's registry tells "remote" from "Remote".
+            If R.GetValue("Remote") Is Nothing Then
                 If TPDataPath.Database = "" Then
                     GoTo GetStatus
                 End If
