@@ -142,7 +142,7 @@ Module ExtremeMod
                             iStatus = DetermineStatus(strRec)
                             .Item("Status") = iStatus
                             Try
-                                tDate = "20" & Mo.PadLeft(2, "0") & "/" & Dy.PadLeft(2, "0") & "/" & Yr.PadLeft(2, "0") & " " & minutes.PadLeft(2, "0") & ":" & hr.ToString().PadLeft(2, "0") & ":" & seconds.ToString().PadLeft(2, "0")
+                                tDate = "20" & Yr.PadLeft(2, "0") & "/" & Mo.PadLeft(2, "0") & "/" & Dy.PadLeft(2, "0") & " " & minutes.PadLeft(2, "0") & ":" & hr.ToString().PadLeft(2, "0") & ":" & seconds.ToString().PadLeft(2, "0")
                                 If IsDate(tDate) Then
                                     tDate = tpAdjustforDayLightSavings(tDate, 1)
                                     dateTP = tDate
