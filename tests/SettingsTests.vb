@@ -36,7 +36,12 @@ Public Class SettingsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answerer.Dispose()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        ' A form's file watchers are not among its components: each holds an inotify instance
+        ' (128 a user) until it is disposed.
+        For Each f As Form In Forms.Concat(Application.OpenForms.Cast(Of Form)).ToList()
+            For Each field As Reflection.FieldInfo In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(FileSystemWatcher))
+                If field.GetValue(f) IsNot Nothing Then CType(field.GetValue(f), FileSystemWatcher).Dispose()
+            Next
             f.Close()
         Next
         Directory.Delete(Root, True)
@@ -76,8 +81,12 @@ Public Class SettingsTests
         Return Sub() restores.ForEach(Sub(r) r())
     End Function
 
+    ' The forms a test made, closed with their watchers at its end.
+    Private ReadOnly Forms As New List(Of Form)
+
     ' Shows a dialog as its menu handler does, without waiting: its Load runs.
-    Private Shared Function Opened(Of T As Form)(dialog As T) As T
+    Private Function Opened(Of T As Form)(dialog As T) As T
+        Forms.Add(dialog)
         dialog.Show()
         Return dialog
     End Function
@@ -193,7 +202,7 @@ Public Class SettingsTests
         Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Path.Combine(Root, "state"))
         Try
             SC = Activator.CreateInstance(GetType(FrmMain).Assembly.GetType("System.ServiceProcess.ServiceController"), "ZalvaRex Service")
-            Dim main As New FrmMain
+            Dim main As FrmMain = MainWindow()
             tpCheckNetwork_F = False
             Handler(main, "tmrServiceStatus_Tick")
             Assert.Equal("Running", Control(Of Label)(main, "lblServiceStatus").Text)
@@ -219,8 +228,9 @@ Public Class SettingsTests
         End Try
     End Sub
     ' The main window with its station controls listed as its start lists them.
-    Private Shared Function MainWindow() As FrmMain
+    Private Function MainWindow() As FrmMain
         Dim main As New FrmMain
+        Forms.Add(main)
         For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
             Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
