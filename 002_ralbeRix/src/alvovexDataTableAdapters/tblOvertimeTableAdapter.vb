@@ -150,6 +150,18 @@ Namespace alvovexDataTableAdapters
             tableMapping.ColumnMappings.Add("EnableDayPart4", "EnableDayPart4")
             tableMapping.ColumnMappings.Add("EnableDayPart5", "EnableDayPart5")
             tableMapping.ColumnMappings.Add("EnableDayPart6", "EnableDayPart6")
+            tableMapping.ColumnMappings.Add("Rate1SatEnable", "Rate1SatEnable")
+            tableMapping.ColumnMappings.Add("Rate1SatHours", "Rate1SatHours")
+            tableMapping.ColumnMappings.Add("Rate2SatEnable", "Rate2SatEnable")
+            tableMapping.ColumnMappings.Add("Rate2SatHours", "Rate2SatHours")
+            tableMapping.ColumnMappings.Add("Rate3SatEnable", "Rate3SatEnable")
+            tableMapping.ColumnMappings.Add("Rate3SatHours", "Rate3SatHours")
+            tableMapping.ColumnMappings.Add("Rate1HolEnable", "Rate1HolEnable")
+            tableMapping.ColumnMappings.Add("Rate1HolHours", "Rate1HolHours")
+            tableMapping.ColumnMappings.Add("Rate2HolEnable", "Rate2HolEnable")
+            tableMapping.ColumnMappings.Add("Rate2HolHours", "Rate2HolHours")
+            tableMapping.ColumnMappings.Add("Rate3HolEnable", "Rate3HolEnable")
+            tableMapping.ColumnMappings.Add("Rate3HolHours", "Rate3HolHours")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -159,7 +171,7 @@ Namespace alvovexDataTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [idxOvertime], [NameOvertime], [Rate1WeekEnable], [Rate1WeekHours], [Rate1DayEnable], [Rate1DayHours], [Rate16thDayEnable], [Rate16thDayHours], [Rate17thDayEnable], [Rate17thDayHours], [Rate1SunEnable], [Rate1SunHours], [Rate2WeekEnable], [Rate2WeekHours], [Rate2DayEnable], [Rate2DayHours], [Rate26thDayEnable], [Rate26thDayHours], [Rate27thDayEnable], [Rate27thDayHours], [Rate2SunEnable], [Rate2SunHours], [Rate3WeekEnable], [Rate3WeekHours], [Rate3DayEnable], [Rate3DayHours], [Rate36thDayEnable], [Rate36thDayHours], [Rate37thDayEnable], [Rate37thDayHours], [Rate3SunEnable], [Rate3SunHours], [ptrDayPart1], [ptrDayPart2], [ptrDayPart3], [ptrDayPart4], [ptrDayPart5], [ptrDayPart6], [EnableDayPart1], [EnableDayPart2], [EnableDayPart3], [EnableDayPart4], [EnableDayPart5], [EnableDayPart6] FROM tblOvertime WHERE (idxOvertime = ?)"
+            Me._commandCollection(0).CommandText = "SELECT [idxOvertime], [NameOvertime], [Rate1WeekEnable], [Rate1WeekHours], [Rate1DayEnable], [Rate1DayHours], [Rate16thDayEnable], [Rate16thDayHours], [Rate17thDayEnable], [Rate17thDayHours], [Rate1SunEnable], [Rate1SunHours], [Rate2WeekEnable], [Rate2WeekHours], [Rate2DayEnable], [Rate2DayHours], [Rate26thDayEnable], [Rate26thDayHours], [Rate27thDayEnable], [Rate27thDayHours], [Rate2SunEnable], [Rate2SunHours], [Rate3WeekEnable], [Rate3WeekHours], [Rate3DayEnable], [Rate3DayHours], [Rate36thDayEnable], [Rate36thDayHours], [Rate37thDayEnable], [Rate37thDayHours], [Rate3SunEnable], [Rate3SunHours], [ptrDayPart1], [ptrDayPart2], [ptrDayPart3], [ptrDayPart4], [ptrDayPart5], [ptrDayPart6], [EnableDayPart1], [EnableDayPart2], [EnableDayPart3], [EnableDayPart4], [EnableDayPart5], [EnableDayPart6], [Rate1SatEnable], [Rate1SatHours], [Rate2SatEnable], [Rate2SatHours], [Rate3SatEnable], [Rate3SatHours], [Rate1HolEnable], [Rate1HolHours], [Rate2HolEnable], [Rate2HolHours], [Rate3HolEnable], [Rate3HolHours] FROM tblOvertime WHERE (idxOvertime = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("idxOvertime", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idxOvertime", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
