@@ -336,4 +336,23 @@ Public Class SettingsTests
         Dim v As Version = GetType(FrmMain).Assembly.GetName().Version
         Assert.Equal({"Version: " & v.Major & "." & v.Minor & "     Build:" & v.Build, tpCloudPath.Root}, shown.ToArray())
     End Sub
+    ' The service's answer file: the first line naming the command counts; SUCCESS in its second
+    ' field passes, anything else is handed back as the message; either way the answer is used up.
+    ' A file that names another command, or none, leaves nothing to read.
+    <Fact>
+    Public Sub ServiceResponseIsReadOnceAndOnlySuccessPasses()
+        tpSysInfo.NetResponsePath = Root
+        Dim answer As String = ""
+        File.WriteAllText(Path.Combine(Root, "001234Response.txt"), "WHO IS OUT THERE" & vbTab & "ERROR: Time Out" & vbCrLf & "SET NAME" & vbTab & "SUCCESS" & vbCrLf)
+        Assert.False(tpExtractResponse("001234", "GET NUMBER OF TRANS", answer))
+        Assert.Equal("", answer)
+        Assert.True(tpExtractResponse("001234", "SET NAME", answer))
+        Assert.Equal("SUCCESS", answer)
+        Assert.False(File.Exists(Path.Combine(Root, "001234Response.txt")))
+        Assert.False(tpExtractResponse("001234", "SET NAME", answer))
+        File.WriteAllText(Path.Combine(Root, "001234Response.txt"), "SET PASSWORD" & vbTab & "ERROR: Time Out" & vbCrLf)
+        Assert.False(tpExtractResponse("001234", "SET PASSWORD", answer))
+        Assert.Equal("ERROR: Time Out", answer)
+        Assert.False(File.Exists(Path.Combine(Root, "001234Response.txt")))
+    End Sub
 End Class
