@@ -355,4 +355,26 @@ Public Class SettingsTests
         Assert.Equal("ERROR: Time Out", answer)
         Assert.False(File.Exists(Path.Combine(Root, "001234Response.txt")))
     End Sub
+    ' Job 5: the no-devices panel's cloud-folder link takes a new folder, saves it and reloads the
+    ' stations from the database (the fuller handler, which the link now runs).
+    <Fact>
+    Public Sub CloudFolderLinkSavesTheFolderAndReloadsStations()
+        Dim restore As Action = Keep("Cloud")
+        Try
+            Dim cloud As String = Path.Combine(Root, "OtherCloud")
+            Directory.CreateDirectory(cloud)
+            taBririnia.InsertBririnia("Door", "4520-001234", "", "", "0107", "", "", "", "", "", False, "", False, False, 0, False, "", False)
+            Answers(GetType(DiaCloudPathLocate)) = Sub(f)
+                                                       Control(Of TextBox)(f, "txtCloudPath").Text = cloud
+                                                       Click(f, "OK_Button")
+                                                   End Sub
+            Dim main As FrmMain = MainWindow()
+            Dim link As LinkLabel = Control(Of LinkLabel)(main, "LLabelCloudFolder")
+            link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)})
+            Assert.Equal(cloud, tpCloudWizardMod.GetCloudPath())
+            Assert.Equal("4520-001234", ClockStns(0).Number)
+        Finally
+            restore()
+        End Try
+    End Sub
 End Class
