@@ -27,6 +27,7 @@ Public Class WizBririnia1Intro
         BririniaNew.IPAddress = "192.168.0.2"
         BririniaNew.SubnetMask = "255.255.255.0"
         BririniaNew.MACAddress = "123"
+        BririniaNew.Password = ""
         ' The network method is offered only when the database is on a local drive; otherwise
         ' rbUSB, checked by default, remains the only choice.
         If TPRegistryMod.IsDriveLocal(TPDataPath.Database) Then
