@@ -377,4 +377,15 @@ Public Class SettingsTests
             restore()
         End Try
     End Sub
+    ' Job 1 (Bririnia USB network): on a local install the dialog reads the clock's row by its
+    ' serial and shows its network settings.
+    <Fact>
+    Public Sub BririniaUsbNetworkShowsTheLocalClocksSettings()
+        taBririnia.InsertBririnia("Door", "4520-001234", "Acme", "2012-01-01", "0107", "", "192.168.0.5", "255.255.255.0", "00-04", "123456", True, "", False, False, 0, False, "", False)
+        ClockStns(0) = New ClockRec With {.Type = "Bririnia", .Number = "4520-001234", .Visible = True}
+        Dim network As DiaBririniaUSBNetwork = Opened(New DiaBririniaUSBNetwork)
+        Assert.Equal("192.168.0.5", CObj(Control(Of Control)(network, "txtIpAddress")).IPAddress)
+        Assert.False(Control(Of RadioButton)(network, "rbDHCP").Checked)
+        Assert.Empty(Messages)
+    End Sub
 End Class

@@ -82,6 +82,7 @@ Public Class DiaBririniaUSBNetwork
             End If
 
         Else
+            VStn.SN = ClockStns(ClkIndex).Number
             If tpClockMod.FillVRecFromDB(VStn) = False Then
                 MsgBox("Error accessing properties of this clock.", MsgBoxStyle.Exclamation)
                 Me.Close()
