@@ -175,6 +175,7 @@ Public Class ServiceTests
         Dim root As String = NewData()
         Use(root)
         Sql(root & "tpNetwork.mdb", "INSERT INTO tbl4520 (LogicalName, SerialNumber, Cloud, Ethernet_Enabled) VALUES ('Front Door', '4520-001234', 0, 1)")
+        Sql(root & "tpData.mdb", "UPDATE tblPayType SET ptrOvertime = 0")      ' a pay type with no overtime rules
         Dim day As String = Today.ToString("yyyy-MM-dd")
 
         Assert.True(RecordBririniaTransaction("71:4520-001234,1,0007," & day & ",08:12,1,0000000000000000"))

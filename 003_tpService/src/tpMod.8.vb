@@ -14,10 +14,24 @@ Partial Module tpMod
 
         If dtPro.Rows.Count = 0 Then Exit Sub
         rowProfile = dtPro.Rows(0)
-        rowOT = taOT.GetDataByIdx(rowProfile("ptrOvertime")).Rows(0)
+        Dim dtOT As DataTable = taOT.GetDataByIdx(If(IsDBNull(rowProfile("ptrOvertime")), 0, rowProfile("ptrOvertime")))
+        ' A pay type without overtime rules gets a row with every rule off.
+        If dtOT.Rows.Count = 0 Then
+            rowOT = dtOT.NewRow
+            For Each c As DataColumn In dtOT.Columns
+                If c.DataType IsNot GetType(String) Then rowOT(c) = 0
+            Next
+        Else
+            rowOT = dtOT.Rows(0)
+        End If
         tpGetCurrentPayPeriodDates(rowProfile("ptrCompany"))
-        ' The period's rows come in CalcAsTransDate order, which every step below relies on.
-        dtTrans = taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd)
+        ' The period's rows in CalcAsTransDate order, which every step below relies on; imported rows
+        ' keep their saved state, so Update writes only what changed.
+        dsTransCalc = New alvovexData
+        dtTrans = dsTransCalc.tblTransactions
+        For Each r As DataRow In taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd).Select("", "CalcAsTransDate")
+            dtTrans.ImportRow(r)
+        Next
 
         tpCalcTransTotals()
         TPInsertNonQualifyingRegTime()
