@@ -432,7 +432,7 @@ Partial Public Class FrmMain
             If e.Button = Windows.Forms.MouseButtons.Right Then
                 'Right Click - Pop-up a different context menu depedning on the type of clock
 
-                Dim tmpType As String = ClockStns(e.RowIndex).Type
+                Dim tmpType As String = ClockStns(ClkIndex).Type
 
                 ' Types not listed here get no context menu.
                 Select Case tmpType

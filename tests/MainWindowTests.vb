@@ -1,0 +1,302 @@
+Imports System.Drawing
+Imports System.IO
+Imports Microsoft.Win32
+Imports Xunit
+Imports ralbeRix
+Imports ralbeRix.tpClockMod
+
+' The main window's start (FrmMain_Load, raised by Show as in the program) and its views, in this
+' process, on a temporary data folder and cloud folder. The registry keys the start reads are set
+' here; the whole product key, the settings, the service state folder and the working folder are
+' put back after each test.
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV"
+    Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "MainWindowTests" & Guid.NewGuid().ToString("N")) & "/"
+    Private ReadOnly Data As String = Root & "data/"
+    Private ReadOnly Cloud As String = Root & "Dropbox/ZalvaRex"
+    Private ReadOnly SavedKey As New List(Of Tuple(Of String, String, Object))
+    Private ReadOnly SavedSettings() As String = {ralbeRix.My.MySettings.Default.TPDataConnectionString, ralbeRix.My.MySettings.Default.tpNetworkConnectionString}
+    Private ReadOnly SavedDir As String = Environment.CurrentDirectory
+    Private ReadOnly SavedState As String = Environment.GetEnvironmentVariable("SERVICEPROCESS_STATE")
+    Private ReadOnly Opened As New List(Of String)
+    Private ReadOnly Windows As New List(Of FrmMain)
+
+    Public Sub New()
+        ForEachKey(Key, Sub(k, p) SavedKey.AddRange(k.GetValueNames().Select(Function(n) Tuple.Create(p, n, k.GetValue(n)))))
+        ClearValues()
+        Directory.CreateDirectory(Data)
+        Directory.CreateDirectory(Cloud)
+        Environment.CurrentDirectory = Root
+        Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Root & "svc") ' no service installed
+        Dim repo As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(MainWindowTests).Assembly.CodeBase).LocalPath), "../../../.."))
+        Sql("tpData.mdb", File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpData.sql")))
+        ' the shipped template, as UpdatetpNetworkDatabase copies it beside tpData.mdb
+        Sql("tpNetwork.mdb", File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpNetwork.sql")))
+        ' where the first start's DataLocationOptions and DiaRemoteQuestion leave the choices
+        SetReg("DataPath", "0", Data)
+        SetReg("Remote", "Remote", "False")
+        ralbeRix.My.MySettings.Default("TPDataConnectionString") = TPUtilityMod.TPChangeDatabaseDataSource(SavedSettings(0), Data & "tpData.mdb")
+        ralbeRix.My.MySettings.Default("tpNetworkConnectionString") = TPUtilityMod.TPChangeDatabaseDataSource(SavedSettings(1), Data & "tpNetwork.mdb")
+        ' The module's adapters keep the connection they first made; a new program makes them from
+        ' the settings the start sets.
+        For Each ta In New Object() {taExtreme, taBririnia, taPhone, taTap, taPC, taLocation, taCompany}
+            ta.Connection.ConnectionString = If(ta Is taLocation OrElse ta Is taCompany, ralbeRix.My.MySettings.Default.TPDataConnectionString, ralbeRix.My.MySettings.Default.tpNetworkConnectionString)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each w In Windows
+            ' The window holds no Dispose for its components: its timers would tick on, and each of
+            ' its file watchers holds an inotify instance.
+            For Each f In GetType(FrmMain).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(FileSystemWatcher) OrElse x.FieldType Is GetType(Timer))
+                CType(f.GetValue(w), IDisposable).Dispose()
+            Next
+            w.Dispose()
+        Next
+        ClearValues()
+        For Each v In SavedKey
+            Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(v.Item1)
+                k.SetValue(v.Item2, v.Item3)
+            End Using
+        Next
+        ralbeRix.My.MySettings.Default("TPDataConnectionString") = SavedSettings(0)
+        ralbeRix.My.MySettings.Default("tpNetworkConnectionString") = SavedSettings(1)
+        ralbeRix.My.MySettings.Default.Save()
+        Environment.CurrentDirectory = SavedDir
+        Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", SavedState)
+        Directory.Delete(Root, True)
+    End Sub
+
+    ' Visits the key and every key below it, each opened by the name the program gives it (with a
+    ' closing "\"): Mono's registry keeps one cache per name, and deleting keys leaves stale ones.
+    Private Shared Sub ForEachKey(p As String, act As Action(Of RegistryKey, String))
+        Dim subs() As String
+        Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(p & "\")
+            act(k, p & "\")
+            subs = k.GetSubKeyNames()
+        End Using
+        For Each s In subs
+            ForEachKey(p & "\" & s, act)
+        Next
+    End Sub
+
+    Private Shared Sub ClearValues()
+        ForEachKey(Key, Sub(k, p)
+                            For Each n In k.GetValueNames()
+                                k.DeleteValue(n)
+                            Next
+                        End Sub)
+    End Sub
+
+    Private Shared Sub SetReg(subKey As String, name As String, value As String)
+        Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(Key & "\" & subKey & "\")
+            k.SetValue(name, value)
+        End Using
+    End Sub
+
+    Private Shared Function GetReg(subKey As String, name As String) As Object
+        Using k As RegistryKey = Registry.CurrentUser.OpenSubKey(Key & "\" & subKey & "\")
+            Return k.GetValue(name)
+        End Using
+    End Function
+
+    ' Runs SQL on a database of the data folder with the sqlite3 program.
+    Private Function Sql(db As String, script As String) As String
+        Dim p As New Process With {.StartInfo = New ProcessStartInfo("sqlite3", """" & Data & db & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}}
+        p.Start()
+        p.StandardInput.Write(script)
+        p.StandardInput.Close()
+        Dim result As String = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return result
+    End Function
+
+    ' Opens the main window as the program does; a dialog the start opens is noted and closed.
+    Private Function Start() As FrmMain
+        Dim main As New FrmMain
+        Windows.Add(main)
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If f IsNot main AndAlso f.Modal Then
+                                            Opened.Add(f.Name)
+                                            f.DialogResult = DialogResult.OK
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        main.Show()
+        closer.Stop()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ' The icon view's picture and name label of slot i.
+    Private Shared Function Station(main As FrmMain, list As String, i As Integer) As Control
+        Return CType(GetType(FrmMain).GetField(list, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), Control())(i)
+    End Function
+
+    Private Shared Function Slot(name As String) As Integer
+        Return Array.FindIndex(ClockStns, Function(c) c.Visible AndAlso c.Name = name)
+    End Function
+
+    ' One station of each kind in tpNetwork.mdb (as the station wizards store them) and one of each
+    ' kind in the cloud folder (written by the program's own property writers, the phones' name and
+    ' location files as the phone apps leave them), all at location Main.
+    Private Sub MakeStations()
+        TPRegistryMod.TPDataPath.Root = Data
+        UpdatetpNetworkDatabase()
+        Sql("tpNetwork.mdb", "INSERT INTO tbl4520 VALUES (1, 'Front Door', '4520-001234', '', '', 'V1.00', '', '0.0.0.0', '255.255.255.0', '', '', 1, '0.0.0.0', 1, 1, 1, 'Main', 0, 0);" &
+            "INSERT INTO tbl2830 (LogicalName, SerialNumber, Location, HeadValue, TailValue) VALUES ('Warehouse', '2830-5678', 'Main', 0, 0);" &
+            "INSERT INTO tbl2700 (ComputerName, ProductNumber, SerialNumber, DateNumber, VersionNumber, ClientNumber, RegisterDate, ClockName, Location) VALUES ('OFFICEPC', 'Eval', '0', '0', '0', '0', datetime('now', 'localtime'), 'Office PC', 'Main');" &
+            "INSERT INTO tblTap (LogicalName, SerialNumber, Location) VALUES ('Break Room', '2880-4321', 'Main');" &
+            "INSERT INTO tblPhone (LogicalName, PhoneNumber, Location, Type) VALUES ('Ann iPhone', '5551234', 'Main', 'iPhone');" &
+            "INSERT INTO tblPhone (LogicalName, PhoneNumber, Location, Type) VALUES ('Bob Android', '5555678', 'Main', 'Android');")
+        Sql("tpData.mdb", "UPDATE tblSystem SET EnableCloudConnection = 1; INSERT INTO tblLocation VALUES (1, 'Main', 0, 0);")
+        SetReg("Cloud", "CloudPath", Cloud)
+        File.WriteAllText(Path.Combine(Cloud, "ZalvaRex.Cloud"), "")
+        tpCloudPath.Root = Cloud
+        GetProductCloudPaths()
+        tpWriteBririniaPropertiesFile(New BririniaStnRec With {.Name = "Gate Clock", .SN = "4520-002222", .Location = "Main", .Version = "V1.00", .IPAddress = "0.0.0.0", .SubnetMask = "255.255.255.0"})
+        Directory.CreateDirectory(Path.Combine(tpCloudPath.ExtremePath, "X7777"))
+        tpWriteExtremePropertiesFile(New ExtremeStnRec With {.Name = "Loading Dock", .SN = "2830-7777", .Location = "Main"})
+        Directory.CreateDirectory(Path.Combine(tpCloudPath.PCPath, "pcYARDPC"))
+        tpWritePCPropertiesFile("YARDPC", New PCStnRec With {.ComputerName = "YARDPC", .Name = "Yard PC", .ProductNumber = "Eval", .RegisterDate = CStr(Now), .Location = "Main"})
+        tpWriteTapPropertiesFile(New TapStnRec With {.Name = "Canteen Tap", .SN = "8888", .Location = "Main"})
+        For Each phone In {tpCloudPath.iPhonePath & "/iP5559999|Cloud iPhone", tpCloudPath.aPhonePath & "/aP5558888|Cloud Android"}
+            Dim folder As String = phone.Split("|"c)(0)
+            Directory.CreateDirectory(folder)
+            File.WriteAllText(Path.Combine(folder, "name.txt"), phone.Split("|"c)(1) & vbCrLf)
+            File.WriteAllText(Path.Combine(folder, "Location.txt"), "Main" & vbCrLf & "True" & vbCrLf)
+        Next
+    End Sub
+
+    Private Shared ReadOnly DbStations() As String = {"Front Door", "Warehouse", "Office PC", "Break Room", "Ann iPhone", "Bob Android"}
+    Private Shared ReadOnly CloudStations() As String = {"Gate Clock", "Loading Dock", "Yard PC", "Canteen Tap", "Cloud iPhone", "Cloud Android"}
+
+    <Fact>
+    Public Sub StartsOnAFreshDataFolder()
+        Dim main As FrmMain = Start()
+
+        Assert.Equal("LanriLin - Local", main.Text)
+        Assert.True(main.Visible)
+        Assert.True(main.PanelNoDevices.Visible)
+        Assert.Equal({"WizWhichClocks"}, Opened) ' the new-clock wizard, as there are no stations
+        Assert.Equal("4.92", Sql("tpNetwork.mdb", "SELECT DatabaseVersion FROM tblSys;")) ' the template brought up to date
+        Assert.Equal("Icon", GetReg("LanriLin", "View"))
+        Assert.True(main.tmrUSBScan.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub StartsWithTheStationsOfTheDatabaseAndTheCloud()
+        MakeStations()
+        Dim main As FrmMain = Start()
+
+        Assert.Empty(Opened)
+        Assert.False(main.PanelNoDevices.Visible)
+        For Each name In DbStations.Concat(CloudStations)
+            Assert.True(Slot(name) >= 0, name & " missing from " & String.Join(", ", ClockStns.Where(Function(c) c.Visible).Select(Function(c) c.Name))) ' the cloud's stations were copied into tpNetwork.mdb
+        Next
+        ' In icon view the stored stations and every phone show with their icon and name; the
+        ' other cloud stations only on an Enterprise licence or at a remote location.
+        For Each name In DbStations.Concat({"Cloud iPhone", "Cloud Android"})
+            Assert.True(Station(main, "PicStnlst", Slot(name)).Visible, name)
+            Assert.NotNull(CType(Station(main, "PicStnlst", Slot(name)), PictureBox).Image)
+            Assert.Equal(name, Station(main, "lblStnLst", Slot(name)).Text)
+        Next
+        Assert.False(Station(main, "PicStnlst", Slot("Gate Clock")).Visible)
+
+        main.mnuListView.PerformClick()
+        Assert.True(main.dgvClocks.Visible)
+        Assert.Equal(DbStations.Concat(CloudStations).OrderBy(Function(n) n), main.dgvClocks.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub RemoteStartShowsTheLocationsCloudStations()
+        MakeStations()
+        SetReg("Remote", "Remote", "True")
+        SetReg("Remote", "Location", "Main")
+        Dim main As FrmMain = Start()
+
+        Assert.Equal("LanriLin - Remote: Main", main.Text)
+        Assert.Equal(CloudStations.OrderBy(Function(n) n), ClockStns.Where(Function(c) c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
+        For Each name In CloudStations
+            Assert.True(Station(main, "PicStnlst", Slot(name)).Visible, name)
+            Assert.NotNull(CType(Station(main, "PicStnlst", Slot(name)), PictureBox).Image)
+            Assert.Equal(name, Station(main, "lblStnLst", Slot(name)).Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ViewChoiceIsSavedAndReadBackAtTheNextStart()
+        MakeStations()
+        Start().mnuListView.PerformClick()
+        Assert.Equal("List", GetReg("LanriLin", "View"))
+
+        Dim main As FrmMain = Start()
+        Assert.True(main.mnuListView.Checked)
+        Assert.True(main.dgvClocks.Visible)
+        Assert.False(Station(main, "PicStnlst", 0).Visible)
+
+        main.mnuIconView.PerformClick()
+        Assert.Equal("Icon", GetReg("LanriLin", "View"))
+        Assert.False(main.dgvClocks.Visible)
+        Assert.True(Station(main, "PicStnlst", Slot("Front Door")).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub LabelsShowNameNumberOrLocation()
+        MakeStations()
+        Dim main As FrmMain = Start()
+        Dim label As Control = Station(main, "lblStnLst", Slot("Front Door"))
+
+        main.mnuViewByNumber.PerformClick()
+        Assert.Equal("4520-001234", label.Text)
+        main.mnuViewByLocation.PerformClick()
+        Assert.Equal("Main", label.Text)
+        main.mnuViewByName.PerformClick()
+        Assert.Equal("Front Door", label.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshShowsAStationAddedToTheCloud()
+        MakeStations()
+        Dim main As FrmMain = Start()
+        Dim folder As String = Path.Combine(tpCloudPath.iPhonePath, "iP5550000")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "name.txt"), "New iPhone" & vbCrLf)
+
+        main.mnuRefresh.PerformClick()
+
+        Assert.True(Station(main, "PicStnlst", Slot("New iPhone")).Visible)
+        Assert.Equal("New iPhone", Station(main, "lblStnLst", Slot("New iPhone")).Text)
+    End Sub
+
+    ' The list view's column 0 holds the station's slot; a sorted list keeps each row's colour and
+    ' right-click menu with the station it shows.
+    <Fact>
+    Public Sub ListRowsKeepTheirStationWhenSorted()
+        MakeStations()
+        Dim main As FrmMain = Start()
+        main.mnuListView.PerformClick()
+        Dim front As Integer = Slot("Front Door")
+        ClockStns(front).NoOfTrans = 2 ' punches waiting
+        main.dgvClocks.Sort(main.colClkName, ComponentModel.ListSortDirection.Descending)
+        main.DisplayClocks()
+
+        For Each r As DataGridViewRow In main.dgvClocks.Rows
+            Assert.Equal(If(CInt(r.Cells(0).Value) = front, Color.Red, Color.Empty), r.DefaultCellStyle.ForeColor)
+        Next
+
+        main.dgvClocks.Sort(main.colClkName, ComponentModel.ListSortDirection.Ascending)
+        Dim row As Integer = main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = front).Index
+        GetType(FrmMain).GetMethod("dgvClocks_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main,
+            {main.dgvClocks, New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+        Assert.Equal(front, ClkIndex)
+        Assert.True(main.cmnuBririniaRightClick.Visible)
+        main.cmnuBririniaRightClick.Close()
+    End Sub
+End Class
