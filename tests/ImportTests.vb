@@ -63,6 +63,10 @@ Public Class ImportTests
     Public Sub Dispose() Implements IDisposable.Dispose
         ralbeRix.My.MySettings.Default("TPDataConnectionString") = OldData
         ralbeRix.My.MySettings.Default("tpNetworkConnectionString") = OldNetwork
+        ' The form's folder watchers hold an inotify instance each until they are disposed.
+        For Each w In GetType(FrmMain).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If w.FieldType Is GetType(FileSystemWatcher) AndAlso w.GetValue(Main) IsNot Nothing Then CType(w.GetValue(Main), FileSystemWatcher).Dispose()
+        Next
         Main.Dispose()
         Directory.Delete(Root, True)
     End Sub
@@ -99,6 +103,7 @@ Public Class ImportTests
     ' closed with Reply, another dialog gets its button named Press clicked. Returns what was shown.
     Private Reply As DialogResult = DialogResult.OK
     Private Press As String = "btnYes"
+    Private Fill As Func(Of Form, Boolean)
     Private Function Answering(job As Action) As List(Of String)
         Dim shown As New List(Of String)
         Dim t As New Timer With {.Interval = 200}
@@ -109,7 +114,7 @@ Public Class ImportTests
                                    If text IsNot Nothing Then
                                        shown.Add(CStr(text.GetValue(f)))
                                        f.DialogResult = Reply
-                                   Else
+                                   ElseIf Fill Is Nothing OrElse Not Fill(f) Then
                                        shown.Add(f.Name)
                                        CType(f.Controls.Find(Press, True)(0), Button).PerformClick()
                                    End If
@@ -329,6 +334,41 @@ Public Class ImportTests
         Assert.Equal("001234", n)
         Assert.False(IsBririniaSetupFile("V0012x4A.TPS", n))
         Assert.Equal("0", n)
+    End Sub
+
+    ' A data file found by hand (here a Bririnia file, a line of it twice): the import reads it
+    ' for its clock, counts the repeated line as a duplicate, recalculates the totals, shows the
+    ' results and archives the file.
+    <Fact>
+    Public Sub FindImportDataFileByHand()
+        Dim f As String = Root & "V001234A.TPD"
+        Dim d As String = Date.Today.ToString("yyyy-MM-dd")
+        File.WriteAllText(f, "1,7," & d & ",07:55" & vbCrLf & "0,7," & d & ",12:02" & vbCrLf & "0,7," & d & ",12:02" & vbCrLf)
+        taBririnia.InsertBririnia("Door", "4520-001234", "Co", "", "1.0", "", "127.0.0.1", "255.0.0.0", "00:00:00:00:00:00", "", False, "", False, False, 0, False, "", False)
+        ClockStns(0) = New ClockRec With {.Name = "Door", .Location = "", .Number = "4520-001234", .Type = "Bririnia", .Visible = True}
+        ClockStns(1) = New ClockRec
+        Fill = Function(form)
+                   If form.Name <> "DiaFindImportData" Then Return False
+                   form.Controls.Find("txtDataLocation", True)(0).Text = f
+                   Dim import As Button = CType(form.Controls.Find("btnImport", True)(0), Button)
+                   import.Enabled = True
+                   import.PerformClick()
+                   Return True
+               End Function
+        Const keyPath As String = "Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin"
+        Dim oldPath As Object = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(keyPath).GetValue("ImportFilePath")
+        Dim shown As List(Of String)
+        Try
+            shown = Answering(Sub() Click("mnuFindImportData_Click"))
+        Finally
+            Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(keyPath)
+            If oldPath Is Nothing Then key.DeleteValue("ImportFilePath", False) Else key.SetValue("ImportFilePath", oldPath)
+        End Try
+
+        Assert.Equal("1 Duplicate transactions were removed" & vbCrLf & "0 Orphan transactions were ignored" & vbCrLf & vbCrLf & "2 transactions were imported successfully!", shown(0))
+        Assert.Equal({"1," & Today("07:55:00") & "," & Today("08:00:00") & ",0,0,-1000000,1,Door",
+                      "0," & Today("12:02:00") & "," & Today("12:00:00") & ",0,0,240,1,Door"}, Punches())
+        Assert.False(File.Exists(f))
     End Sub
 
     ' Invokes one of the main window's menu handlers, as a click on its item does.

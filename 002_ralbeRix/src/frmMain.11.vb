@@ -765,9 +765,11 @@ repeat:
                             VRec.SN = SN
                             FillVRecFromDB(VRec)
                             If isClock(SN) >= 0 Then
+                                InitializeCount() : InitializeProfileList()
                                 If tpReadBririniaDataFile(tpImportFile, VRec) Then
                                     tpArchiveBririniaFile(tpImportFile)
                                 End If
+                                tpCalcProfileList() : DisplayImportResults()
                             End If
                         Else
                             ' After an orphan file is read, the working .tmp file is renamed to
@@ -792,7 +794,9 @@ repeat:
                         TN = "2830-" + TN
                         I = isClock(TN)
                         If (I >= 0) Then
+                            InitializeCount()
                             tpReadExtremeDataFile(tpImportFile, I)
+                            DisplayImportResults()
                         End If
                     Case "Trans-pc"
                         ' For example "Trans-pc7.csv" gives "7", which is matched against the
