@@ -7,10 +7,16 @@ Imports tpService
 ' collection and the pay calculation, each on databases made from 002's schema scripts in a temp
 ' folder.
 Public Class ServiceTests
+    Implements IDisposable
 
     Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
     Shared ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "003_tpService", "src", "bin", "Debug", "net48"))
     Shared ReadOnly Today As Date = Date.Today
+    Private ReadOnly root As String = NewData()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(root, True)
+    End Sub
 
     ' A folder with tpData.mdb and tpNetwork.mdb (the build's templates, tpNetwork brought to the
     ' current version by 002 as on its first start), the cloud folders, and one hourly employee:
@@ -142,7 +148,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub ServiceStartsRunsCommandFilesCloudCommandsAndStops()
-        Dim root As String = NewData()
         Dim log As String = root & "svc/tpServiceLog.txt"
         Dim tap As String = root & "cloud/ZalvaRex_Tap/tap5678/"
         Directory.CreateDirectory(tap)
@@ -172,7 +177,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub ClockPunchIsSnappedRoundedTimedAndTotalled()
-        Dim root As String = NewData()
         Use(root)
         Sql(root & "tpNetwork.mdb", "INSERT INTO tbl4520 (LogicalName, SerialNumber, Cloud, Ethernet_Enabled) VALUES ('Front Door', '4520-001234', 0, 1)")
         Sql(root & "tpData.mdb", "UPDATE tblPayType SET ptrOvertime = 0")      ' a pay type with no overtime rules
@@ -198,7 +202,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub CloudFilesOfEachClockKindAreImportedAtStart()
-        Dim root As String = NewData()
         Dim cloud As String = root & "cloud/"
         Dim day As String = Today.ToString("yyyy-MM-dd")
         Properties(cloud & "ZalvaRex_Bririnia/V001234", "NAME: Back Door")
@@ -225,7 +228,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub DailyThenWeeklyOvertime()
-        Dim root As String = NewData()
         Use(root)
         Sql(root & "tpData.mdb", "UPDATE tblOvertime SET Rate1DayEnable = 1, Rate1DayHours = 480, Rate1WeekEnable = 1, Rate1WeekHours = 2400")
         For d As Integer = 0 To 5
@@ -243,7 +245,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub HolidayAndSaturdayRates()
-        Dim root As String = NewData()
         Use(root)
         Dim days As List(Of Date) = Enumerable.Range(0, 7).Select(Function(i) Today.AddDays(i)).ToList()
         Dim saturday As Date = days.First(Function(d) d.DayOfWeek = DayOfWeek.Saturday)
@@ -263,7 +264,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub NightDayPartTakesTheHoursInsideItsWindow()
-        Dim root As String = NewData()
         Use(root)
         Dim cols As New List(Of String) From {"idxDayPart", "NameDayPart"}
         Dim vals As New List(Of Object) From {1, "Night"}
@@ -283,7 +283,6 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub OutWithoutInMarksTheDayAnException()
-        Dim root As String = NewData()
         Use(root)
         Punch(root, 1, Today.AddHours(8))
         Punch(root, 0, Today.AddHours(12))
