@@ -388,4 +388,30 @@ Public Class SettingsTests
         Assert.False(Control(Of RadioButton)(network, "rbDHCP").Checked)
         Assert.Empty(Messages)
     End Sub
+    ' Job 2: a network function hands the service a command file named by the clock's serial and
+    ' waits for the answer file; here the test plays the service's part (003 takes
+    ' Command<serial>.txt and answers in <serial>Response.txt). On SUCCESS the new name is stored.
+    <Fact>
+    Public Sub NetworkSetNameSendsTheCommandAndStoresTheNameOnSuccess()
+        taBririnia.InsertBririnia("Door", "4520-001234", "", "", "0107", "", "", "", "", "", True, "", True, False, 0, False, "", False)
+        ClockStns(0) = New ClockRec With {.Type = "Bririnia", .Number = "4520-001234", .Name = "Door", .Visible = True, .Network = True}
+        tpSysInfo.NetCommandPath = Directory.CreateDirectory(Path.Combine(Root, "Command")).FullName
+        tpSysInfo.NetResponsePath = Directory.CreateDirectory(Path.Combine(Root, "Response")).FullName
+        Dim command As String = Path.Combine(tpSysInfo.NetCommandPath, "Command001234.txt")
+        Dim sent As String = ""
+        Dim service As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+            Sub()
+                Do Until File.Exists(command)
+                    Threading.Thread.Sleep(50)
+                Loop
+                sent = File.ReadAllText(command)
+                File.WriteAllText(Path.Combine(tpSysInfo.NetResponsePath, "001234Response.txt"), "SET NAME" & vbTab & "SUCCESS" & vbCrLf)
+            End Sub)
+        Dim dialog As DiaBririniaNetSetClockName = Opened(New DiaBririniaNetSetClockName)
+        Control(Of TextBox)(dialog, "TxtStationName").Text = "Warehouse"
+        Click(dialog, "OK_Button")
+        Assert.Equal("SET NAME" & vbTab & "Warehouse" & vbCrLf, sent)
+        Assert.Equal({"The Name was set successfully."}, Messages.ToArray())
+        Assert.Equal("Warehouse", taBririnia.GetLogicalName("4520-001234"))
+    End Sub
 End Class
