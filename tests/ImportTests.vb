@@ -41,6 +41,7 @@ Public Class ImportTests
         ralbeRix.My.MySettings.Default("TPDataConnectionString") = TPUtilityMod.TPChangeDatabaseDataSource(OldData, Data)
         ralbeRix.My.MySettings.Default("tpNetworkConnectionString") = TPUtilityMod.TPChangeDatabaseDataSource(OldNetwork, Root & "tpNetwork.mdb")
         TPRegistryMod.TPDataPath.Root = Root
+        TPRegistryMod.TPDataPath.Database = Data
         UpdatetpNetworkDatabase()
         For Each ta In New Object() {taExtreme, taBririnia, taPhone, taTap, taPC, taLocation, taCompany}
             ta.Connection.ConnectionString = If(ta Is taLocation OrElse ta Is taCompany, ralbeRix.My.MySettings.Default.TPDataConnectionString, ralbeRix.My.MySettings.Default.tpNetworkConnectionString)
@@ -369,6 +370,59 @@ Public Class ImportTests
         Assert.Equal({"1," & Today("07:55:00") & "," & Today("08:00:00") & ",0,0,-1000000,1,Door",
                       "0," & Today("12:02:00") & "," & Today("12:00:00") & ",0,0,240,1,Door"}, Punches())
         Assert.False(File.Exists(f))
+    End Sub
+
+    ' New clock wizard, Bririnia by USB stick: the clock kind is picked, the stick (a tmpfs under
+    ' /media with the marker) gets the new clock's setup, goes to the clock and comes back with
+    ' the clock's answer; the clock is stored and shows in the main window.
+    <Fact>
+    Public Sub NewClockWizardAddsBririniaByUsbStick()
+        Dim mnt As String = "/media/ImportTests" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Directory.CreateDirectory(mnt)
+        Dim insert As Func(Of String, Integer) = Function(answer)
+                                                     Dim rc As Integer = Run("mount", "-t tmpfs /dev/ImportTestsUSB " & mnt)
+                                                     File.WriteAllText(mnt & "/V4520", "")
+                                                     If answer <> "" Then File.WriteAllText(mnt & "/V001234A.TPI", answer)
+                                                     Return rc
+                                                 End Function
+        Assert.Equal(0, insert(""))
+        tpService_F = False
+        tpSysInfo.NetCommandPath = Root
+        Dim atClock As Boolean = False, ticks As Integer = 0
+        Fill = Function(form)
+                   Dim find = Function(name As String) form.Controls.Find(name, True)(0)
+                   ticks += 1
+                   If ticks > 150 Then form.Close() : Return True ' 30 s: give up rather than hang
+                   Select Case form.Name
+                       Case "WizWhichClocks"
+                           CType(find("rbBririnia"), RadioButton).Checked = True
+                           CType(find("BtnNext"), Button).PerformClick()
+                       Case "WizBririnia1Intro"
+                           CType(find("OK_Button"), Button).PerformClick()
+                       Case "WizBririnia4NewStationSteps"
+                           If Not atClock AndAlso File.Exists(mnt & "/V000000.TPI") Then
+                               atClock = True
+                               Run("umount", mnt)
+                           ElseIf atClock AndAlso find("lblChk2").Visible AndAlso Not File.Exists(mnt & "/V4520") Then
+                               insert("51:4520001234" & vbCr & "52:202601010800" & vbCr & "53:228" & vbCr & "54:Door" & vbCr & "55:Co" & vbCr & "57:123456" & vbCr)
+                           ElseIf find("btnNext").Enabled Then
+                               CType(find("btnNext"), Button).PerformClick()
+                           End If
+                       Case Else
+                           CType(find("btnNext"), Button).PerformClick()
+                   End Select
+                   Return True
+               End Function
+        Try
+            Assert.Equal(mnt & "/", TPUtilityMod.tpGetUSBDrive()) ' no other marked stick is mounted
+            Answering(Sub() Click("mnuClockWizard_Click"))
+        Finally
+            Run("umount", mnt)
+            Directory.Delete(mnt)
+        End Try
+
+        Assert.Equal("Door|4520-001234|Co|2.28|123456", Sql(Root & "tpNetwork.mdb", "SELECT LogicalName, SerialNumber, CompanyName, FirmwareVersion, Password FROM tbl4520;").Replace(",", "|"))
+        Assert.Equal("Door", Main.Controls.Find("lblStn0", True)(0).Text)
     End Sub
 
     ' Invokes one of the main window's menu handlers, as a click on its item does.
