@@ -273,6 +273,8 @@ Public Class MainWindowTests
 
         Assert.True(Station(main, "PicStnlst", Slot("New iPhone")).Visible)
         Assert.Equal("New iPhone", Station(main, "lblStnLst", Slot("New iPhone")).Text)
+        ' the phones still in the list keep their rows, of every phone kind
+        Assert.Equal("5", Sql("tpNetwork.mdb", "SELECT COUNT(*) FROM tblPhone;"))
     End Sub
 
     ' The list view's column 0 holds the station's slot; a sorted list keeps each row's colour and

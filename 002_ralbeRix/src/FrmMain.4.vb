@@ -277,9 +277,9 @@ Partial Public Class FrmMain
             Dim Found As Boolean = False
             For x = 0 To tpClockMod.ClockCapacity
                 If tpClockMod.ClockStns(x).Visible = True Then
-                    ' Only slots of type "iPhone" count as a match, so a phone row whose number
-                    ' appears only under another type is deleted.
-                    If tpClockMod.ClockStns(x).Type = "iPhone" Then
+                    ' A slot of the row's own phone kind counts as a match (Android and XBlue
+                    ' phones as well as iPhones).
+                    If tpClockMod.ClockStns(x).Type = dtP.Rows(i).Item("Type") Then
                         If tpClockMod.ClockStns(x).Number = dtP.Rows(i).Item("PhoneNumber") Then
                             Found = True
                         End If
