@@ -36,7 +36,7 @@ Public Class SettingsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answerer.Dispose()
-        ' A form's file watchers are not among its components: each holds an inotify instance
+        ' A dialog's file watchers are not among its components: each holds an inotify instance
         ' (128 a user) until it is disposed.
         For Each f As Form In Forms.Concat(Application.OpenForms.Cast(Of Form)).ToList()
             For Each field As Reflection.FieldInfo In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(FileSystemWatcher))
@@ -227,19 +227,23 @@ Public Class SettingsTests
             restore()
         End Try
     End Sub
+    ' One main window for all the tests: under Mono each of its eight designer file watchers (no
+    ' path yet) keeps an inotify instance for good, and a user has 128.
+    Private Shared Main As FrmMain
+
     ' The main window with its station controls listed as its start lists them.
     Private Function MainWindow() As FrmMain
-        Dim main As New FrmMain
-        Forms.Add(main)
+        If Main IsNot Nothing Then Return Main
+        Main = New FrmMain
         For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
             Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
             For i As Integer = 0 To 39
-                items.SetValue(main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
+                items.SetValue(Main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
             Next
-            field.SetValue(main, items)
+            field.SetValue(Main, items)
         Next
-        Return main
+        Return Main
     End Function
 
     ' Job 3: each kind of clock is removed from the right-click menu: its row goes from
@@ -401,7 +405,7 @@ Public Class SettingsTests
         Dim sent As String = ""
         Dim service As Threading.Tasks.Task = Threading.Tasks.Task.Run(
             Sub()
-                Do Until File.Exists(command)
+                Do Until File.Exists(command) AndAlso New FileInfo(command).Length > 0
                     Threading.Thread.Sleep(50)
                 Loop
                 sent = File.ReadAllText(command)
