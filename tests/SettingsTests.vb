@@ -104,6 +104,31 @@ Public Class SettingsTests
         Return table.Rows(0)
     End Function
 
+    Private Shared Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' One main window for all the tests: under Mono each of its eight designer file watchers (no
+    ' path yet) keeps an inotify instance for good, and a user has 128.
+    Private Shared Main As FrmMain
+
+    ' The main window with its station controls listed as its start lists them.
+    Private Function MainWindow() As FrmMain
+        If Main IsNot Nothing Then Return Main
+        Main = New FrmMain
+        For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
+            Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
+            For i As Integer = 0 To 39
+                items.SetValue(Main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
+            Next
+            field.SetValue(Main, items)
+        Next
+        Return Main
+    End Function
+
+    ' Job 1 (phone): the location goes to tpNetwork.mdb and the phone's Location.txt and is shown
+    ' again; the profile list writes Profiles.csv with the cloud's users.
     <Fact>
     Public Sub PhoneLocationAndProfilesAreSavedAndShownAgain()
         taPhone.InsertPhone("5550101", "XBlue Android", "Lobby phone", False, "")
@@ -128,6 +153,7 @@ Public Class SettingsTests
         Assert.Equal("PROFILES: All", lines(0))
         Assert.Equal("0007", lines(1).Split(","c)(1))
     End Sub
+
     ' Job 7: a key that ValidatePCSerialNumber refuses leaves OK off; no key is accepted here.
     <Fact>
     Public Sub PCLicenceRefusesAKeyThatDoesNotValidate()
@@ -184,9 +210,6 @@ Public Class SettingsTests
         Assert.Equal(EncryptDate(Now.AddDays(-10)), First(taPC.GetDataByComputerName("NEWPC"))("DateNumber"))
         Assert.Equal(20, tpPCCloudExpirationDays(File.ReadAllLines(Path.Combine(tpCloudPath.PCPath, "PCL"))(1).Split(","c)(1)))
     End Sub
-    Private Shared Sub Handler(target As Object, name As String)
-        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
-    End Sub
 
     ' Job 4: the status poll reads the service manager's state; auto-collect on and off sends 128
     ' and 129 to the running service and keeps the choice where 001 copies it from; the log shows
@@ -227,24 +250,6 @@ Public Class SettingsTests
             restore()
         End Try
     End Sub
-    ' One main window for all the tests: under Mono each of its eight designer file watchers (no
-    ' path yet) keeps an inotify instance for good, and a user has 128.
-    Private Shared Main As FrmMain
-
-    ' The main window with its station controls listed as its start lists them.
-    Private Function MainWindow() As FrmMain
-        If Main IsNot Nothing Then Return Main
-        Main = New FrmMain
-        For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
-            Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
-            For i As Integer = 0 To 39
-                items.SetValue(Main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
-            Next
-            field.SetValue(Main, items)
-        Next
-        Return Main
-    End Function
 
     ' Job 3: each kind of clock is removed from the right-click menu: its row goes from
     ' tpNetwork.mdb and its cloud folder from the cloud.
