@@ -277,6 +277,14 @@ Public Class MainWindowTests
         Assert.Equal("5", Sql("tpNetwork.mdb", "SELECT COUNT(*) FROM tblPhone;"))
     End Sub
 
+    ' With no mpr.dll here no drive is mapped to a network share: the data folder counts as local
+    ' (the service set-up rests on it), a blank path does not.
+    <Fact>
+    Public Sub DataFolderIsLocalWithoutMpr()
+        Assert.True(TPRegistryMod.IsDriveLocal(Data))
+        Assert.False(TPRegistryMod.IsDriveLocal(" "))
+    End Sub
+
     ' The list view's column 0 holds the station's slot; a sorted list keeps each row's colour and
     ' right-click menu with the station it shows.
     <Fact>
