@@ -5,22 +5,23 @@ Imports Xunit
 Imports ralbeRix
 Imports ralbeRix.tpClockMod
 
-' The main window's start (FrmMain_Load, raised by Show as in the program) and its views, in this
-' process, on a temporary data folder and cloud folder. The registry keys the start reads are set
-' here; the whole product key, the settings, the service state folder and the working folder are
-' put back after each test.
-Public Class MainWindowTests
+' The main window's start (FrmMain_Load, raised by Show as in the program) in this process, on a
+' temporary data folder and cloud folder. The registry values the start reads are set here; the
+' product key's values, the settings, the service state folder and the working folder are put
+' back at the end. Mono keeps eight inotify instances for good for each window (its designer's
+' path-less file watchers), so the tests share windows where they can.
+Public Class MainWindowStart
     Implements IDisposable
 
     Private Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV"
     Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "MainWindowTests" & Guid.NewGuid().ToString("N")) & "/"
-    Private ReadOnly Data As String = Root & "data/"
+    Friend ReadOnly Data As String = Root & "data/"
     Private ReadOnly Cloud As String = Root & "Dropbox/ZalvaRex"
     Private ReadOnly SavedKey As New List(Of Tuple(Of String, String, Object))
     Private ReadOnly SavedSettings() As String = {ralbeRix.My.MySettings.Default.TPDataConnectionString, ralbeRix.My.MySettings.Default.tpNetworkConnectionString}
     Private ReadOnly SavedDir As String = Environment.CurrentDirectory
     Private ReadOnly SavedState As String = Environment.GetEnvironmentVariable("SERVICEPROCESS_STATE")
-    Private ReadOnly Opened As New List(Of String)
+    Friend ReadOnly Opened As New List(Of String)
     Private ReadOnly Windows As New List(Of FrmMain)
 
     Public Sub New()
@@ -90,20 +91,20 @@ Public Class MainWindowTests
                         End Sub)
     End Sub
 
-    Private Shared Sub SetReg(subKey As String, name As String, value As String)
+    Friend Shared Sub SetReg(subKey As String, name As String, value As String)
         Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(Key & "\" & subKey & "\")
             k.SetValue(name, value)
         End Using
     End Sub
 
-    Private Shared Function GetReg(subKey As String, name As String) As Object
+    Friend Shared Function GetReg(subKey As String, name As String) As Object
         Using k As RegistryKey = Registry.CurrentUser.OpenSubKey(Key & "\" & subKey & "\")
             Return k.GetValue(name)
         End Using
     End Function
 
     ' Runs SQL on a database of the data folder with the sqlite3 program.
-    Private Function Sql(db As String, script As String) As String
+    Friend Function Sql(db As String, script As String) As String
         Dim p As New Process With {.StartInfo = New ProcessStartInfo("sqlite3", """" & Data & db & """") With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}}
         p.Start()
@@ -115,7 +116,7 @@ Public Class MainWindowTests
     End Function
 
     ' Opens the main window as the program does; a dialog the start opens is noted and closed.
-    Private Function Start() As FrmMain
+    Friend Function Start() As FrmMain
         Dim main As New FrmMain
         Windows.Add(main)
         Dim closer As New Timer With {.Interval = 300}
@@ -135,18 +136,18 @@ Public Class MainWindowTests
     End Function
 
     ' The icon view's picture and name label of slot i.
-    Private Shared Function Station(main As FrmMain, list As String, i As Integer) As Control
+    Friend Shared Function Station(main As FrmMain, list As String, i As Integer) As Control
         Return CType(GetType(FrmMain).GetField(list, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), Control())(i)
     End Function
 
-    Private Shared Function Slot(name As String) As Integer
+    Friend Shared Function Slot(name As String) As Integer
         Return Array.FindIndex(ClockStns, Function(c) c.Visible AndAlso c.Name = name)
     End Function
 
     ' One station of each kind in tpNetwork.mdb (as the station wizards store them) and one of each
-    ' kind in the cloud folder (written by the program's own property writers, the phones' name and
-    ' location files as the phone apps leave them), all at location Main.
-    Private Sub MakeStations()
+    ' kind in the cloud folder (written by the program's own property writers, the Tap's and the
+    ' phones' files as the clock and the phone apps leave them), all at location Main.
+    Friend Sub MakeStations()
         TPRegistryMod.TPDataPath.Root = Data
         UpdatetpNetworkDatabase()
         Sql("tpNetwork.mdb", "INSERT INTO tbl4520 VALUES (1, 'Front Door', '4520-001234', '', '', 'V1.00', '', '0.0.0.0', '255.255.255.0', '', '', 1, '0.0.0.0', 1, 1, 1, 'Main', 0, 0);" &
@@ -165,7 +166,10 @@ Public Class MainWindowTests
         tpWriteExtremePropertiesFile(New ExtremeStnRec With {.Name = "Loading Dock", .SN = "2830-7777", .Location = "Main"})
         Directory.CreateDirectory(Path.Combine(tpCloudPath.PCPath, "pcYARDPC"))
         tpWritePCPropertiesFile("YARDPC", New PCStnRec With {.ComputerName = "YARDPC", .Name = "Yard PC", .ProductNumber = "Eval", .RegisterDate = CStr(Now), .Location = "Main"})
-        tpWriteTapPropertiesFile(New TapStnRec With {.Name = "Canteen Tap", .SN = "8888", .Location = "Main"})
+        ' the Tap clock writes its own properties (tpWriteTapPropertiesFile, for a settings change,
+        ' writes the serial twice over)
+        Directory.CreateDirectory(Path.Combine(tpCloudPath.TapPath, "tap8888"))
+        tpWriteSecureFile(Path.Combine(tpCloudPath.TapPath, "tap8888", "Properties"), "SERIAL NUMBER: 2880-8888" & vbCrLf & "NAME: Canteen Tap" & vbCrLf & "LOCATION: Main" & vbCrLf)
         For Each phone In {tpCloudPath.iPhonePath & "/iP5559999|Cloud iPhone", tpCloudPath.aPhonePath & "/aP5558888|Cloud Android"}
             Dim folder As String = phone.Split("|"c)(0)
             Directory.CreateDirectory(folder)
@@ -174,139 +178,167 @@ Public Class MainWindowTests
         Next
     End Sub
 
-    Private Shared ReadOnly DbStations() As String = {"Front Door", "Warehouse", "Office PC", "Break Room", "Ann iPhone", "Bob Android"}
-    Private Shared ReadOnly CloudStations() As String = {"Gate Clock", "Loading Dock", "Yard PC", "Canteen Tap", "Cloud iPhone", "Cloud Android"}
+    Friend Shared ReadOnly DbStations() As String = {"Front Door", "Warehouse", "Office PC", "Break Room", "Ann iPhone", "Bob Android"}
+    Friend Shared ReadOnly CloudStations() As String = {"Gate Clock", "Loading Dock", "Yard PC", "Canteen Tap", "Cloud iPhone", "Cloud Android"}
+End Class
+
+Public Class MainWindowTests
 
     <Fact>
     Public Sub StartsOnAFreshDataFolder()
-        Dim main As FrmMain = Start()
+        Using env As New MainWindowStart
+            Dim main As FrmMain = env.Start()
 
-        Assert.Equal("LanriLin - Local", main.Text)
-        Assert.True(main.Visible)
-        Assert.True(main.PanelNoDevices.Visible)
-        Assert.Equal({"WizWhichClocks"}, Opened) ' the new-clock wizard, as there are no stations
-        Assert.Equal("4.92", Sql("tpNetwork.mdb", "SELECT DatabaseVersion FROM tblSys;")) ' the template brought up to date
-        Assert.Equal("Icon", GetReg("LanriLin", "View"))
-        Assert.True(main.tmrUSBScan.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub StartsWithTheStationsOfTheDatabaseAndTheCloud()
-        MakeStations()
-        Dim main As FrmMain = Start()
-
-        Assert.Empty(Opened)
-        Assert.False(main.PanelNoDevices.Visible)
-        For Each name In DbStations.Concat(CloudStations)
-            Assert.True(Slot(name) >= 0, name & " missing from " & String.Join(", ", ClockStns.Where(Function(c) c.Visible).Select(Function(c) c.Name))) ' the cloud's stations were copied into tpNetwork.mdb
-        Next
-        ' In icon view the stored stations and every phone show with their icon and name; the
-        ' other cloud stations only on an Enterprise licence or at a remote location.
-        For Each name In DbStations.Concat({"Cloud iPhone", "Cloud Android"})
-            Assert.True(Station(main, "PicStnlst", Slot(name)).Visible, name)
-            Assert.NotNull(CType(Station(main, "PicStnlst", Slot(name)), PictureBox).Image)
-            Assert.Equal(name, Station(main, "lblStnLst", Slot(name)).Text)
-        Next
-        Assert.False(Station(main, "PicStnlst", Slot("Gate Clock")).Visible)
-
-        main.mnuListView.PerformClick()
-        Assert.True(main.dgvClocks.Visible)
-        Assert.Equal(DbStations.Concat(CloudStations).OrderBy(Function(n) n), main.dgvClocks.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).OrderBy(Function(n) n))
+            Assert.Equal("LanriLin - Local", main.Text)
+            Assert.True(main.Visible)
+            Assert.True(main.PanelNoDevices.Visible)
+            Assert.Equal({"WizWhichClocks"}, env.Opened) ' the new-clock wizard, as there are no stations
+            Assert.Equal("4.92", env.Sql("tpNetwork.mdb", "SELECT DatabaseVersion FROM tblSys;")) ' the template brought up to date
+            Assert.Equal("Icon", MainWindowStart.GetReg("LanriLin", "View"))
+            Assert.True(main.tmrUSBScan.Enabled)
+            ' With no mpr.dll here no drive is mapped to a network share: the data folder counts as
+            ' local (the service set-up rests on it), a blank path does not.
+            Assert.True(TPRegistryMod.IsDriveLocal(env.Data))
+            Assert.False(TPRegistryMod.IsDriveLocal(" "))
+        End Using
     End Sub
 
     <Fact>
     Public Sub RemoteStartShowsTheLocationsCloudStations()
-        MakeStations()
-        SetReg("Remote", "Remote", "True")
-        SetReg("Remote", "Location", "Main")
-        Dim main As FrmMain = Start()
+        Using env As New MainWindowStart
+            env.MakeStations()
+            MainWindowStart.SetReg("Remote", "Remote", "True")
+            MainWindowStart.SetReg("Remote", "Location", "Main")
+            Dim main As FrmMain = env.Start()
 
-        Assert.Equal("LanriLin - Remote: Main", main.Text)
-        Assert.Equal(CloudStations.OrderBy(Function(n) n), ClockStns.Where(Function(c) c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
-        For Each name In CloudStations
-            Assert.True(Station(main, "PicStnlst", Slot(name)).Visible, name)
-            Assert.NotNull(CType(Station(main, "PicStnlst", Slot(name)), PictureBox).Image)
-            Assert.Equal(name, Station(main, "lblStnLst", Slot(name)).Text)
+            Assert.Equal("LanriLin - Remote: Main", main.Text)
+            Assert.Equal(MainWindowStart.CloudStations.OrderBy(Function(n) n), ClockStns.Where(Function(c) c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
+            For Each name In MainWindowStart.CloudStations
+                Assert.True(MainWindowStart.Station(main, "PicStnlst", MainWindowStart.Slot(name)).Visible, name)
+                Assert.NotNull(CType(MainWindowStart.Station(main, "PicStnlst", MainWindowStart.Slot(name)), PictureBox).Image)
+                Assert.Equal(name, MainWindowStart.Station(main, "lblStnLst", MainWindowStart.Slot(name)).Text)
+            Next
+        End Using
+    End Sub
+End Class
+
+' One window started at the main location on a data folder and a cloud folder with stations of
+' each kind, shared by the view tests.
+Public Class StationsWindow
+    Inherits MainWindowStart
+    Public ReadOnly Main As FrmMain
+
+    Public Sub New()
+        MakeStations()
+        Main = Start()
+    End Sub
+End Class
+
+Public Class MainWindowViewTests
+    Implements IClassFixture(Of StationsWindow)
+    Private ReadOnly W As StationsWindow
+    Private ReadOnly Main As FrmMain
+
+    Public Sub New(w As StationsWindow)
+        Me.W = w
+        Main = w.Main
+    End Sub
+
+    Private Function Station(list As String, name As String) As Control
+        Return MainWindowStart.Station(Main, list, MainWindowStart.Slot(name))
+    End Function
+
+    <Fact>
+    Public Sub StartsWithTheStationsOfTheDatabaseAndTheCloud()
+        Assert.Empty(W.Opened)
+        Assert.False(Main.PanelNoDevices.Visible)
+        For Each name In MainWindowStart.DbStations.Concat(MainWindowStart.CloudStations)
+            Assert.True(MainWindowStart.Slot(name) >= 0, name) ' the cloud's stations were copied into tpNetwork.mdb
         Next
+        ' In icon view the stored stations and every phone show with their icon and name; the
+        ' other cloud stations only on an Enterprise licence or at a remote location.
+        Main.mnuIconView.PerformClick()
+        For Each name In MainWindowStart.DbStations.Concat({"Cloud iPhone", "Cloud Android"})
+            Assert.True(Station("PicStnlst", name).Visible, name)
+            Assert.NotNull(CType(Station("PicStnlst", name), PictureBox).Image)
+            Assert.Equal(name, Station("lblStnLst", name).Text)
+        Next
+        Assert.False(Station("PicStnlst", "Gate Clock").Visible)
+
+        Main.mnuListView.PerformClick()
+        Assert.True(Main.dgvClocks.Visible)
+        Assert.Equal(MainWindowStart.DbStations.Concat(MainWindowStart.CloudStations).OrderBy(Function(n) n),
+                     Main.dgvClocks.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(n) n <> "New iPhone").OrderBy(Function(n) n))
     End Sub
 
     <Fact>
     Public Sub ViewChoiceIsSavedAndReadBackAtTheNextStart()
-        MakeStations()
-        Start().mnuListView.PerformClick()
-        Assert.Equal("List", GetReg("LanriLin", "View"))
+        Main.mnuListView.PerformClick()
+        Assert.Equal("List", MainWindowStart.GetReg("LanriLin", "View"))
 
-        Dim main As FrmMain = Start()
-        Assert.True(main.mnuListView.Checked)
-        Assert.True(main.dgvClocks.Visible)
-        Assert.False(Station(main, "PicStnlst", 0).Visible)
+        Dim again As FrmMain = W.Start()
+        Assert.True(again.mnuListView.Checked)
+        Assert.True(again.dgvClocks.Visible)
+        Assert.False(MainWindowStart.Station(again, "PicStnlst", 0).Visible)
 
-        main.mnuIconView.PerformClick()
-        Assert.Equal("Icon", GetReg("LanriLin", "View"))
-        Assert.False(main.dgvClocks.Visible)
-        Assert.True(Station(main, "PicStnlst", Slot("Front Door")).Visible)
+        again.mnuIconView.PerformClick()
+        Assert.Equal("Icon", MainWindowStart.GetReg("LanriLin", "View"))
+        Assert.False(again.dgvClocks.Visible)
+        Assert.True(MainWindowStart.Station(again, "PicStnlst", MainWindowStart.Slot("Front Door")).Visible)
     End Sub
 
     <Fact>
     Public Sub LabelsShowNameNumberOrLocation()
-        MakeStations()
-        Dim main As FrmMain = Start()
-        Dim label As Control = Station(main, "lblStnLst", Slot("Front Door"))
+        Main.mnuIconView.PerformClick()
+        Dim label As Control = Station("lblStnLst", "Front Door")
 
-        main.mnuViewByNumber.PerformClick()
+        Main.mnuViewByNumber.Checked = False
+        Main.mnuViewByNumber.PerformClick()
         Assert.Equal("4520-001234", label.Text)
-        main.mnuViewByLocation.PerformClick()
+        Main.mnuViewByLocation.Checked = False
+        Main.mnuViewByLocation.PerformClick()
         Assert.Equal("Main", label.Text)
-        main.mnuViewByName.PerformClick()
+        Main.mnuViewByName.Checked = False
+        Main.mnuViewByName.PerformClick()
         Assert.Equal("Front Door", label.Text)
     End Sub
 
     <Fact>
     Public Sub RefreshShowsAStationAddedToTheCloud()
-        MakeStations()
-        Dim main As FrmMain = Start()
+        Main.mnuIconView.PerformClick()
         Dim folder As String = Path.Combine(tpCloudPath.iPhonePath, "iP5550000")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "name.txt"), "New iPhone" & vbCrLf)
 
-        main.mnuRefresh.PerformClick()
+        Main.mnuRefresh.PerformClick()
 
-        Assert.True(Station(main, "PicStnlst", Slot("New iPhone")).Visible)
-        Assert.Equal("New iPhone", Station(main, "lblStnLst", Slot("New iPhone")).Text)
+        Assert.True(Station("PicStnlst", "New iPhone").Visible)
+        Assert.Equal("New iPhone", Station("lblStnLst", "New iPhone").Text)
         ' the phones still in the list keep their rows, of every phone kind
-        Assert.Equal("5", Sql("tpNetwork.mdb", "SELECT COUNT(*) FROM tblPhone;"))
-    End Sub
-
-    ' With no mpr.dll here no drive is mapped to a network share: the data folder counts as local
-    ' (the service set-up rests on it), a blank path does not.
-    <Fact>
-    Public Sub DataFolderIsLocalWithoutMpr()
-        Assert.True(TPRegistryMod.IsDriveLocal(Data))
-        Assert.False(TPRegistryMod.IsDriveLocal(" "))
+        Assert.Equal("5", W.Sql("tpNetwork.mdb", "SELECT COUNT(*) FROM tblPhone;"))
     End Sub
 
     ' The list view's column 0 holds the station's slot; a sorted list keeps each row's colour and
     ' right-click menu with the station it shows.
     <Fact>
     Public Sub ListRowsKeepTheirStationWhenSorted()
-        MakeStations()
-        Dim main As FrmMain = Start()
-        main.mnuListView.PerformClick()
-        Dim front As Integer = Slot("Front Door")
+        Main.mnuListView.PerformClick()
+        Dim front As Integer = MainWindowStart.Slot("Front Door")
         ClockStns(front).NoOfTrans = 2 ' punches waiting
-        main.dgvClocks.Sort(main.colClkName, ComponentModel.ListSortDirection.Descending)
-        main.DisplayClocks()
+        Main.dgvClocks.Sort(Main.colClkName, ComponentModel.ListSortDirection.Descending)
+        Main.DisplayClocks()
+        ClockStns(front).NoOfTrans = 0
 
-        For Each r As DataGridViewRow In main.dgvClocks.Rows
+        For Each r As DataGridViewRow In Main.dgvClocks.Rows
             Assert.Equal(If(CInt(r.Cells(0).Value) = front, Color.Red, Color.Empty), r.DefaultCellStyle.ForeColor)
         Next
 
-        main.dgvClocks.Sort(main.colClkName, ComponentModel.ListSortDirection.Ascending)
-        Dim row As Integer = main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = front).Index
-        GetType(FrmMain).GetMethod("dgvClocks_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main,
-            {main.dgvClocks, New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+        Main.dgvClocks.Sort(Main.colClkName, ComponentModel.ListSortDirection.Ascending)
+        Dim row As Integer = Main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = front).Index
+        GetType(FrmMain).GetMethod("dgvClocks_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main,
+            {Main.dgvClocks, New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
         Assert.Equal(front, ClkIndex)
-        Assert.True(main.cmnuBririniaRightClick.Visible)
-        main.cmnuBririniaRightClick.Close()
+        Assert.True(Main.cmnuBririniaRightClick.Visible)
+        Main.cmnuBririniaRightClick.Close()
     End Sub
 End Class
