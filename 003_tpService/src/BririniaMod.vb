@@ -1933,7 +1933,6 @@ nogood:
             BririniaUDP.EP.Address = System.Net.IPAddress.Parse(Bririnia(t1).IPAddress)
             BririniaUDP.EP = New IPEndPoint(BririniaUDP.EP.Address, 30304)
             BririniaUDP.UDPClient.Send(Gstr, Gstr.Length, BririniaUDP.EP)
-            Ack80_F = False
             If tpTimeOut(Ack80_F) Then
                 tpWriteResponse(SN, "SET DATE/TIME" & vbTab & "ERROR: Time Out")
                 Exit Sub
@@ -2082,7 +2081,6 @@ nogood:
                 BririniaUDP.EP = New IPEndPoint(BririniaUDP.EP.Address, 30304)
                 BririniaUDP.UDPClient.Send(Gstr, Gstr.Length, BririniaUDP.EP)
                 For n = 1 To 5
-                    Ack74_F = False
                     If Not tpTimeOut(Ack74_F) Then
                         Exit For
                     End If
