@@ -25,20 +25,30 @@ Public Class Clock
     Public Received As New List(Of String)
     ' Where the clock's own messages go: given at the start, then the last sender of a command.
     Public Service As IPEndPoint
+    ' Where the packets are shown.
+    Public Log As IO.TextWriter = Console.Out
     Private Offset As TimeSpan
     Private Seq As Integer
+    ' The punch sent and not yet answered; the next one waits for its 41: (3 s at most).
     Private InFlight As String
-    Private Collecting As Boolean
+    Private SentAt As Date
     Private CmdUdp, DiscUdp As UdpClient
     Private Shared Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
 
     Public Sub New(ByVal sn As String, ByVal address As String, Optional ByVal cmdPort As Integer = 30304, Optional ByVal discPort As Integer = 30303)
         Serial = "4520-" & sn
-        CmdUdp = New UdpClient(New IPEndPoint(IPAddress.Parse(address), cmdPort))
-        DiscUdp = New UdpClient(New IPEndPoint(IPAddress.Parse(address), discPort))
+        CmdUdp = Bind(address, cmdPort)
+        DiscUdp = Bind(address, discPort)
         Listen(CmdUdp, AddressOf Handle)
         Listen(DiscUdp, AddressOf Discover)
     End Sub
+
+    ' A device has its ports to itself: a second clock on the same ports fails here.
+    Private Shared Function Bind(ByVal address As String, ByVal port As Integer) As UdpClient
+        Dim u As New UdpClient(AddressFamily.InterNetwork) With {.ExclusiveAddressUse = True}
+        u.Client.Bind(New IPEndPoint(IPAddress.Parse(address), port))
+        Return u
+    End Function
 
     Public Sub Close()
         CmdUdp.Close()
@@ -51,7 +61,7 @@ Public Class Clock
                                               Do
                                                   Dim from As New IPEndPoint(IPAddress.Any, 0)
                                                   Dim s As String = Encoding.ASCII.GetString(u.Receive(from))
-                                                  Console.WriteLine("<- " & s)
+                                                  Log.WriteLine("<- " & s)
                                                   handler(s, from)
                                               Loop
                                           Catch ex As ObjectDisposedException
@@ -117,25 +127,23 @@ Public Class Clock
                 Case "48:"
                     If CInt(body) < Users.Count Then Send(UserPacket(CInt(body)))
                 Case "42:"
-                    Collecting = True
-                    SendNextPunch()
+                    If Punches.Count > 0 Then SendPunch(Punches(0))
                 Case "41:"
                     Punches.Remove(InFlight)
-                    If Collecting Then SendNextPunch()
+                    InFlight = Nothing
+                    If Punches.Count > 0 Then SendPunch(Punches(0))
                 Case "72:"
                     Send(SettingsPacket())
                 Case "40:"
-                    Console.WriteLine("Display: " & body)
+                    Log.WriteLine("Display: " & body)
             End Select
         End SyncLock
     End Sub
 
-    Private Sub SendNextPunch()
-        Collecting = Punches.Count > 0
-        If Collecting Then
-            InFlight = Punches(0)
-            Send(InFlight)
-        End If
+    Private Sub SendPunch(ByVal p As String)
+        InFlight = p
+        SentAt = Date.Now
+        Send(p)
     End Sub
 
     Private Function UserPacket(ByVal i As Integer) As String
@@ -153,7 +161,7 @@ Public Class Clock
     End Sub
 
     Private Sub SendTo(ByVal u As UdpClient, ByVal ep As IPEndPoint, ByVal s As String)
-        Console.WriteLine("-> " & s)
+        Log.WriteLine("-> " & s)
         Dim b() As Byte = Encoding.ASCII.GetBytes(s)
         u.Send(b, b.Length, ep)
     End Sub
@@ -169,11 +177,11 @@ Public Class Clock
             Dim u As User = Users.Find(Function(x) Val(x.UID) = Val(uid))
             If u IsNot Nothing Then ib = u.IButton
             Seq += 1
-            InFlight = "71:" & Serial & "," & status & "," & uid.PadLeft(4, "0"c) & "," & d.ToString("yyyy-MM-dd", Inv) & "," & d.ToString("HH:mm", Inv) & "," & Seq & "," & ib
-            Punches.Add(InFlight)
-            Send(InFlight)
+            Dim p As String = "71:" & Serial & "," & status & "," & uid.PadLeft(4, "0"c) & "," & d.ToString("yyyy-MM-dd", Inv) & "," & d.ToString("HH:mm", Inv) & "," & Seq & "," & ib
+            Punches.Add(p)
+            If InFlight Is Nothing OrElse Date.Now > SentAt.AddSeconds(3) Then SendPunch(p)
+            Return p
         End SyncLock
-        Return InFlight
     End Function
 
     Public Sub Hours(ByVal uid As String)
