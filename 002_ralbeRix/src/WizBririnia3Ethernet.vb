@@ -41,7 +41,7 @@ Begin:
 
             ' Setting the path and enabling events again here lets Next work even if no search ran
             ' in this form instance.
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 
@@ -363,7 +363,7 @@ Begin:
         NewBririniaSearch_F = True
 
         Try
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 
