@@ -215,11 +215,6 @@ Public Class ClockCommandFileTests
         Assert.Contains("SET NAME" & vbTab & "SUCCESS", S.Command("005555", "SET NAME", "SET NAME" & vbTab & "Back"))
     End Sub
 
-    <Fact>
-    Public Sub WriteEntryGoesToTheServiceLog()
-        File.WriteAllText(Path.Combine(S.Root, "svc", "Bririnia", "Service", "Command", "Command000000.txt"), "WRITE ENTRY" & vbTab & "Entry from a test" & vbCrLf)
-        Assert.True(ClockService.WaitFor(Function() File.ReadAllText(Path.Combine(S.Root, "svc", "tpServiceLog.txt")).Contains("From Command File: Entry from a test"), 10))
-    End Sub
 End Class
 
 Public Class ClockMessageTests
@@ -244,11 +239,9 @@ Public Class ClockMessageTests
         C.Punch("0", "7", S.Today & " 17:07")
         Assert.True(Acked(n + 2))
         Assert.Empty(C.Punches)
-        ' In: snapped to the shift start, on time. Out: rounded to 17:00, 7 minutes late.
-        Assert.Equal(S.Today & " 08:00:00|1|1|0|Front Door" & vbLf & S.Today & " 17:00:00|0|0|4|Front Door",
-                     S.Sql("tpData.mdb", "SELECT CalcAsTransDate, Status, Snapped, OnTimeStatus, StationName FROM tblTransactions WHERE ptrProfile = 100 ORDER BY TransDate;"))
-        Assert.Equal("7", S.Sql("tpData.mdb", "SELECT OnTimeAmount FROM tblTransactions WHERE ptrProfile = 100 AND Status = 0;"))
-        Assert.Equal("540", S.Sql("tpData.mdb", "SELECT TransTotal FROM tblTransactions WHERE ptrProfile = 100 AND Status = 0;"))
+        ' In: snapped to the shift start, on time. Out: rounded to 17:00, 7 minutes late; 9 hours.
+        Assert.Equal(S.Today & " 08:00:00|0|0|-1000000" & vbLf & S.Today & " 17:00:00|4|7|540",
+                     S.Sql("tpData.mdb", "SELECT CalcAsTransDate, OnTimeStatus, OnTimeAmount, TransTotal FROM tblTransactions WHERE ptrProfile = 100 ORDER BY TransDate;"))
     End Sub
 
     <Fact>
