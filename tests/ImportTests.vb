@@ -12,7 +12,10 @@ Public Class ImportTests
 
     Private ReadOnly Root As String
     Private ReadOnly Data As String
-    Private ReadOnly Main As FrmMain
+    ' One main window for all the tests: Mono keeps an inotify instance for each of its designer
+    ' folder watchers for good, so a new window for each test would use them up.
+    Private Shared ReadOnly Window As New Lazy(Of FrmMain)(AddressOf MainWindow)
+    Private ReadOnly Main As FrmMain = Window.Value
     Private ReadOnly OldData As String
     Private ReadOnly OldNetwork As String
     Private Const IB As String = "0000001A2B3C"
@@ -46,17 +49,11 @@ Public Class ImportTests
         For Each ta In New Object() {taExtreme, taBririnia, taPhone, taTap, taPC, taLocation, taCompany}
             ta.Connection.ConnectionString = If(ta Is taLocation OrElse ta Is taCompany, ralbeRix.My.MySettings.Default.TPDataConnectionString, ralbeRix.My.MySettings.Default.tpNetworkConnectionString)
         Next
-        Main = New FrmMain
-        For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
-            Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
-            For i As Integer = 0 To 39
-                items.SetValue(Main.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
-            Next
-            field.SetValue(Main, items)
-        Next
         ClkIndex = 0
         tpLogin.IdxUser = 1 ' as the window's start sets it
+        tpSysInfo.Remote = False
+        tpSettings.DaylightSaving = False
+        Array.Clear(ClockStns, 0, ClockStns.Length)
         ClockStns(0) = New ClockRec With {.Name = "Front", .Location = "", .Number = "2880-123456", .Type = "Tap"}
         Valid_Count = 0 : Invalid_Count = 0 : Duplicate_Count = 0
     End Sub
@@ -64,13 +61,22 @@ Public Class ImportTests
     Public Sub Dispose() Implements IDisposable.Dispose
         ralbeRix.My.MySettings.Default("TPDataConnectionString") = OldData
         ralbeRix.My.MySettings.Default("tpNetworkConnectionString") = OldNetwork
-        ' The form's folder watchers hold an inotify instance each until they are disposed.
-        For Each w In GetType(FrmMain).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If w.FieldType Is GetType(FileSystemWatcher) AndAlso w.GetValue(Main) IsNot Nothing Then CType(w.GetValue(Main), FileSystemWatcher).Dispose()
-        Next
-        Main.Dispose()
         Directory.Delete(Root, True)
     End Sub
+
+    ' The main window with its station controls listed as its start lists them.
+    Private Shared Function MainWindow() As FrmMain
+        Dim form As New FrmMain
+        For Each list In {"PicStnlst:picStn", "lblStnLst:lblStn", "lblConnLst:lblConn"}
+            Dim field As Reflection.FieldInfo = GetType(FrmMain).GetField(list.Split(":"c)(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim items As Array = Array.CreateInstance(field.FieldType.GetElementType(), 40)
+            For i As Integer = 0 To 39
+                items.SetValue(form.Controls.Find(list.Split(":"c)(1) & i, True)(0), i)
+            Next
+            field.SetValue(form, items)
+        Next
+        Return form
+    End Function
 
     Private Shared Function Days(col As String) As String
         Return col & "Mon, " & col & "Tue, " & col & "Wed, " & col & "Thu, " & col & "Fri, " & col & "Sat, " & col & "Sun, "
