@@ -319,7 +319,7 @@ Public Class MainWindowViewTests
     End Sub
 
     ' The list view's column 0 holds the station's slot; a sorted list keeps each row's colour and
-    ' right-click menu with the station it shows.
+    ' right-click menu with the station it shows, and each kind gets its menu.
     <Fact>
     Public Sub ListRowsKeepTheirStationWhenSorted()
         Main.mnuListView.PerformClick()
@@ -335,10 +335,19 @@ Public Class MainWindowViewTests
 
         Main.dgvClocks.Sort(Main.colClkName, ComponentModel.ListSortDirection.Ascending)
         Dim row As Integer = Main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = front).Index
-        GetType(FrmMain).GetMethod("dgvClocks_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main,
-            {Main.dgvClocks, New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+        RightClick(row)
         Assert.Equal(front, ClkIndex)
         Assert.True(Main.cmnuBririniaRightClick.Visible)
         Main.cmnuBririniaRightClick.Close()
+
+        ' a phone's row gives the phone menu, as its icon does
+        RightClick(Main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "Bob Android").Index)
+        Assert.True(Main.cmnuPhoneRightClick.Visible)
+        Main.cmnuPhoneRightClick.Close()
+    End Sub
+
+    Private Sub RightClick(row As Integer)
+        GetType(FrmMain).GetMethod("dgvClocks_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main,
+            {Main.dgvClocks, New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
     End Sub
 End Class

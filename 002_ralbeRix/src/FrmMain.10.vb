@@ -443,7 +443,8 @@ Partial Public Class FrmMain
                     Case "Tap"
                         cmnuTapRightClick.Show(MousePosition)
 
-                    Case "Phone"
+                    ' No station has the kind "Phone": the phones' kinds, whose menu the icon view gives them.
+                    Case "iPhone", "Android", "XBlue Android", "XBlue iPhone"
                         cmnuPhoneRightClick.Show(MousePosition)
 
                     Case "PC"
