@@ -35,10 +35,10 @@ Public Class Clock
     Private CmdUdp, DiscUdp As UdpClient
     Private Shared Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
 
-    Public Sub New(ByVal sn As String, ByVal address As String, Optional ByVal cmdPort As Integer = 30304, Optional ByVal discPort As Integer = 30303)
+    Public Sub New(ByVal sn As String, ByVal address As String)
         Serial = "4520-" & sn
-        CmdUdp = Bind(address, cmdPort)
-        DiscUdp = Bind(address, discPort)
+        CmdUdp = Bind(address, 30304)
+        DiscUdp = Bind(address, 30303)
         Listen(CmdUdp, AddressOf Handle)
         Listen(DiscUdp, AddressOf Discover)
     End Sub
