@@ -404,9 +404,11 @@ Public Class SettingsTests
     Public Sub NetworkSetNameSendsTheCommandAndStoresTheNameOnSuccess()
         taBririnia.InsertBririnia("Door", "4520-001234", "", "", "0107", "", "", "", "", "", True, "", True, False, 0, False, "", False)
         ClockStns(0) = New ClockRec With {.Type = "Bririnia", .Number = "4520-001234", .Name = "Door", .Visible = True, .Network = True}
-        tpSysInfo.NetCommandPath = Directory.CreateDirectory(Path.Combine(Root, "Command")).FullName
-        tpSysInfo.NetResponsePath = Directory.CreateDirectory(Path.Combine(Root, "Response")).FullName
-        Dim command As String = Path.Combine(tpSysInfo.NetCommandPath, "Command001234.txt")
+        ' The folders as the main window's start names them (MONO_IOMAP maps the backslashes).
+        tpSysInfo.NetCommandPath = Path.Combine(Root, "Bririnia\Service\Command\")
+        tpSysInfo.NetResponsePath = Path.Combine(Root, "Bririnia\Service\Response\")
+        Dim command As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Root, "Bririnia", "Service", "Command")).FullName, "Command001234.txt")
+        Dim response As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Root, "Bririnia", "Service", "Response")).FullName, "001234Response.txt")
         Dim sent As String = ""
         Dim service As Threading.Tasks.Task = Threading.Tasks.Task.Run(
             Sub()
@@ -414,7 +416,7 @@ Public Class SettingsTests
                     Threading.Thread.Sleep(50)
                 Loop
                 sent = File.ReadAllText(command)
-                File.WriteAllText(Path.Combine(tpSysInfo.NetResponsePath, "001234Response.txt"), "SET NAME" & vbTab & "SUCCESS" & vbCrLf)
+                File.WriteAllText(response, "SET NAME" & vbTab & "SUCCESS" & vbCrLf)
             End Sub)
         Dim dialog As DiaBririniaNetSetClockName = Opened(New DiaBririniaNetSetClockName)
         Control(Of TextBox)(dialog, "TxtStationName").Text = "Warehouse"

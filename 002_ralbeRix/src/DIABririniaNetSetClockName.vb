@@ -26,7 +26,7 @@ Public Class DiaBririniaNetSetClockName
 
             '------------------------------
             'Watch Response path for the answer back
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
 
             If tpWriteNetCommandFile(SN, tmpStr) Then

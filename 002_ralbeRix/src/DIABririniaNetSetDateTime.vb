@@ -54,7 +54,7 @@ Public Class DiaBririniaNetSetDateTime
             tpDeleteResponseFile(SN)
             '------------------------------
             'Watch Response path for the answer back
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 

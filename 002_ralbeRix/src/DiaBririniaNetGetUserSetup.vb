@@ -75,7 +75,7 @@ TRY_AGAIN:
             ' Removing the old response first means a file left from an earlier request cannot
             ' count as the answer to this one.
             tpDeleteResponseFile(tpFileName)
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 
@@ -160,7 +160,7 @@ TRY_AGAIN:
         Try
 
             tpDeleteResponseFile(tpFileName)
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 

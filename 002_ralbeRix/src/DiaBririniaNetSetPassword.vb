@@ -70,7 +70,7 @@ Public Class DiaBririniaNetSetPassword
             tpDeleteResponseFile(sRmt)
             ' The old response is deleted and the watcher armed before the command is written, so
             ' only a new response file sets Gotit_F.
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 

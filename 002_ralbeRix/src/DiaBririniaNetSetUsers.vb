@@ -115,7 +115,7 @@ Public Class DiaBririniaNetSetUsers
 
         ' The old response file was cleared above, so only the service's new file can set Gotit_F.
         Try
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
             TimeOut_F = False
 

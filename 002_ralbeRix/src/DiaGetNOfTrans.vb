@@ -15,7 +15,7 @@ Public Class DiaGetNOfTrans
 
         Try
             ' The watcher starts before the command is written so an early response is not missed.
-            fswResponse.Path = tpSysInfo.NetResponsePath
+            fswResponse.Path = tpSysInfo.NetResponsePath.Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
             fswResponse.EnableRaisingEvents = True
 
             If tpWriteNetCommandFile(clkId, sCommand) = True Then
