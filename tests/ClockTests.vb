@@ -274,6 +274,14 @@ Public Class ClockMessageTests
     End Sub
 
     <Fact>
+    Public Sub PunchOfAnUnknownUserIsKeptAsOrphanAndAcknowledged()
+        Dim n As Integer = S.Received("41:")
+        Dim p As String = C.Punch("1", "55", S.Today & " 08:00")
+        Assert.True(Acked(n + 1))
+        Assert.Equal(p.Substring(3), File.ReadAllText(Path.Combine(S.Root, "data", "Bririnia", "Orphan", "VOrphans.csv")).Trim())
+    End Sub
+
+    <Fact>
     Public Sub PunchFromAClockNotEnabledIsNotAcknowledged()
         Dim n As Integer = S.Received("41:")
         C.Send("71:4520-007777,1,0009," & S.Today & ",10:00,1,0000000000000000")
