@@ -200,6 +200,18 @@ Public Class ClockCommandFileTests
     End Sub
 
     <Fact>
+    Public Sub OpenSearchFindsAClockNotYetKnown()
+        S.Clock.Close()
+        S.Clock = New Clock4520.Clock("004321", "127.0.0.1") With {.Log = TextWriter.Null}
+        Try
+            Assert.Contains("SUCCESS: +127.0.0.1+00-04-A3-00-43-21+4520+004321+", S.Command("000000", "WHO IS OUT THERE", "WHO IS OUT THERE" & vbTab & "0.0.0.0"))
+        Finally
+            S.Clock.Close()
+            S.Clock = New Clock4520.Clock("001234", "127.0.0.1") With {.Log = TextWriter.Null}
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConnectionCheckMarksTheAnsweringClockConnected()
         Dim mark As String = Path.Combine(S.Root, "svc", "Bririnia", "Connection", "V001234")
         ' The check ends with the search's time-out line, as the code writes it.
