@@ -186,15 +186,27 @@ Public Class ImportTests
         Assert.Equal("Van phone", taPhone.GetName("5551234").Trim())
     End Sub
 
-    ' XBlue iPhone lines carry one field more; the date is read after it.
+    ' iPhone: each of the phone's folders holds a SETUP file (a user not in the database is offered,
+    ' declined here) and punch files, whose XBlue lines carry one field more before the date; both
+    ' are imported, the files archived and the emptied folder removed.
     <Fact>
-    Public Sub XBlueiPhoneLineTakesDateAfterExtraField()
-        Dim f As String = Root & "Trans-iP5551234.csv"
-        File.WriteAllLines(f, {"OUT,7,x,extra," & Today("17:02") & ",a,b,c"})
+    Public Sub IPhoneImportReadsSetupAndBothLineForms()
+        tpCloudPath.iPhonePath = Root & "ios"
+        Dim dir As String = Root & "ios/iP5550000/d1/"
+        Directory.CreateDirectory(dir)
+        File.WriteAllLines(dir & "SETUP.csv", {"12,Lee,Ann"})
+        File.WriteAllLines(dir & "Trans-1.csv", {"IN,7,x," & Today("07:58") & ",a,b,c", "OUT,7,x,extra," & Today("17:02") & ",a,b,c"})
+        ClockStns(0) = New ClockRec With {.Name = "Boss phone", .Location = "", .Number = "5550000", .Type = "iPhone"}
+        Reply = DialogResult.No
 
-        Assert.True(TPUtilityMod.tpReadiXPhoneDataFile(f, 0))
+        Dim shown = Answering(Sub() Click("cmnuImportData_Click"))
 
-        Assert.Equal({"0," & Today("17:02:00") & "," & Today("17:00:00") & ",0,0,-1000001,26,Front"}, Punches())
+        Assert.Contains("Profile Name: Lee, Ann", shown(0))
+        Assert.Contains("2 imported transactions", shown(1))
+        Assert.Equal({"1," & Today("07:58:00") & "," & Today("08:00:00") & ",0,0,-1000000,26,Boss phone",
+                      "0," & Today("17:02:00") & "," & Today("17:00:00") & ",0,0,540,26,Boss phone"}, Punches())
+        Assert.False(Directory.Exists(dir))
+        Assert.Equal("0", Sql(Data, "SELECT COUNT(*) FROM tblProfile WHERE UserID = 12;"))
     End Sub
 
     ' Extreme, from the cloud folder: a .DAT file of header records (51: serial ...) and punches
