@@ -72,7 +72,7 @@ Public Class ClockService
             If Not Service.WaitForExit(8000) Then Service.Kill()
         Catch
         End Try
-        If Environment.GetEnvironmentVariable("B2KEEP") Is Nothing Then Directory.Delete(Root, True)
+        Directory.Delete(Root, True)
     End Sub
 
     Public Shared Function WaitFor(ByVal done As Func(Of Boolean), ByVal seconds As Integer) As Boolean
