@@ -82,7 +82,7 @@ Partial Public Class FrmMain
                     If Directory.Exists(Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\")) = False Then
                         Directory.CreateDirectory(Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\"))
                     End If
-                    fswConnection.Path = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\")
+                    fswConnection.Path = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\").Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
                     fswConnection.EnableRaisingEvents = True
                     Result = True
 
@@ -150,7 +150,7 @@ Partial Public Class FrmMain
                     If Directory.Exists(Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\")) = False Then
                         Directory.CreateDirectory(Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\"))
                     End If
-                    fswConnection.Path = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\")
+                    fswConnection.Path = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Connection\").Replace("\"c, IO.Path.DirectorySeparatorChar) ' the watcher takes no backslashes (Mono)
                     fswConnection.EnableRaisingEvents = True
                     Result = True
 

@@ -129,7 +129,7 @@ Partial Public Class FrmMain
 
             If taPhone.PhoneCount(sn) = 0 Then
                 'phone is not in database, insert new phone
-                taPhone.InsertEvveToPhone(phone.Name, sn, phone.Location, "EvveTo Android", phone.EnableLocation, _
+                taPhone.InsertEvveToPhone(phone.Name, sn, phone.Location, "XBlue Android", phone.EnableLocation, _
                                            phone.EnablePayPeriod, phone.PayPeriodDef, phone.WeekDef, phone.FirstDay, phone.SecondDay,
                                           phone.EnableOT, phone.EnableWeeklyOT, phone.WeekHours, phone.DailyHours,
                                           phone.EnableDailyOT, phone.EnableRounding, phone.RoundingMinutes, phone.AMPM, phone.AppVersion)
@@ -143,7 +143,7 @@ Partial Public Class FrmMain
                     phone.Name = taPhone.GetName(sn).Trim
                 End If
                 'phone is in database, update name in database
-                taPhone.UpdateEvveToPhone(phone.Name, phone.Location, "EvveTo Android", phone.EnableLocation, _
+                taPhone.UpdateEvveToPhone(phone.Name, phone.Location, "XBlue Android", phone.EnableLocation, _
                         phone.EnablePayPeriod, phone.PayPeriodDef, phone.WeekDef, phone.FirstDay, phone.SecondDay,
                         phone.EnableOT, phone.EnableWeeklyOT, phone.WeekHours, phone.EnableDailyOT, phone.DailyHours,
                         phone.EnableRounding, phone.RoundingMinutes, phone.AMPM, phone.AppVersion, sn)
@@ -201,7 +201,7 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Same steps as the Android version, but for iP* folders, with type "EvveTo iPhone" and the
+    ''' Same steps as the Android version, but for iP* folders, with type "XBlue iPhone" and the
     ''' clock version read from the file.
     ''' </summary>
     Public Sub UpdateNetworkWithCloudiXPhones()
@@ -312,7 +312,7 @@ Partial Public Class FrmMain
 
             If taPhone.PhoneCount(sn) = 0 Then
                 'phone is not in database, insert new phone
-                taPhone.InsertEvveToPhone(phone.Name, sn, phone.Location, "EvveTo iPhone", phone.EnableLocation, _
+                taPhone.InsertEvveToPhone(phone.Name, sn, phone.Location, "XBlue iPhone", phone.EnableLocation, _
                                            phone.EnablePayPeriod, phone.PayPeriodDef, phone.WeekDef, phone.FirstDay, phone.SecondDay,
                                           phone.EnableOT, phone.EnableWeeklyOT, phone.WeekHours, phone.DailyHours,
                                           phone.EnableDailyOT, phone.EnableRounding, phone.RoundingMinutes, phone.AMPM, phone.AppVersion)
@@ -323,7 +323,7 @@ Partial Public Class FrmMain
                     phone.Name = taPhone.GetName(sn).Trim
                 End If
                 'phone is in database, update name in database
-                taPhone.UpdateEvveToPhone(phone.Name, phone.Location, "EvveTo iPhone", phone.EnableLocation, _
+                taPhone.UpdateEvveToPhone(phone.Name, phone.Location, "XBlue iPhone", phone.EnableLocation, _
                         phone.EnablePayPeriod, phone.PayPeriodDef, phone.WeekDef, phone.FirstDay, phone.SecondDay,
                         phone.EnableOT, phone.EnableWeeklyOT, phone.WeekHours, phone.EnableDailyOT, phone.DailyHours,
                         phone.EnableRounding, phone.RoundingMinutes, phone.AMPM, phone.AppVersion, sn)
@@ -492,7 +492,7 @@ Partial Public Class FrmMain
                     End If
 #End Region
 
-                Case "EvveTo Android"
+                Case "XBlue Android"
                     ' The folder prefix is the same "aP" that UpdateNetworkWithCloudaXPhones scans
                     ' for, so this folder is read back on the next import.
                     PhonePath = tpCloudPath.aXPhonePath
@@ -539,7 +539,7 @@ Partial Public Class FrmMain
                     End If
 
                 ' No Profiles.txt is written for this type.
-                Case "EvveTo iPhone"
+                Case "XBlue iPhone"
                     PhonePath = tpCloudPath.iXPhonePath
                     PhonePath = Path.Combine(PhonePath, "iP" & tRow("PhoneNumber"))
 

@@ -107,11 +107,12 @@ Public Class tpService
     ''' </summary>
     Protected Overrides Sub OnStart(ByVal args() As String)
         Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
-        Dim ServicePath As String = GetRegEntry("LocalMachine", Key, "ServicePath", "", "String")
+        ' The watchers take no backslashes (Mono), so the paths get this machine's separator.
+        Dim ServicePath As String = CStr(GetRegEntry("LocalMachine", Key, "ServicePath", "", "String")).Replace("\"c, Path.DirectorySeparatorChar)
 
-        dbRoot = GetRegEntry("LocalMachine", Key, "DataPath", "", "String")
+        dbRoot = CStr(GetRegEntry("LocalMachine", Key, "DataPath", "", "String")).Replace("\"c, Path.DirectorySeparatorChar)
         tpRemote_F = GetRegEntry("LocalMachine", Key, "Remote", "False", "Boolean")
-        tpCloudPath = GetRegEntry("LocalMachine", Key, "CloudPath", "", "String")
+        tpCloudPath = CStr(GetRegEntry("LocalMachine", Key, "CloudPath", "", "String")).Replace("\"c, Path.DirectorySeparatorChar)
         tpManagementCloudEnabled = GetRegEntry("LocalMachine", Key, "ManagementCloudEnabled", "False", "Boolean")
         tpAutoCollectFromCloud = GetRegEntry("LocalMachine", Key, "Service Auto Collect", "False", "Boolean")
         tpLocation = GetRegEntry("LocalMachine", Key, "Location", "", "String")

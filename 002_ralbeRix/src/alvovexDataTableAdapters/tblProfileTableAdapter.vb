@@ -384,7 +384,8 @@ Namespace alvovexDataTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Overridable Function GetDataByUserID(ByVal UserID As Integer) As alvovexData.tblProfileDataTable
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = New Global.System.Data.OleDb.OleDbCommand("SELECT tblProfile.*, tblCompany.WeekDefinition, tblCompany.TimePeriod FROM tblProfile LEFT JOIN tblCompany ON tblProfile.ptrCompany = tblCompany.idxCompany WHERE (tblProfile.UserID = ?)", Me.Connection)
+            command.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("UserID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "UserID", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me.Adapter.SelectCommand = command
             command.Parameters(0).Value = CType(UserID,Integer)
             Dim dataTable As alvovexData.tblProfileDataTable = New alvovexData.tblProfileDataTable()
