@@ -27,6 +27,8 @@ Public Class MainWindowStart
     Public Sub New()
         ForEachKey(Key, Sub(k, p) SavedKey.AddRange(k.GetValueNames().Select(Function(n) Tuple.Create(p, n, k.GetValue(n)))))
         ClearValues()
+        tpSysInfo = New tpSystemInfo_Rec ' a new program's module state, not another test's folders
+        tpCloudPath = New TPCloudPath_Rec
         Directory.CreateDirectory(Data)
         Directory.CreateDirectory(Cloud)
         Environment.CurrentDirectory = Root
