@@ -36,10 +36,6 @@ Public Class ClockService
             Directory.CreateDirectory(Path.GetDirectoryName(t))
             File.Copy(f, t)
         Next
-        ' The discovery broadcast goes to this machine.
-        File.WriteAllText(Path.Combine(bin, "ZalvaRex Service.exe.config"), "<configuration><configSections><sectionGroup name=""applicationSettings"" type=""System.Configuration.ApplicationSettingsGroup, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089"">" &
-            "<section name=""tpService.My.MySettings"" type=""System.Configuration.ClientSettingsSection, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089"" /></sectionGroup></configSections>" &
-            "<applicationSettings><tpService.My.MySettings><setting name=""BroadcastAddress"" serializeAs=""String""><value>127.0.0.1</value></setting></tpService.My.MySettings></applicationSettings></configuration>")
         For Each d As String In {"data", "svc", "cloud"}
             Directory.CreateDirectory(Path.Combine(Root, d))
         Next
