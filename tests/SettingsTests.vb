@@ -62,6 +62,8 @@ Public Class SettingsTests
     End Sub
 
     ' Keeps the values of the user's keys Time and Attendance IV\<name> and gives what puts them back.
+    ' Each name is written as the program writes it: within one process Mono keeps "X" and "X\" as
+    ' two keys, and the later one to be saved overwrites the other.
     Private Shared Function Keep(ParamArray names() As String) As Action
         Dim restores As New List(Of Action)
         For Each name As String In names
@@ -308,9 +310,9 @@ Public Class SettingsTests
     ' wizard shows its check list and asks for the folder, which is saved and used.
     <Fact>
     Public Sub SystemSettingsTurnOnTheCloudThroughTheWizard()
-        Dim restore As Action = Keep("Cloud", "Extreme")
+        Dim restore As Action = Keep("Cloud\", "Extreme\")
         Try
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Cloud").DeleteValue("CloudPath", False)
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Cloud\").DeleteValue("CloudPath", False)
             Dim cloud As String = Path.Combine(Root, "MyCloud")
             Directory.CreateDirectory(cloud)
             Answers(GetType(DiaSettings)) = Sub(f)
@@ -327,7 +329,7 @@ Public Class SettingsTests
             Assert.Equal(cloud, tpCloudWizardMod.GetCloudPath())
             Assert.Equal(Path.Combine(cloud, "ZalvaRex_PC"), tpCloudPath.PCPath)
             Assert.True(CBool(New alvovexDataTableAdapters.tblSystemTableAdapter().GetEnableCloudConnection()))
-            Assert.Equal(True, CBool(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Extreme").GetValue("DiscardOrphans")))
+            Assert.Equal(True, CBool(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Extreme\").GetValue("DiscardOrphans")))
         Finally
             restore()
         End Try
@@ -368,7 +370,7 @@ Public Class SettingsTests
     ' stations from the database (the fuller handler, which the link now runs).
     <Fact>
     Public Sub CloudFolderLinkSavesTheFolderAndReloadsStations()
-        Dim restore As Action = Keep("Cloud")
+        Dim restore As Action = Keep("Cloud\")
         Try
             Dim cloud As String = Path.Combine(Root, "OtherCloud")
             Directory.CreateDirectory(cloud)
