@@ -200,8 +200,9 @@ Partial Public Class FrmMain
         Return strIn
     End Function
     Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
-        ' Exit goes through btnClose so that the same close handling runs as for the button.
-        btnClose.PerformClick()
+        ' Exit runs btnClose's handler, so the same close handling runs as for the button (list view
+        ' hides the button, and a hidden button ignores PerformClick).
+        btnClose_Click(btnClose, e)
     End Sub
 
     ''' <summary>
