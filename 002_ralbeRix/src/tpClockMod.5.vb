@@ -112,13 +112,13 @@ Partial Module tpClockMod
                         ' The DST dates come from the local time zone for the current year. The
                         ' month name follows the current culture.
                         DSTstart = TimeZone.CurrentTimeZone.GetDaylightChanges(intYear)
-                        key.SetValue("DaylightStartDate", Format(DSTstart.Start, "MMMM d, yyyy"))
+                        key.SetValue("DaylightStart", Format(DSTstart.Start, "MMMM d, yyyy"))
                         tpSettings.DaylightStart = Format(DSTstart.Start, "MMMM d, yyyy")
                     End If
                 Catch
                     intYear = Now.Year
                     DSTstart = TimeZone.CurrentTimeZone.GetDaylightChanges(intYear)
-                    key.SetValue("DaylightStartDate", Format(DSTstart.Start, "MMMM d, yyyy"))
+                    key.SetValue("DaylightStart", Format(DSTstart.Start, "MMMM d, yyyy"))
                     tpSettings.DaylightStart = Format(DSTstart.Start, "MMMM d, yyyy")
                 End Try
 
@@ -128,13 +128,13 @@ Partial Module tpClockMod
                     If tpSettings.DaylightEnd = "" Then
                         intYear = Now.Year
                         DSTEnd = TimeZone.CurrentTimeZone.GetDaylightChanges(intYear)
-                        key.SetValue("DaylightEndDate", Format(DSTEnd.End, "MMMM d, yyyy"))
+                        key.SetValue("DaylightEnd", Format(DSTEnd.End, "MMMM d, yyyy"))
                         tpSettings.DaylightEnd = Format(DSTEnd.End, "MMMM d, yyyy")
                     End If
                 Catch
                     intYear = Now.Year
                     DSTEnd = TimeZone.CurrentTimeZone.GetDaylightChanges(intYear)
-                    key.SetValue("DaylightEndDate", Format(DSTEnd.End, "MMMM d, yyyy"))
+                    key.SetValue("DaylightEnd", Format(DSTEnd.End, "MMMM d, yyyy"))
                     tpSettings.DaylightEnd = Format(DSTEnd.End, "MMMM d, yyyy")
                 End Try
 
@@ -301,10 +301,10 @@ Partial Module tpClockMod
                 intYear = Now.Year
                 Dim DST As DaylightTime = TimeZone.CurrentTimeZone.GetDaylightChanges(intYear)
 
-                key.SetValue("DaylightStartDate", Format(DST.Start, "MMMM d, yyyy"))
+                key.SetValue("DaylightStart", Format(DST.Start, "MMMM d, yyyy"))
                 tpSettings.DaylightStart = Format(DST.Start, "MMMM d, yyyy")
 
-                key.SetValue("DaylightEndDate", Format(DST.End, "MMMM d, yyyy"))
+                key.SetValue("DaylightEnd", Format(DST.End, "MMMM d, yyyy"))
                 tpSettings.DaylightEnd = Format(DST.End, "MMMM d, yyyy")
 
                 key.SetValue("BatteryWarning", "30")
