@@ -320,15 +320,16 @@ Public Class ClockHoursQueryTests
 
     <Fact>
     Public Sub HoursQueryShowsTheWeeksHoursOnTheClock()
-        ' An hour worked just before now (in quarter hours, which the rounding keeps).
-        Dim out As Date = Date.Today.AddMinutes(Math.Floor(Date.Now.TimeOfDay.TotalMinutes / 15) * 15)
-        Dim [in] As Date = If(out.AddHours(-1) < Date.Today, Date.Today, out.AddHours(-1))
+        ' A quarter hour worked just before now, then an in and an out that both round to the next
+        ' quarter hour (q): the clock is told the hours of the out, the later punch, not of an in.
+        Dim q As Date = Date.Today.AddMinutes(Math.Floor(Date.Now.TimeOfDay.TotalMinutes / 15) * 15 - 15)
         Dim n As Integer = S.Received("41:")
-        S.Clock.Punch("1", "7", [in].ToString("yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture))
-        S.Clock.Punch("0", "7", out.ToString("yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture))
-        Assert.True(ClockService.WaitFor(Function() S.Received("41:") = n + 2, 10))
+        For Each p As String() In {({"1", "-30"}), ({"0", "-15"}), ({"1", "1"}), ({"0", "5"})}
+            S.Clock.Punch(p(0), "7", q.AddMinutes(CInt(p(1))).ToString("yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture))
+        Next
+        Assert.True(ClockService.WaitFor(Function() S.Received("41:") = n + 4, 10))
         S.Clock.Hours("7")
         Assert.True(ClockService.WaitFor(Function() S.Received("40:") = 1, 10))
-        Assert.Equal("40:Hours:   " & ((out - [in]).TotalMinutes / 60).ToString("0.00"), S.Clock.Received.Find(Function(r) r.StartsWith("40:")))
+        Assert.Equal("40:Hours:   0.25", S.Clock.Received.Find(Function(r) r.StartsWith("40:")))
     End Sub
 End Class

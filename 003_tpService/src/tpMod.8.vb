@@ -25,11 +25,12 @@ Partial Module tpMod
             rowOT = dtOT.Rows(0)
         End If
         tpGetCurrentPayPeriodDates(rowProfile("ptrCompany"))
-        ' The period's rows in CalcAsTransDate order, which every step below relies on; imported rows
+        ' The period's rows in CalcAsTransDate order (an in and an out that round to the same minute in
+        ' the order they were punched), which every step below relies on; imported rows
         ' keep their saved state, so Update writes only what changed.
         dsTransCalc = New alvovexData
         dtTrans = dsTransCalc.tblTransactions
-        For Each r As DataRow In taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd).Select("", "CalcAsTransDate")
+        For Each r As DataRow In taTrans.GetDataByProfileIdxDateRange(idxProfile, tpPayPeriodDates.DateBegin, tpPayPeriodDates.DateEnd).Select("", "CalcAsTransDate, TransDate")
             dtTrans.ImportRow(r)
         Next
 
