@@ -136,7 +136,8 @@ Public Class SettingsTests
         taPhone.InsertPhone("5550101", "XBlue Android", "Lobby phone", False, "")
         Dim phones As Object = taPhone.GetData()
         ClockStns(0) = New ClockRec With {.Type = "XBlue Android", .Number = "5550101", .idx = phones.Rows(0)("PKey"), .Visible = True, .Cloud = True}
-        File.WriteAllText(Path.Combine(tpCloudPath.Root, "7.CSV"), "")
+        ' A user's file in the cloud folder, named as the list takes it (upper-case .CSV).
+        File.WriteAllText(Path.Combine(tpCloudPath.Root, "0007.CSV"), "0,Ann Smith,7,0000000000000000,2026-01-01,0,0,0,0,0,0,0,Acme,Front Desk,Office,Day,Hourly,Door,,True,False,False,False,False,False,False,0,0" & vbCrLf)
 
         Dim settings As DiaPhoneSettings = Opened(New DiaPhoneSettings)
         Control(Of ComboBox)(settings, "cboxLocation").Text = "Front Desk"
@@ -150,10 +151,11 @@ Public Class SettingsTests
         Assert.Equal({"Front Desk", "True"}, File.ReadAllLines(Path.Combine(folder, "Location.txt")))
 
         Dim profiles As DiaPhoneProfileList = Opened(New DiaPhoneProfileList)
+        Assert.Equal({"0007", "Ann Smith", "Front Desk", "Acme", "Office", "Day"}, Control(Of DataGridView)(profiles, "dgvUsers").Rows(0).Cells.Cast(Of DataGridViewCell).Skip(1).Select(Function(c) CStr(c.Value)).ToArray())
         Click(profiles, "OK_Button")
         Dim lines() As String = File.ReadAllLines(Path.Combine(folder, "Profiles.csv"))
         Assert.Equal("PROFILES: All", lines(0))
-        Assert.Equal("0007", lines(1).Split(","c)(1))
+        Assert.Equal("0,0007,""Ann Smith"",0000000000000000,0,0,1", lines(1))
     End Sub
 
     ' Job 7: a key that ValidatePCSerialNumber refuses leaves OK off; no key is accepted here.

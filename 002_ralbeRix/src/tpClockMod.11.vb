@@ -600,6 +600,8 @@ Partial Module tpClockMod
         ' are used as they are.
         F = UID.PadLeft(4, CChar("0")) + ".csv"
         F = IO.Path.Combine(tpCloudPath.Root, F)
+        ' The profile list takes the users' files by "*.CSV", and file names here keep their case.
+        If Not File.Exists(F) Then F = IO.Path.ChangeExtension(F, ".CSV")
 
         If File.Exists(F) Then
             Try
