@@ -443,6 +443,69 @@ Public Class ImportTests
         Assert.Contains("Door", Enumerable.Range(0, 40).Select(Function(i) Main.Controls.Find("lblStn" & i, True)(0).Text)) ' earlier tests' phones hold slots too
     End Sub
 
+    ' New clock wizard, Bririnia over the network: the search finds the clock, SET ALL stores it and
+    ' the next page sets its date and time, each through a command file that the test answers as
+    ' the service does. The date and time page hears its answer (no time-out).
+    <Fact>
+    Public Sub NewClockWizardAddsBririniaOverTheNetwork()
+        tpService_F = False
+        tpSysInfo.NetCommandPath = Directory.CreateDirectory(Root & "Command").FullName
+        tpSysInfo.NetResponsePath = Directory.CreateDirectory(Root & "Response").FullName
+        Dim sent As New List(Of String), done As Boolean = False
+        Dim service As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+            Sub()
+                Do Until done
+                    For Each f As String In Directory.GetFiles(tpSysInfo.NetCommandPath, "Command*.txt")
+                        Dim cmd As String = File.ReadAllText(f).Split(ControlChars.Tab)(0)
+                        File.Delete(f)
+                        SyncLock sent
+                            sent.Add(cmd)
+                        End SyncLock
+                        Dim answer As String = If(cmd = "WHO IS OUT THERE", "SUCCESS: +127.0.0.1+00-04-A3-00-12-34+4520+001234+2012-01-01+1.0", "SUCCESS")
+                        If cmd <> "REFRESH" Then File.WriteAllText(Path.Combine(tpSysInfo.NetResponsePath, Path.GetFileName(f).Substring(7, 6) & "Response.txt"), cmd & vbTab & answer & vbCrLf)
+                    Next
+                    Threading.Thread.Sleep(50)
+                Loop
+            End Sub)
+        Dim searched As Boolean = False, stored As Boolean = False, ticks As Integer = 0
+        Fill = Function(form)
+                   Dim find = Function(name As String) form.Controls.Find(name, True)(0)
+                   ticks += 1
+                   If ticks > 300 Then form.Close() : Return True ' 60 s: give up rather than hang
+                   Select Case form.Name
+                       Case "WizWhichClocks"
+                           CType(find("rbBririnia"), RadioButton).Checked = True
+                           CType(find("BtnNext"), Button).PerformClick()
+                       Case "WizBririnia1Intro"
+                           CType(find("rbNetwork"), RadioButton).Checked = True
+                           CType(find("OK_Button"), Button).PerformClick()
+                       Case "WizBririnia3Ethernet"
+                           ' The buttons wait for the answer while this timer goes on ticking.
+                           If Not searched Then
+                               searched = True
+                               CType(find("btnSearch"), Button).PerformClick()
+                           ElseIf find("btnNext").Enabled AndAlso Not stored Then
+                               stored = True
+                               CType(find("btnNext"), Button).PerformClick()
+                           End If
+                       Case Else
+                           CType(find("btnNext"), Button).PerformClick()
+                   End Select
+                   Return True
+               End Function
+        Dim shown As List(Of String)
+        Try
+            shown = Answering(Sub() Click("mnuClockWizard_Click"))
+        Finally
+            done = True
+            service.Wait()
+        End Try
+
+        Assert.Empty(shown)
+        Assert.Equal({"WHO IS OUT THERE", "SET ALL", "REFRESH", "SET DATE/TIME", "REFRESH"}, sent.ToArray())
+        Assert.Equal("4520-001234|127.0.0.1|1", Sql(Root & "tpNetwork.mdb", "SELECT SerialNumber, IPAddress, Ethernet_Enabled FROM tbl4520;").Replace(",", "|"))
+    End Sub
+
     ' Invokes one of the main window's menu handlers, as a click on its item does.
     Private Sub Click(handler As String)
         GetType(FrmMain).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {Main, EventArgs.Empty})

@@ -214,6 +214,12 @@ Begin:
         Me.Close()
     End Sub
 
+    ' The next page waits for the clock's answer to SET DATE/TIME through this page's watcher. Once the
+    ' page is closed it has no window, and its watcher raises on its own thread, as on Windows.
+    Private Sub WizBririnia3Ethernet_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        fswResponse.SynchronizingObject = Nothing
+    End Sub
+
     Private Sub WizBririnia3Ethernet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These are the defaults shown in the static address boxes. Next stays disabled until a
         ' search finds a clock.
