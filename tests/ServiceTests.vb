@@ -181,6 +181,8 @@ Public Class ServiceTests
         Sql(root & "tpNetwork.mdb", "INSERT INTO tbl4520 (LogicalName, SerialNumber, Cloud, Ethernet_Enabled) VALUES ('Front Door', '4520-001234', 0, 1)")
         Sql(root & "tpData.mdb", "UPDATE tblPayType SET ptrOvertime = 0")      ' a pay type with no overtime rules
         Dim day As String = Today.ToString("yyyy-MM-dd")
+        ' The pay week begins today at 23:59, later than now, so today's punches are in the week begun seven days before.
+        Sql(root & "tpData.mdb", "UPDATE tblCompany SET TimePeriod = ?", Today.AddMinutes(1439))
 
         Assert.True(RecordBririniaTransaction("71:4520-001234,1,0007," & day & ",08:12,1,0000000000000000"))
         Assert.True(RecordBririniaTransaction("71:4520-001234,0,0007," & day & ",17:07,2,0000000000000000"))

@@ -154,6 +154,8 @@ Partial Module tpMod
                             DayCount = .Item("WeekDefinition") - Now.DayOfWeek
                             DateBegin = DateAdd(DateInterval.Day, DayCount, Now)
                             DateBegin = CDate(DateBegin.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
+                            ' A week that would begin later than now began seven days before.
+                            If DateBegin > Now Then DateBegin = DateAdd(DateInterval.Day, -7, DateBegin)
                         End If
                         ' Seven days less one minute, so a period beginning Monday 00:00 ends
                         ' Sunday 23:59.
@@ -168,6 +170,8 @@ Partial Module tpMod
                             DayCount = .Item("WeekDefinition") - Now.DayOfWeek
                             DateBegin = DateAdd(DateInterval.Day, DayCount, Now)
                             DateBegin = CDate(DateBegin.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
+                            ' A week that would begin later than now began seven days before.
+                            If DateBegin > Now Then DateBegin = DateAdd(DateInterval.Day, -7, DateBegin)
                         End If
                         ' Fourteen days less one minute, so a period beginning Monday 00:00 ends
                         ' Sunday 23:59 of the following week.
