@@ -19,9 +19,9 @@ for try in 1 2; do
   mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none | tee "$out"
   rc=${PIPESTATUS[0]}
   set -e
-  kill $xpid 2>/dev/null || true
+  kill $xpid 2>/dev/null && xstate=running || xstate=ended
   grep -q "Could not open display" "$out" || break
-  echo "no display on $DISPLAY; Xvfb said:"; cat "$xlog"
+  echo "no display on $DISPLAY (Xvfb $xstate at the end); Xvfb said:"; cat "$xlog"
 done
 total=$(sed -n 's/.*Total: \([0-9]*\).*/\1/p' "$out" | tail -1)
 failed=$(sed -n 's/.*Errors: \([0-9]*\), Failed: \([0-9]*\).*/\1 \2/p' "$out" | tail -1)
