@@ -322,6 +322,8 @@ Public Class ClockHoursQueryTests
     Public Sub HoursQueryShowsTheWeeksHoursOnTheClock()
         ' A quarter hour worked just before now, then an in and an out that both round to the next
         ' quarter hour (q): the clock is told the hours of the out, the later punch, not of an in.
+        ' The pay week begins today at 23:59, later than now, so the week asked for began seven days before.
+        S.Sql("tpData.mdb", "UPDATE tblCompany SET WeekDefinition = CAST(strftime('%w', 'now', 'localtime') AS INTEGER), TimePeriod = '2000-01-01 23:59:00';")
         Dim q As Date = Date.Today.AddMinutes(Math.Floor(Date.Now.TimeOfDay.TotalMinutes / 15) * 15 - 15)
         Dim n As Integer = S.Received("41:")
         For Each p As String() In {({"1", "-30"}), ({"0", "-15"}), ({"1", "1"}), ({"0", "5"})}

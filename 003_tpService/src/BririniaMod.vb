@@ -506,6 +506,7 @@ Module BririniaMod
 
                                     'Subtract from WeekStart (Current DayOfWeek)
                                     BeginDate = DateAdd(DateInterval.Day, CInt(-(weekStart - WeekDef)), tempDate)
+                                    If BeginDate > Now Then BeginDate = DateAdd(DateInterval.Day, -7, BeginDate)
 
                                     tprofile = taTrans.GetDataByProfileIdxDateRange(BririniaIdx, CDate(BeginDate), Now())
                                     ClockStr = ""
