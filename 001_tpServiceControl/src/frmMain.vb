@@ -110,7 +110,7 @@ Public Class FrmMain
                 Try
                     SC.Stop()
                 Catch ex As Exception
-
+                    MsgBox("Could not stop service!", MsgBoxStyle.Exclamation)
                 End Try
         End Select
 
@@ -194,12 +194,13 @@ Public Class FrmMain
                         strPathValues = strPathValues & strSplit(iCount)  'keep concatentating the path values together
                         If strPathValues <> "Software" Then  ' normally this lowest level key 'software' should already exist
 
+                            If localKey IsNot Nothing Then localKey.Close()
                             localKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(strPathValues, True)
                             If localKey Is Nothing Then
                                 ' The parent is the path accumulated before this segment. It is
                                 ' opened writable so the child can be created.
                                 localKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(strPathLastKey, True)
-                                localKey.CreateSubKey(strSplit(iCount))
+                                localKey.CreateSubKey(strSplit(iCount)).Close()
                             End If
                         End If
                         strPathLastKey = strPathValues 'save off the last key path
@@ -223,10 +224,11 @@ Public Class FrmMain
                             strPathValues = strPathValues & strSplit(iCount)  'keep concatentating the path values together
                             If strPathValues <> "Software" Then  ' normally this lowest level key 'software' should already exist
 
+                                If localKey IsNot Nothing Then localKey.Close()
                                 localKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strPathValues, True)
                                 If localKey Is Nothing Then
                                     localKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strPathLastKey, True)
-                                    localKey.CreateSubKey(strSplit(iCount))
+                                    localKey.CreateSubKey(strSplit(iCount)).Close()
                                 End If
                             End If
                             strPathLastKey = strPathValues 'save off the last key path
@@ -236,8 +238,10 @@ Public Class FrmMain
                     localKey.Close()
                     CreateRegistryPathKeys = True
                 Catch
+                    If localKey IsNot Nothing Then localKey.Close()
                 End Try
             Case Else
+                localKey.Close()
                 If RegType = "CurrentUser" Then
                 End If
         End Select
@@ -333,14 +337,15 @@ Public Class FrmMain
     End Function
 
     ''' <summary>
-    ''' Decides only from whether WNetGetConnection filled in a remote name for the drive. The API's
+    ''' A UNC path is remote; otherwise decides only from whether WNetGetConnection filled in a remote name for the drive. The API's
     ''' return code is not consulted.
     ''' </summary>
     Public Function IsDriveLocal(ByVal P As String) As Boolean
         ' 260-character space-filled buffer; iSize tells the API its capacity.
         Dim sDummy As String = New String(" ", 260)
         Dim iSize As Integer = 260
-        Dim Pvalue As String = IO.Path.GetPathRoot(P) 'Changes the incoming path (P) to just a drive letter + :
+        Dim Pvalue As String = If(String.IsNullOrEmpty(P), "", IO.Path.GetPathRoot(P)) 'Changes the incoming path (P) to just a drive letter + :
+        If Pvalue.StartsWith("\\") Then Return False
         ' Example: "D:\TA\Data" gives "D:\" and then "D:", the form WNetGetConnection expects for
         ' a local device name.
         Pvalue = Pvalue.Replace("\", "")
