@@ -38,7 +38,7 @@ Public Class DiaBririniaNetSetClockName
                     Dim str As String = ""
                     If tpExtractResponse(SN, "SET NAME", str) Then
                         MsgBox("The Name was set successfully.", MsgBoxStyle.Information)
-                        ClockStns(ClkIndex).Name = TxtStationName.Text
+                        ClockStns(ClkIndex).Name = TxtStationName.Text.Trim
 
                         If tpSysInfo.Remote Then
 
@@ -49,7 +49,7 @@ Public Class DiaBririniaNetSetClockName
                             GetBririniaCloudProperties(d2)
                             ' Name is assigned after GetBririniaCloudProperties so the call cannot
                             ' overwrite it.
-                            d2.Name = TxtStationName.Text
+                            d2.Name = TxtStationName.Text.Trim
                             tpWriteBririniaPropertiesFile(d2)
                         Else
                             Dim HputclocksetngTableAdapter2 As New alvovexNetworkTableAdapters.tbl4520TableAdapter
@@ -65,6 +65,7 @@ Public Class DiaBririniaNetSetClockName
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        fswResponse.EnableRaisingEvents = False
         ' OK is returned even after a timeout, a refusal or an exception.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
