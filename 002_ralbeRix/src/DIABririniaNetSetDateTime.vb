@@ -28,6 +28,7 @@ Public Class DiaBririniaNetSetDateTime
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         Dim tmpStr As String = "SET DATE/TIME" & vbTab
+        Dim failed As Boolean = False
         Dim SN As String = ""
         SN = ClockStns(ClkIndex).Number
         SN = SN.Replace("4520", "")
@@ -73,10 +74,17 @@ Public Class DiaBririniaNetSetDateTime
             End If
 
         Catch ex As Exception
+            failed = True
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        fswResponse.EnableRaisingEvents = False
 
-        ' OK is returned whether or not the clock accepted the time.
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        ' Unless an error was thrown, OK is returned whether or not the clock accepted the time.
+        If failed Then
+            Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Else
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        End If
         Me.Close()
     End Sub
 
