@@ -34,12 +34,16 @@ Public Class DataLocationOptions
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         Dim strDatabaseLocation As String = txtDataLocation.Text.Trim
 
-        ' The box is editable, so typed paths are checked here, but the install-folder rule is not
-        ' applied to them.
-        If Not File.Exists(strDatabaseLocation) Then
+        ' The box is editable, so typed paths are checked here, including the install-folder rule.
+        If Not File.Exists(strDatabaseLocation) OrElse Not String.Equals(Path.GetFileName(strDatabaseLocation), "tpData.mdb", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("The ZalvaRex database does not exist or is not accessible at the following location: " & vbNewLine & vbNewLine & _
                    strDatabaseLocation & vbNewLine & vbNewLine & _
                    "Check to be sure that you have access to the drive, folder and file.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
+        If Path.GetDirectoryName(strDatabaseLocation).Contains("ZalvaRex Applications") Then
+            MsgBox("The database can not be located in the application path of the program!" & vbNewLine & vbNewLine & "This would cause the database to be deleted everytime an update was performed on this application.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
