@@ -75,7 +75,7 @@ Partial Class DiaBririniaGetPastTrans
         '
         Me.nudNoTrans.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudNoTrans.Location = New System.Drawing.Point(354, 111)
-        Me.nudNoTrans.Maximum = New Decimal(New Integer() {110000, 0, 0, 0})
+        Me.nudNoTrans.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.nudNoTrans.Name = "nudNoTrans"
         Me.nudNoTrans.Size = New System.Drawing.Size(68, 26)
         Me.nudNoTrans.TabIndex = 47
