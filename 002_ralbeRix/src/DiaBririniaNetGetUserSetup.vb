@@ -138,7 +138,11 @@ TRY_AGAIN:
                     End If
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            pBar.Visible = False
+            lblProgress.Text = ex.Message
+            lblProgress.ForeColor = Color.Red
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -179,7 +183,7 @@ TRY_AGAIN:
                     lblProgress.ForeColor = Color.Red
                     Dim tpIdiot As Integer = MsgBox("Communication failed with the Bririnia Clock!  Updating user iButtons was not completed." & vbCrLf & vbCrLf & _
                                                     "Do you want to try again?", _
-                                                    MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question)
+                                                    MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
                     If tpIdiot = vbYes Then
                         ' A retry starts again from GET NUMBER OF USERS through the startup timer.
                         tmrStartup.Enabled = True
@@ -211,6 +215,11 @@ TRY_AGAIN:
 
                 End If
 
+            Else
+                MsgBox("Unable to send the command to the Bririnia Service.", MsgBoxStyle.Exclamation)
+                lblProgress.Text = "Updating was unsuccessful!"
+                lblProgress.ForeColor = Color.Red
+                pBar.Visible = False
             End If
 
         Catch ex As Exception
