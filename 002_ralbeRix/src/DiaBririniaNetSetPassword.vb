@@ -44,7 +44,7 @@ Public Class DiaBririniaNetSetPassword
             Handles OK_Button.Click
 
         ' Both checks must pass before anything is sent; the box's MaxLength of 6 also caps entry.
-        If Not IsNumeric(txtAdminPassword.Text) Then
+        If Not txtAdminPassword.Text Like "######" Then
             MsgBox("The password must be a 6 digit number.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
