@@ -150,6 +150,12 @@ Public Class DiaBririniaNetSetUsers
                 End If
 
 
+            Else
+                MsgBox("Unable to send the command to the Bririnia Service.", MsgBoxStyle.Exclamation)
+                lblSuccessMsg.Text = "Tranfers failed!"
+                lblSuccessMsg.ForeColor = Color.Red
+                pbarProgress.Visible = False
+                pbarProgress.Enabled = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
