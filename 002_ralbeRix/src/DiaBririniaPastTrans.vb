@@ -5,6 +5,7 @@ Public Class DiaBririniaPastTrans
     Dim Records() As String
     Dim Complete_F As Boolean = False
     Dim Done_F As Boolean = False
+    Dim Removed_F As Boolean = False
     Dim DriveLetter As String = ""
 
     Dim g_QueryCanceLAutoPlay As UInteger = 0
@@ -56,6 +57,7 @@ Public Class DiaBririniaPastTrans
             End If
         ElseIf DriveLetter = "" Then
             If Done_F = False Then
+                Removed_F = True
                 lblChk2.Visible = True
                 lblStep2Text.Enabled = False
                 lblNo2.Enabled = False
@@ -69,8 +71,8 @@ Public Class DiaBririniaPastTrans
             End If
         Else
             ' This branch also runs on the ticks right after the write, while the drive is still
-            ' inserted. A transaction file already on the drive therefore ends the wait.
-            If Done_F = False Then
+            ' inserted. The wait ends only after the drive has been removed and inserted again.
+            If Done_F = False AndAlso Removed_F Then
                 'File to upload. 1 per drive.
                 fname = Dir(DriveLetter & "V******A.TPD")
                 If fname <> "" Then
