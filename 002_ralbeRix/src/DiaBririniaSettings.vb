@@ -93,7 +93,7 @@ Public Class DiaBririniaSettings
         cboxLocation.Text = VStn.Location
         ' With no saved location the first entry is chosen, which needs at least one location in
         ' the list.
-        If cboxLocation.Text = "" Then
+        If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
             cboxLocation.SelectedIndex = 0
         Else
             cboxLocation.Text = VStn.Location
@@ -157,6 +157,7 @@ Public Class DiaBririniaSettings
 
             Dim objChanging As New DiaBririniaUSBTransferSteps
             objChanging.ShowDialog()
+            objChanging.Dispose()
 
             If tpSysInfo.Remote = True Then
                 GetClocksFromCloud()
@@ -167,6 +168,7 @@ Public Class DiaBririniaSettings
             FrmMain.DisplayClocks()
 
         End If
+        objChangeSettings.Dispose()
     End Sub
 
     Private Sub btnGetPastTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPastTrans.Click
@@ -184,11 +186,13 @@ Public Class DiaBririniaSettings
             ' cleared before scanning resumes.
             FrmMain.tmrUSBScan.Enabled = False
             objPastTransDetail.ShowDialog()
+            objPastTransDetail.Dispose()
             tpDriveLetter = ""
             FrmMain.tmrUSBScan.Enabled = True
             Me.Close()
 
         End If
+        objPastTrans.Dispose()
 
     End Sub
 
