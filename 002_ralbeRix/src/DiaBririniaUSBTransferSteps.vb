@@ -133,7 +133,8 @@ Public Class DiaBririniaUSBTransferSteps
     End Function
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLInit.LinkClicked
-        Dim dlgUsbDrive As New FrmUSBDrive
-        dlgUsbDrive.ShowDialog()
+        Using dlgUsbDrive As New FrmUSBDrive
+            dlgUsbDrive.ShowDialog()
+        End Using
     End Sub
 End Class
