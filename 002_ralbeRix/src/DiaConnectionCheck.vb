@@ -76,6 +76,9 @@ Public Class DiaConnectionCheck
             End If
 
             Me.Close()
+        Else
+            MsgBox("Communication Failure with the Bririnia Service." & vbCrLf & vbCrLf & "Check the Bririnia Service on this computer and try again.", MsgBoxStyle.Exclamation)
+            Me.Close()
         End If
     End Sub
 
