@@ -50,8 +50,9 @@ Public Class DiaExtremeGetPastTrans
         Else
 
             ' The count is multiplied by 11 and sent as hex, padded to five digits. For example,
-            ' 100 becomes 1100, which is 44C, sent as "0044C".
-            Dim TempHex As String = Hex(NUDSubtractFromTail.Value * 11).PadLeft(5, "0"c)
+            ' 100 becomes 1100, which is 44C, sent as "0044C". Larger products are capped at
+            ' FFFFF so the field keeps its five digits.
+            Dim TempHex As String = Hex(Math.Min(NUDSubtractFromTail.Value * 11, CDec(&HFFFFF))).PadLeft(5, "0"c)
             Dim tpStr As String = "07:" + TempHex + "            +"
 
             tpStr = tpStr + "99:Y                +"
