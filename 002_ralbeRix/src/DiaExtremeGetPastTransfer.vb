@@ -11,6 +11,7 @@ Public Class DiaExtremeGetPastTransfer
     Private DriveLetter As String = ""
     Private Complete_F As Boolean = False
     Private Done_F As Boolean = False
+    Private Removed_F As Boolean = False
 
 #End Region
 
@@ -41,6 +42,7 @@ Public Class DiaExtremeGetPastTransfer
         End Try
         Complete_F = False
         Done_F = False
+        Removed_F = False
     End Sub
 
     Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" _
@@ -89,6 +91,7 @@ Public Class DiaExtremeGetPastTransfer
         Else
             If DriveLetter = "" Then
                 If Done_F = False Then
+                    Removed_F = True
                     lblChk2.Visible = True
                     lblStep2Text.Enabled = False
                     lblNo2.Enabled = False
@@ -100,7 +103,7 @@ Public Class DiaExtremeGetPastTransfer
                     picUSBDrive.Visible = False
                 End If
             Else
-                If Done_F = False Then
+                If Done_F = False And Removed_F Then
                     ' Dir returns "" when nothing matches; either extension counts as transactions
                     ' present.
                     If Dir(DriveLetter & "X*******.DAT") <> "" _
