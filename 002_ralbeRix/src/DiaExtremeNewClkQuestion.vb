@@ -70,6 +70,8 @@ Private Sub btnYes_Click(ByVal sender As System.Object, ByVal e As System.EventA
         End If
 
     Catch ex As Exception
+        Me.DialogResult = System.Windows.Forms.DialogResult.None
+        MessageBox.Show("The clock could not be saved: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
 End Sub
 End Class
