@@ -6,7 +6,7 @@ Partial Public Class DiaExtremeSetDateAndTime
 #Region "Register QueryCancelAutoPlay message and WndProc override"
     Private Declare Unicode Function RegisterWindowMessage _
     Lib "user32.dll" _
-    Alias "RegisterWindowMessage" _
+    Alias "RegisterWindowMessageW" _
     (ByVal lpString As String) As UInt32
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = g_QueryCanceLAutoPlay Then
