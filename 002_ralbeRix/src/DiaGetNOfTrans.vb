@@ -37,6 +37,8 @@ Public Class DiaGetNOfTrans
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
+        Finally
+            fswResponse.EnableRaisingEvents = False
         End Try
     End Sub
 
