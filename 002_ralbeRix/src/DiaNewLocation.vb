@@ -42,8 +42,8 @@ Public Class DiaNewLocation
 
             lasTemp = Directory.GetDirectories(lsTemp)
             For i = 0 To lasTemp.GetUpperBound(0)
-                ' Names are matched as exact text against the trimmed input.
-                If txtLocationName.Text.Trim = Path.GetFileName(lasTemp(i)) Then
+                ' Names are matched against the trimmed input, ignoring letter case.
+                If String.Equals(txtLocationName.Text.Trim, Path.GetFileName(lasTemp(i)), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox("Location " & Path.GetFileName(lasTemp(i)) & " already exists.", MsgBoxStyle.Information)
                     Exit Sub
                 End If
