@@ -136,6 +136,7 @@ Public Class DiaPCSettings
 
 
                 '' load location into combobox
+                cboxLocation.Items.Clear()
                 If IsDBNull(rwPC("Location")) Then
                     cboxLocation.Text = ""
                 Else
@@ -192,7 +193,7 @@ Public Class DiaPCSettings
                 Next
 
                 If cboxLocation.Text = "" Then
-                    cboxLocation.SelectedIndex = 0
+                    If cboxLocation.Items.Count > 0 Then cboxLocation.SelectedIndex = 0
                 Else
                     cboxLocation.Text = rwPC("Location")
                 End If
@@ -307,6 +308,7 @@ Public Class DiaPCSettings
                 ' Load available locations. 
 
                 LocationCloud = GetCloudLocations()
+                cboxLocation.Items.Clear()
 
                 ' fill the location lists with devide names. 
 
