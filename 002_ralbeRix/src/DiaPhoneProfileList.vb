@@ -145,7 +145,7 @@ Public Class DiaPhoneProfileList
 
     ''' <summary>
     ''' The iPhone variant reads Profiles.txt, which holds one padded user ID per line after the
-    ''' header. Location.txt must already exist in FN, because ReadAllLines throws if it is missing.
+    ''' header. Location.txt is created in FN if it is missing.
     ''' </summary>
     Public Sub GetiPhoneProfiles(FN As String)
 
@@ -168,6 +168,7 @@ Public Class DiaPhoneProfileList
 
         Dim lN As String
         lN = Path.Combine(FN, "Location.txt")
+        If Not File.Exists(lN) Then File.WriteAllText(lN, ClockStns(ClkIndex).Location & vbCrLf & "False")
         Dim Loc() As String = File.ReadAllLines(lN)
         Location = Loc(0)
         chkLocation.Text = "Location: " & Location
@@ -253,8 +254,8 @@ Public Class DiaPhoneProfileList
     End Sub
 
     ''' <summary>
-    ''' Every exception from the setup routines is swallowed here. The dialog still closes with OK
-    ''' because the button's DialogResult is set.
+    ''' Any exception from the setup routines is shown to the user and the dialog stays open, so it
+    ''' does not close with OK.
     ''' </summary>
     Private Sub OK_Button_Click(sender As Object, e As System.EventArgs) Handles OK_Button.Click
         Try
@@ -276,8 +277,9 @@ Public Class DiaPhoneProfileList
                     FileN = Path.Combine(FileN, "iP" & ClockStns(ClkIndex).Number)
                     Call SetupiXPhoneProfiles(FileN)
             End Select
-        Catch
-            ' Do nothing
+        Catch ex As Exception
+            MsgBox("Error saving profiles: " & ex.Message, MsgBoxStyle.Exclamation)
+            Me.DialogResult = DialogResult.None
         End Try
     End Sub
     ''' <summary>
@@ -329,7 +331,7 @@ Public Class DiaPhoneProfileList
             fon = fMenu & regData
 
             fn1 = Path.Combine(FN, "Profiles.csv")
-            ' This write is outside the Try, so a failure here reaches the silent Catch in
+            ' This write is outside the Try, so a failure here reaches the Catch in
             ' OK_Button_Click.
             File.WriteAllText(fn1, fon)
 
