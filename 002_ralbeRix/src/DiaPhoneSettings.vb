@@ -57,9 +57,11 @@ Public Class DiaPhoneSettings
                             cboxLocation.Text = .Item("Location")
                         End If
                     Else
-                        ' A null location selects the first entry, which needs at least one
-                        ' location row. An empty string leaves the box blank.
-                        cboxLocation.SelectedIndex = 0
+                        ' A null location selects the first entry, if there is one. An empty
+                        ' string leaves the box blank.
+                        If cboxLocation.Items.Count > 0 Then
+                            cboxLocation.SelectedIndex = 0
+                        End If
                     End If
                     cboxLocation.Enabled = True
 
