@@ -16,9 +16,13 @@ Public Class DiaServiceLog
     End Sub
 
     Private Sub DiaServiceLog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' FN set here is what Clear overwrites; ReadAllText throws when the file is missing.
+        ' FN set here is what Clear overwrites; a missing or unreadable file shows an empty log.
         FN = Path.Combine(tpSysInfo.ServicePath, "tpServiceLog.txt")
-        txtServiceLog.Text = File.ReadAllText(FN)
+        Try
+            txtServiceLog.Text = File.ReadAllText(FN)
+        Catch ex As IOException
+            txtServiceLog.Text = ""
+        End Try
         btnClose.Focus()
         txtServiceLog.SelectionStart = txtServiceLog.Text.Length
     End Sub
@@ -27,7 +31,11 @@ Public Class DiaServiceLog
 
         txtServiceLog.Text = ""
         FN = Path.Combine(tpSysInfo.ServicePath, "tpServiceLog.txt")
-        txtServiceLog.Text = File.ReadAllText(FN)
+        Try
+            txtServiceLog.Text = File.ReadAllText(FN)
+        Catch ex As IOException
+            txtServiceLog.Text = ""
+        End Try
         btnClose.Focus()
         txtServiceLog.SelectionStart = txtServiceLog.Text.Length
     End Sub
