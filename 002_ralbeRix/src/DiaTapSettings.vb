@@ -36,7 +36,7 @@ Public Class DiaTapSettings
                         cboxLocation.Text = CStr(dr("Location"))
                     End If
 
-                    If cboxLocation.Text = "" Then
+                    If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
                         cboxLocation.SelectedIndex = 0
                     End If
 
@@ -58,7 +58,8 @@ Public Class DiaTapSettings
                 End If
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                btnSave.Enabled = False
             End Try
 
         Else
@@ -80,7 +81,7 @@ Public Class DiaTapSettings
 
             cboxLocation.Text = TapStn.Location
 
-            If cboxLocation.Text = "" Then
+            If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
                 cboxLocation.SelectedIndex = 0
             End If
 
@@ -162,7 +163,9 @@ Public Class DiaTapSettings
                 Try
                     File.WriteAllText(Path, text)
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
+                    Me.DialogResult = Windows.Forms.DialogResult.None
+                    Exit Sub
                 End Try
 
 
@@ -193,7 +196,9 @@ Public Class DiaTapSettings
             Try
                 File.WriteAllText(Path, text)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Me.DialogResult = Windows.Forms.DialogResult.None
+                Exit Sub
             End Try
 
         End If
