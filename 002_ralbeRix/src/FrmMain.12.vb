@@ -36,6 +36,7 @@ Partial Public Class FrmMain
                 ' WaitForExit blocks this UI thread until the installer closes, so the service
                 ' status below is read only after the installer has finished.
                 tpPnt.WaitForExit()
+                tpPnt.Dispose()
 
                 ' refresh ZalvaRex service status
                 If Not SetuptpBririniaService() Then Return
@@ -113,6 +114,7 @@ Partial Public Class FrmMain
                 Try
                     ' start progam
                     tpPnt = Process.Start(tpPntInfo)
+                    If tpPnt IsNot Nothing Then tpPnt.Dispose()
 
                 Catch E As Exception
                     ' unable to lauch due to a permission problem
@@ -123,6 +125,7 @@ Partial Public Class FrmMain
                     Return False
                 End Try
             End If
+            tpCheckForUpdates = True
         Catch
             ' ignore
         End Try
