@@ -294,17 +294,19 @@ Partial Public Class FrmMain
             ' If the cloud already has locations, one is picked from them. Otherwise a new one is
             ' entered.
             If Name.Length > 0 Then
-                Dim dlg As New DiaRemoteLocation
-                dlg.ShowDialog()
-                If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
-                    Return False
-                End If
+                Using dlg As New DiaRemoteLocation
+                    dlg.ShowDialog()
+                    If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                        Return False
+                    End If
+                End Using
             Else
-                Dim dlg As New DiaNewLocation
-                dlg.ShowDialog()
-                If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
-                    Return False
-                End If
+                Using dlg As New DiaNewLocation
+                    dlg.ShowDialog()
+                    If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                        Return False
+                    End If
+                End Using
             End If
         End If
         ' This runs again on whatever value the first dialog left, so a blank or whitespace
@@ -312,19 +314,21 @@ Partial Public Class FrmMain
         If tpSysInfo.Location.Trim = "" Then
             Dim Name() As String = GetCloudLocations()
             If Name.Length > 0 Then
-                Dim dlg As New DiaRemoteLocation
-                dlg.ShowDialog()
-                If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
-                    Return False
-                End If
+                Using dlg As New DiaRemoteLocation
+                    dlg.ShowDialog()
+                    If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                        Return False
+                    End If
+                End Using
             Else
 
 
-                Dim dlg As New DiaNewLocation
-                dlg.ShowDialog()
-                If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
-                    Return False
-                End If
+                Using dlg As New DiaNewLocation
+                    dlg.ShowDialog()
+                    If dlg.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                        Return False
+                    End If
+                End Using
             End If
         End If
         Return True
