@@ -608,12 +608,15 @@ Next_Record:
                 GoTo SkipToNextTap
             End If
 
-            ' If the properties cannot be read, the tap is still written to the database with the
-            ' defaults above. Fields not set above keep their default values.
+            ' If the properties cannot be read, a new tap is still written to the database with the
+            ' defaults above, and a tap already in the database is left as it is. Fields not set
+            ' above keep their default values.
             Try
                 GetTapCloudProperties(t)
             Catch ex As Exception
-
+                If taTap.TapCount(tapSN) <> 0 Then
+                    GoTo SkipToNextTap
+                End If
             End Try
 
 
