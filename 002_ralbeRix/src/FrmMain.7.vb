@@ -26,7 +26,7 @@ Partial Public Class FrmMain
             Case "iPhone"
                 Dim [Cstr] As String = tpCloudPath.iPhonePath + "\iP" + ClockStns(ClkIndex).Number
 
-                Dirs = Directory.GetDirectories([Cstr])
+                Dirs = If(Directory.Exists([Cstr]), Directory.GetDirectories([Cstr]), New String() {})
 
                 Dim Files() As String
 
@@ -65,7 +65,7 @@ Partial Public Class FrmMain
             Case "Android"
                 Dim [CStr] As String = tpCloudPath.aPhonePath + "\aP" + ClockStns(ClkIndex).Number
                 Dim iPath As String = [CStr]
-                Dirs = Directory.GetFiles([CStr])
+                Dirs = If(Directory.Exists([CStr]), Directory.GetFiles([CStr]), New String() {})
 
                 Dim Fn As String
 
@@ -79,7 +79,7 @@ Partial Public Class FrmMain
                         Dim TA As New tblProfileTableAdapter
 
                         Ext = Path.GetExtension(Fn)
-                        Fn = Fn.Replace(Ext, "")
+                        If Ext <> "" Then Fn = Fn.Replace(Ext, "")
 
                         Ext = Ext.ToUpper
                         ' Per-user CSV files are named by user ID. Only those are checked here;
@@ -115,9 +115,8 @@ Partial Public Class FrmMain
                                     Fn = Path.GetFileName(Dirs(F))
                                     Fn = Path.Combine(tpCloudPath.Root, Fn)
 
-                                    ' File.Copy without the overwrite flag throws an IOException
-                                    ' if a file of that name already exists in the cloud root.
-                                    File.Copy(Dirs(F), Fn)
+                                    ' A file of that name already in the cloud root is kept.
+                                    If Not File.Exists(Fn) Then File.Copy(Dirs(F), Fn)
 
                                 End If
 
@@ -138,7 +137,7 @@ Partial Public Class FrmMain
 
                     If Not Fn.Contains("SETUP") And Not Fn.Contains("Location.txt") And Not Fn.Contains("name.txt") And Not Fn.Contains("Profiles.txt") Then
                         Ext = Path.GetExtension(Fn)
-                        Fn = Fn.Replace(Ext, "")
+                        If Ext <> "" Then Fn = Fn.Replace(Ext, "")
 
                         Ext = Ext.ToUpper
                         If Ext = ".CSV" And Fn.Contains("Trans-aP") Then
@@ -154,7 +153,7 @@ Partial Public Class FrmMain
 
                 Dim [CStr] As String = tpCloudPath.aXPhonePath + "\aP" + ClockStns(ClkIndex).Number
 
-                Dirs = Directory.GetDirectories([CStr])
+                Dirs = If(Directory.Exists([CStr]), Directory.GetDirectories([CStr]), New String() {})
 
                 Dim Files() As String
 
@@ -200,7 +199,7 @@ Partial Public Class FrmMain
             Case "XBlue iPhone"
                 Dim [Cstr] As String = tpCloudPath.iXPhonePath + "\iP" + ClockStns(ClkIndex).Number
 
-                Dirs = Directory.GetDirectories([Cstr])
+                Dirs = If(Directory.Exists([Cstr]), Directory.GetDirectories([Cstr]), New String() {})
 
                 Dim Files() As String
 
@@ -294,6 +293,7 @@ Partial Public Class FrmMain
 
                     If USrc.Rows.Count = 0 Then
 
+                        If tokens.GetUpperBound(0) < 1 Then tokens = New String() {tokens(0), ""}
                         If tokens.GetUpperBound(0) >= 2 Then
                             ' A third field is joined to the second to make the display name, for
                             ' example "A" and "B" become "A, B".
@@ -378,6 +378,7 @@ Partial Public Class FrmMain
         ' had. A user ID outside 0..10000 throws, and the outer Catch then reports the whole file
         ' as failed.
         Dim Ocurr(10000) As Double
+        Dim vCnt As Integer = Valid_Count, iCnt As Integer = Invalid_Count, dCnt As Integer = Duplicate_Count
         Dim Invalid_Date As Boolean
         Dim topWeek As Date
         Dim aCr As DataRow
@@ -531,6 +532,7 @@ Partial Public Class FrmMain
                 ' Update inserts only the rows added in this call. The rows loaded by GetData are
                 ' unchanged and are not written back.
                 pT.Update(tblTrans)
+                vCnt = Valid_Count : iCnt = Invalid_Count : dCnt = Duplicate_Count
 
                 'Repair Index
                 For I = 0 To 10000
@@ -547,12 +549,15 @@ Partial Public Class FrmMain
 
                 pOK = True
 
+            Else
+                ArchiveFile(F, TPDataPath.Root + "Phone")
             End If
         Catch
             ' Any exception, including a malformed line with too few fields, ends the whole file
             ' here. Nothing from this file is saved or archived.
             MsgBox("Importing transactions failed!" + vbCrLf + vbCrLf + "Collect data from the clock and try again.", MsgBoxStyle.Exclamation)
             pOK = False
+            Valid_Count = vCnt : Invalid_Count = iCnt : Duplicate_Count = dCnt
         End Try
 
         Return pOK
@@ -577,6 +582,7 @@ Partial Public Class FrmMain
         Dim I As Integer
         Dim grec As alvovexData.tblCompanyRow
         Dim Ocurr(10000) As Double
+        Dim vCnt As Integer = Valid_Count, iCnt As Integer = Invalid_Count, dCnt As Integer = Duplicate_Count
         Dim Invalid_Date As Boolean
         Dim topWeek As Date
         Dim aCr As DataRow
@@ -718,6 +724,7 @@ Partial Public Class FrmMain
                 ' Only rows added in this call are inserted. Recalculation below depends on this
                 ' save having run first.
                 pT.Update(tblTrans)
+                vCnt = Valid_Count : iCnt = Invalid_Count : dCnt = Duplicate_Count
 
 
                 'Repair Index
@@ -732,10 +739,13 @@ Partial Public Class FrmMain
 
                 pOK = True
 
+            Else
+                ArchiveFile(F, TPDataPath.Root + "Phone")
             End If
         Catch
             MsgBox("Importing transactions failed!" + vbCrLf + vbCrLf + "Collect data from the clock and try again.", MsgBoxStyle.Exclamation)
             pOK = False
+            Valid_Count = vCnt : Invalid_Count = iCnt : Duplicate_Count = dCnt
         End Try
 
         Return pOK
