@@ -88,10 +88,10 @@ Partial Public Class FrmMain
                     pbarImport.Value = TP
                     Application.DoEvents()
 
-                    ' The extension test is case-sensitive and matches anywhere in the path. A
+                    ' The extension test ignores case and matches anywhere in the path. A
                     ' file matching neither test adds no rows but still goes through Update,
                     ' recalculation and archiving.
-                    If F.Contains(".DAT") Then
+                    If F.ToUpperInvariant.Contains(".DAT") Then
 
                         ' Get Transaction collection
 
@@ -173,6 +173,8 @@ Partial Public Class FrmMain
                                     If IsDate(SS) Then
                                         SS = tpAdjustforDayLightSavings(SS, 1)
                                         TransDate = CDate(SS)
+                                    Else
+                                        DoInvalidate = True
                                     End If
                                     CalcAsTransDate = TransDate
 
@@ -263,7 +265,7 @@ Partial Public Class FrmMain
 
                     ' Collect Data from XBD file NEW 3 MAY 2018
 
-                    If F.Contains(".XBD") Then
+                    If F.ToUpperInvariant.Contains(".XBD") Then
 
                         ' XBD file transactions are recorded in UTC ie GMT and should be adjusted to local time halfway thru this process.
 
@@ -302,6 +304,7 @@ Partial Public Class FrmMain
                                         If resp <> vbYes Then
                                             Exit For
                                         End If
+                                        DoInvalidate = True
                                     End If
 
                                     Dim summary As String = Fields(1)
@@ -450,6 +453,7 @@ Partial Public Class FrmMain
         TA.Connection.ConnectionString = My.Settings.TPDataConnectionString
         DTTrans = TA.GetData
         TAPro.Connection.ConnectionString = My.Settings.TPDataConnectionString
+        TLoc.Connection.ConnectionString = My.Settings.TPDataConnectionString
 
         Try
 
