@@ -417,6 +417,7 @@ Partial Public Class FrmMain
             taRegistry = Registry.CurrentUser.OpenSubKey(strKey, True)
 
             taRegistry.SetValue("CloudPath", tpCloudPath.Root)
+            taRegistry.Close()
 
             UpdateNetworkWithCloudiPhones()
             RemoveOrphanPhones()
