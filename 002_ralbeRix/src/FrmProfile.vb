@@ -148,9 +148,9 @@ Public Class FrmProfile
                 ' A 16-character iButton number splits by position: characters 0–1 go to
                 ' iButtonCS, 2–13 (12 characters) to iButton, and 14–15 to iButtonFamily. Any
                 ' other length leaves all three columns unset.
-                .Item("iButton") = iButtonNo.Substring(2, 12)
-                .Item("iButtonFamily") = iButtonNo.Substring(14, 2)
-                .Item("iButtonCS") = iButtonNo.Substring(0, 2)
+                .Item("iButton") = txtiButton.Text.Substring(2, 12)
+                .Item("iButtonFamily") = txtiButton.Text.Substring(14, 2)
+                .Item("iButtonCS") = txtiButton.Text.Substring(0, 2)
             End If
 
 
@@ -258,8 +258,9 @@ Public Class FrmProfile
             TaPerson.Update(CType(DtPersonTmp, alvovexData.tblPersonDataTable))
             TaProfile.Update(CType(DtProfileTmp, alvovexData.tblProfileDataTable))
         Catch ex As Exception
-            ' Do nothing if the rows cannot be added.
-
+            ' If the rows cannot be saved, the error is shown and the form stays open.
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
