@@ -41,7 +41,8 @@ Public Class WizBririnia1Intro
     End Sub
 
     Private Sub llNetworkNote_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llNetworkNote.LinkClicked
-        Dim frmNetworkDetails As New DiaNetworkDetails
-        frmNetworkDetails.ShowDialog()
+        Using frmNetworkDetails As New DiaNetworkDetails
+            frmNetworkDetails.ShowDialog()
+        End Using
     End Sub
 End Class
