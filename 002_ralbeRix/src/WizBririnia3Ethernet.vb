@@ -168,7 +168,8 @@ Begin:
                                           "Do you want to try again?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
 
                             If iRet = vbYes Then
-
+                                iAttempts = 0
+                                GoTo Begin
                             Else
                                 Exit Try
                             End If
@@ -433,9 +434,18 @@ Begin:
                     End If
                 End If
 
+            Else
+                pBar.Visible = False
+                lblSearch.Visible = False
+                pnlNetworkSettings.Visible = True
+                pnlNetworkSettings.BringToFront()
             End If
 
         Catch ex As Exception
+            pBar.Visible = False
+            lblSearch.Visible = False
+            pnlNetworkSettings.Visible = True
+            pnlNetworkSettings.BringToFront()
             MsgBox(ex.Message)
         End Try
 
