@@ -26,14 +26,14 @@ Public Class WizExtreme2DateTime
     End Sub
     Private Sub WizTwo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set here so the design-time text isn't shown until the first one-second tick.
-        LblNow.Text = Format(Now, "MMM d, yyyy h:mm:ss")
+        LblNow.Text = Format(Now, "MMM d, yyyy H:mm:ss")
         If tpExtremeBlueWiz_F = True Then
             picIcon.Image = My.Resources.Extreme_Cloud_Blue_Icon
         End If
     End Sub
 
     Private Sub TimerCurrent_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCurrent.Tick
-        LblNow.Text = Format(Now, "MMM d, yyyy h:mm:ss")
+        LblNow.Text = Format(Now, "MMM d, yyyy H:mm:ss")
 
     End Sub
 End Class
