@@ -4,6 +4,10 @@
 ''' </summary>
 Public Class WizWhichClocks
 
+    ' True once Next is setting the DialogResult for the chosen clock type; set first, as setting
+    ' DialogResult can raise FormClosing at once (it does under Mono).
+    Private mNextClicked As Boolean = False
+
     ''' <summary>
     ''' Setting Checked raises the radio button's CheckedChanged, so clicking the picture does the
     ''' same as clicking its radio button.
@@ -239,6 +243,7 @@ Public Class WizWhichClocks
 
         ' All the radio buttons are direct children of the form, so they form one group and at
         ' most one of these branches runs.
+        mNextClicked = True
         If rbBririnia.Checked Then
 
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -294,6 +299,11 @@ Public Class WizWhichClocks
         Me.BtnNext.Enabled = False
         Me.PnlNote.Visible = False
 
+    End Sub
+
+    ' Closing other than through Next means nothing was chosen, so return OK as Exit does.
+    Private Sub WizWhichClocks_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not mNextClicked Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub picPhone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picPhone.Click
