@@ -208,7 +208,7 @@ Partial Module tpClockMod
             SetupStr = Trim_CRLF(SetupStr)
             Row = SetupStr.Split(New Char() {","})
 
-            If IsNumeric(Row(1)) Then
+            If Row.GetUpperBound(0) >= 1 AndAlso IsNumeric(Row(1)) Then
                 Try
                     tpBririniaUser.UID = Row(1)
                     tpBririniaUser.IDEnable = True
@@ -367,11 +367,14 @@ Partial Module tpClockMod
             ' Lines removed as exact copies count as duplicates before the loop starts.
             Duplicate_Count = Duplicate_Count + (FA.Length - F3.Length)
 
-            For I = 0 To F3.GetUpperBound(0) - 1
+            For I = 0 To F3.GetUpperBound(0)
                 FrmMain.pbarImport.Value = I
                 Try
                     TransStr = F3(I)
                     TransStr = Trim_CRLF(TransStr)
+                    If I = F3.GetUpperBound(0) AndAlso TransStr = "" Then
+                        Continue For
+                    End If
                     TransEdit = TransStr.Split(New Char() {","})
 
                     'make sure transaction type and status make since
@@ -555,6 +558,7 @@ Partial Module tpClockMod
                 Catch
                     Invalid_Count += 1
                     TC = False
+                    Invalid = False
                 End Try
             Next
 
