@@ -32,9 +32,11 @@ Partial Module tpClockMod
                                     dtBegin = CType(dtBegin.ToShortDateString() & " " & .Item("TimePeriod").toShortTimeString(), Date)
                                 Else
                                     'get this week
-                                    day_diff = .Item("WeekDefinition") - Now.DayOfWeek
-                                    dtBegin = DateAdd(DateInterval.Day, day_diff, Now)
+                                    day_diff = (Now.DayOfWeek - .Item("WeekDefinition") + 7) Mod 7
+                                    dtBegin = DateAdd(DateInterval.Day, -day_diff, Now)
                                     dtBegin = CType(dtBegin.ToShortDateString() & " " & .Item("TimePeriod").toShortTimeString(), Date)
+                                    ' A week that would begin later than now began seven days before.
+                                    If dtBegin > Now Then dtBegin = DateAdd(DateInterval.Day, -7, dtBegin)
                                 End If
                                 dtEnd = DateAdd(DateInterval.Day, 7, dtBegin)
                                 ' The end is one minute before the next period starts, so periods
@@ -48,9 +50,11 @@ Partial Module tpClockMod
                                     dtBegin = CType(dtBegin.ToShortDateString() & " " & .Item("TimePeriod").toShortTimeString(), Date)
                                 Else
                                     'get this week
-                                    day_diff = .Item("WeekDefinition") - Now.DayOfWeek
-                                    dtBegin = DateAdd(DateInterval.Day, day_diff, Now)
+                                    day_diff = (Now.DayOfWeek - .Item("WeekDefinition") + 7) Mod 7
+                                    dtBegin = DateAdd(DateInterval.Day, -day_diff, Now)
                                     dtBegin = CType(dtBegin.ToShortDateString() & " " & .Item("TimePeriod").toShortTimeString(), Date)
+                                    ' A week that would begin later than now began seven days before.
+                                    If dtBegin > Now Then dtBegin = DateAdd(DateInterval.Day, -7, dtBegin)
                                 End If
                                 ' Same anchoring as Weekly, but each period spans 14 days.
                                 dtEnd = DateAdd(DateInterval.Day, 14, dtBegin)
