@@ -40,8 +40,9 @@ Partial Module tpClockMod
                             dtDOW = CDate(dtDOW.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
                         Else
                             pastdow = .Item("WeekDefinition") - Now.DayOfWeek
-                            dtDOW = DateAdd(DateInterval.Day, pastdow, Now)
+                            dtDOW = DateAdd(DateInterval.Day, (pastdow - 7) Mod 7, Now)
                             dtDOW = CDate(dtDOW.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
+                            If dtDOW > Now Then dtDOW = DateAdd(DateInterval.Day, -7, dtDOW)
                         End If
                         dtBegin = DateAdd(DateInterval.Day, -7, dtDOW)
                         ' Ending one minute before the boundary keeps consecutive periods from
@@ -55,8 +56,9 @@ Partial Module tpClockMod
                             dtDOW = CDate(dtDOW.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
                         Else
                             pastdow = .Item("WeekDefinition") - Now.DayOfWeek
-                            dtDOW = DateAdd(DateInterval.Day, pastdow, Now)
+                            dtDOW = DateAdd(DateInterval.Day, (pastdow - 7) Mod 7, Now)
                             dtDOW = CDate(dtDOW.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString)
+                            If dtDOW > Now Then dtDOW = DateAdd(DateInterval.Day, -7, dtDOW)
                         End If
                         dtBegin = DateAdd(DateInterval.Day, -14, dtDOW)
                         dtEnd = DateAdd(DateInterval.Minute, -1, dtDOW)
@@ -123,18 +125,24 @@ Partial Module tpClockMod
                         firstday = .Item("DayFirst")
                         If firstday = 0 Or firstday = 99 Then
                             dtBegin = CDate(Format(Now, "MMMM") & "1" & ", " & Now.Year & " " & TimePeriod.ToShortTimeString)
+                            dtEnd = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtBegin))
                             dtBegin = DateAdd(DateInterval.Day, -1, dtBegin)
                         Else
-                            dtBegin = CDate(Now.Month & " " & firstday & ", " & Now.Year & " " & TimePeriod.ToShortTimeString)
+                            dtBegin = CDate(Format(Now, "MMMM") & " " & firstday & ", " & Now.Year & " " & TimePeriod.ToShortTimeString)
                             dtBegin = DateAdd(DateInterval.Month, -1, dtBegin)
+                            dtEnd = DateAdd(DateInterval.Month, 1, dtBegin)
                         End If
-                        dtEnd = DateAdd(DateInterval.Month, 1, dtBegin)
                         dtEnd = DateAdd(DateInterval.Minute, -1, dtEnd)
                         ' Example: with DayFirst 15, Now of March 10 falls in February 15 to
                         ' March 15, so the period shifts to January 15 to February 15.
                         If DateDiff(DateInterval.Minute, dtBegin, Now) >= 0 And DateDiff(DateInterval.Minute, dtEnd, Now) <= 0 Then
-                            dtEnd = DateAdd(DateInterval.Month, -1, dtEnd)
-                            dtBegin = DateAdd(DateInterval.Month, -1, dtBegin)
+                            If firstday = 0 Or firstday = 99 Then
+                                dtEnd = DateAdd(DateInterval.Minute, -1, dtBegin)
+                                dtBegin = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, -1, DateAdd(DateInterval.Day, 1, dtBegin)))
+                            Else
+                                dtEnd = DateAdd(DateInterval.Month, -1, dtEnd)
+                                dtBegin = DateAdd(DateInterval.Month, -1, dtBegin)
+                            End If
                         End If
 
                 End Select
