@@ -66,6 +66,7 @@ Partial Module tpClockMod
                 taSys.SetDBVersion("4.1")
 
             Catch ex As Exception
+                If conn IsNot Nothing Then conn.Dispose()
                 ' The version is recorded even when the statement fails, for example because the
                 ' table already exists, so a failed step is never tried again on a later run.
                 taSys.SetDBVersion("4.1")
@@ -89,6 +90,7 @@ Partial Module tpClockMod
                 taSys.SetDBVersion("4.2")
 
             Catch ex As Exception
+                If conn IsNot Nothing Then conn.Dispose()
                 taSys.SetDBVersion("4.2")
             End Try
 
@@ -110,6 +112,7 @@ Partial Module tpClockMod
                 taSys.SetDBVersion("4.3")
 
             Catch ex As Exception
+                If conn IsNot Nothing Then conn.Dispose()
                 taSys.SetDBVersion("4.3")
             End Try
 
@@ -132,6 +135,7 @@ Partial Module tpClockMod
                 taSys.SetDBVersion("4.4")
 
             Catch ex As Exception
+                If conn IsNot Nothing Then conn.Dispose()
                 taSys.SetDBVersion("4.4")
             End Try
         End If
@@ -212,6 +216,7 @@ Partial Module tpClockMod
 
             Try
                 'ADD NEW FIELDS TO tbl2700
+                If conn IsNot Nothing Then conn.Dispose()
                 conn = New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
 
@@ -221,6 +226,7 @@ Partial Module tpClockMod
             Catch ex As Exception : End Try
 
             Try
+                If conn IsNot Nothing Then conn.Dispose()
                 conn = New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
 
@@ -230,6 +236,7 @@ Partial Module tpClockMod
             Catch ex As Exception : End Try
 
             Try
+                If conn IsNot Nothing Then conn.Dispose()
                 conn = New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
 
@@ -239,6 +246,7 @@ Partial Module tpClockMod
             Catch ex As Exception : End Try
 
             Try
+                If conn IsNot Nothing Then conn.Dispose()
                 conn = New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
 
@@ -270,6 +278,7 @@ Partial Module tpClockMod
 
             Try
 
+                If conn IsNot Nothing Then conn.Dispose()
                 conn = New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
 
