@@ -31,7 +31,7 @@ Partial Module tpClockMod
                     tpSettings.CollectionSource = CType(key.GetValue("CollectionSource", "USB"), String)
                 Catch
                     key.SetValue("CollectionSource", "USB")
-                    tpSettings.ImportPath = "USB"
+                    tpSettings.CollectionSource = "USB"
                 End Try
 
                 'Drive
@@ -342,7 +342,7 @@ Partial Module tpClockMod
 
                 'AutoCloudTransfer
                 key.SetValue("AutoCloudTransfer", False)
-                tpSettings.AutoCloudTransfer = True
+                tpSettings.AutoCloudTransfer = False
 
                 ' False here tells the caller that defaults were just created rather than read.
                 blnSuccess = False
@@ -440,7 +440,7 @@ Partial Module tpClockMod
                         ' Otherwise the converted string is kept as is.
                         If IsDate(xStn.LastImportdate) Then
                             Dim DT As DateTime = CType(xStn.LastImportdate, Date)
-                            tpAdjustforDayLightSavings(CType(DT, String), 1)
+                            DT = CType(tpAdjustforDayLightSavings(CType(DT, String), 1), Date)
                             xStn.LastImportdate = Format(DT, "yyyy-MM-dd HH:mm")
                         End If
                     Case Is = "57"
@@ -524,7 +524,7 @@ Partial Module tpClockMod
                         xStn.LastImportdate = tpConvertExtremeStrtoDate(xStn.LastImportdate)
                         If IsDate(xStn.LastImportdate) Then
                             Dim DT As DateTime = CType(xStn.LastImportdate, Date)
-                            tpAdjustforDayLightSavings(CType(DT, String), 1)
+                            DT = CType(tpAdjustforDayLightSavings(CType(DT, String), 1), Date)
                             xStn.LastImportdate = Format(DT, "yyyy-MM-dd HH:mm")
                         End If
                     Case Is = "57"
