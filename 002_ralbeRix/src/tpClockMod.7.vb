@@ -87,7 +87,7 @@ Partial Module tpClockMod
                 ' rebuild the folder path as "X" & SN.
                 SN = SN.Replace("X", "")
                 STR = SN.Replace("2830-", "")
-                STR = SN.Replace("2835-", "")
+                STR = STR.Replace("2835-", "")
                 If Not IsNumeric(STR) Then
                 Else
                     Dim Ok As Boolean
@@ -215,7 +215,7 @@ Partial Module tpClockMod
                             For k = 0 To fils.GetUpperBound(0)
                                 If Not IsTapDataFile(fils(k)) Then
                                 Else
-                                    Call tpScanExtremeDataFile(fils(k), I)
+                                    Call tpScanTapDataFile(fils(k), I)
                                 End If
                             Next k
                             I += 1
@@ -376,6 +376,7 @@ Partial Module tpClockMod
             If dtPhone.Rows.Count <= 0 Then
             Else
                 For ij = 0 To dtPhone.Rows.Count - 1
+                    Try
                     With dtPhone.Rows(ij)
                         ClockStns(I).TypePtr = ij
                         ClockStns(I).Type = .Item("Type")
@@ -446,6 +447,10 @@ Partial Module tpClockMod
                         End Select
                         I += 1
                     End With
+                    Catch
+                        ClockStns(I).Visible = False
+                        ClockStns(I).NoOfTrans = 0
+                    End Try
                 Next ij
             End If
         Catch
@@ -514,9 +519,9 @@ Partial Module tpClockMod
                     ClockStns(I).Name = .Item("LogicalName")
                     ClockStns(I).Number = .Item("SerialNumber")
                     ClockStns(I).Type = "Extreme"
-                    ' This tests "2835" without the dash, so any serial containing those digits is
-                    ' listed as Extreme Blue.
-                    If ClockStns(I).Number.Contains("2835") Then
+                    ' This tests "2835-" with the dash, as the cloud loader does, so only such
+                    ' serials are listed as Extreme Blue.
+                    If ClockStns(I).Number.Contains("2835-") Then
                         ClockStns(I).Type = "Extreme Blue"
                     End If
                     If IsDBNull(.Item("Location")) Then
