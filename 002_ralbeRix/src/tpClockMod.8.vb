@@ -608,11 +608,14 @@ NxtFile:
         tpWriteSecureFile = True
 
         Try
-            Dim FS As FileStream = File.Create(FN)
-            Dim CS As New GZipStream(FS, CompressionMode.Compress)
-            Dim SW As New StreamWriter(CS)
-            SW.WriteLine(S)
-            SW.Close()
+            Using FS As FileStream = File.Create(FN)
+                Using CS As New GZipStream(FS, CompressionMode.Compress)
+                    Using SW As New StreamWriter(CS)
+                        SW.WriteLine(S)
+                        SW.Close()
+                    End Using
+                End Using
+            End Using
 
         Catch
             tpWriteSecureFile = False
@@ -631,15 +634,18 @@ NxtFile:
         Try
             [CStr] = ""
             If File.Exists(FN) Then
-                Dim FS As FileStream = File.Open(FN, FileMode.Open)
-                Dim CS As New GZipStream(FS, CompressionMode.Decompress)
-                Dim SR As New StreamReader(CS)
+                Using FS As FileStream = File.Open(FN, FileMode.Open)
+                Using CS As New GZipStream(FS, CompressionMode.Decompress)
+                Using SR As New StreamReader(CS)
                 [CStr] = SR.ReadToEnd
                 ' This splits on Cr only, so every line after the first keeps its leading Lf.
                 ' Nothing is returned when the file is missing or cannot be read or decompressed,
                 ' and callers must allow for that.
                 tpReadSecureFile = [CStr].Split(ControlChars.Cr)
                 SR.Close()
+                End Using
+                End Using
+                End Using
             End If
 
         Catch
