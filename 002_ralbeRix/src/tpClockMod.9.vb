@@ -292,6 +292,8 @@ Partial Module tpClockMod
                     tpPC.EnableHoursDisplay = r("EnableHoursDisplay")
                     tpPC.EnableLocation = r("EnableLocation")
                     tpPC.EnablePassword = r("EnablePassword")
+                    tpPC.EnableMinimize = r("EnableMinimize")
+                    tpPC.Password = If(IsDBNull(r("Password")), "", r("Password"))
                     tpPC.Secure = r("SecureTransactions")
                     tpPC.HotKey = r("HotKey")
                     tpPC.Location = r("Location")
