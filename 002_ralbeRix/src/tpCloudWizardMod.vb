@@ -404,6 +404,7 @@ Module tpCloudWizardMod
             objCloudKey = Registry.CurrentUser.OpenSubKey(CloudKey, True)
 
             D = CType(objCloudKey.GetValue("UserFolder", ""), String)
+            objCloudKey.Close()
             status = True
 
         Catch
@@ -428,7 +429,13 @@ Module tpCloudWizardMod
         If System.IO.File.Exists(File) Then
             Return D
         Else
-            SubFolder = System.IO.Directory.GetDirectories(D)
+            Try
+                SubFolder = System.IO.Directory.GetDirectories(D)
+            Catch ex As UnauthorizedAccessException
+                Return Status
+            Catch ex As System.IO.IOException
+                Return Status
+            End Try
 
             For X = 0 To SubFolder.GetUpperBound(0)
                 D = LocateZalvaRexCloudFile(SubFolder(X))
@@ -455,6 +462,7 @@ Module tpCloudWizardMod
         objCloudKey = Registry.CurrentUser.OpenSubKey(CloudKey, True)
 
         objCloudKey.SetValue("ManagementCloudEnabled", V)
+        objCloudKey.Close()
 
     End Sub
 
@@ -479,7 +487,9 @@ Module tpCloudWizardMod
         If IsNothing(objAppKey) = True Then
             Return Nothing
         Else
-            Return CType(objAppKey.GetValue("Service Auto Collect", False), Boolean)
+            Dim Result As Boolean = CType(objAppKey.GetValue("Service Auto Collect", False), Boolean)
+            objAppKey.Close()
+            Return Result
         End If
 
     End Function
@@ -496,6 +506,7 @@ Module tpCloudWizardMod
         objAppKey = Registry.CurrentUser.OpenSubKey(AppKey, True)
 
         objAppKey.SetValue("Service Auto Collect", V)
+        objAppKey.Close()
 
     End Sub
 
@@ -511,6 +522,7 @@ Module tpCloudWizardMod
         objCloudKey = Registry.CurrentUser.OpenSubKey(CloudKey, True)
 
         objCloudKey.SetValue("CloudPath", V)
+        objCloudKey.Close()
 
     End Sub
 
