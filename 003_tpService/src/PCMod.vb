@@ -186,9 +186,8 @@ cont:
                         End If
 
                         ' The flag covers one line only, because every invalid line reaches the
-                        ' reset below. For valid lines, PCstn.Location must be set; a station with
-                        ' no LOCATION line leaves it Nothing, and the Trim below then raises and
-                        ' fails the whole file.
+                        ' reset below. For valid lines, a station with no LOCATION line leaves
+                        ' PCstn.Location Nothing, which is treated like an empty location.
                         If invalidUserID = False Then
 
                             '* TransType
@@ -198,7 +197,7 @@ cont:
                             .Item("StationName") = PCstn.Name
 
                             '* Location
-                            If PCstn.Location.Trim = "" Then
+                            If PCstn.Location Is Nothing OrElse PCstn.Location.Trim = "" Then
 
                                 .Item("ptrLocation") = drProfile.Item("ptrLocation")
 
