@@ -200,13 +200,13 @@ Module TapMod
 
         invalidUserID = False
 
+        Try
+
         daTrans.Connection.ConnectionString = My.Settings.tpDataConnectionString
 
         dtTrans = daTrans.GetData
 
         daP.Connection.ConnectionString = My.Settings.tpDataConnectionString
-
-        Try
 
             For n = 0 To 10000
                 UserProfileIDNums(n) = -1
@@ -295,9 +295,8 @@ Module TapMod
                             End If
 
                             ' The flag covers one line only, because every invalid line reaches
-                            ' the reset below. For valid lines, TapStn.Location must be set; with
-                            ' no LOCATION line it is Nothing, and the Trim below raises and fails
-                            ' the file.
+                            ' the reset below. For valid lines, a TapStn.Location that is Nothing,
+                            ' as with no LOCATION line, is treated as empty.
                             If invalidUserID = False Then
 
                                 '* TransType
@@ -307,7 +306,7 @@ Module TapMod
                                 .Item("StationName") = TapStn.Name
 
                                 '* Location
-                                If TapStn.Location.Trim = "" Then
+                                If TapStn.Location Is Nothing OrElse TapStn.Location.Trim = "" Then
 
                                     ' An empty station location uses the employee's own location.
                                     .Item("ptrLocation") = drProfile.Item("ptrLocation")
