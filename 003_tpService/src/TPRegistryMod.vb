@@ -65,10 +65,11 @@ Module TPRegistryMod
                     TempPath = TempPath & Value(i)
                     ' The top "Software" segment is never opened or created here.
                     If (TempPath <> "Software") Then
+                        RegKey.Close()
                         RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(TempPath, True)
                         If RegKey Is Nothing Then
                             RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(LastPath, True)
-                            RegKey.CreateSubKey(Value(i))     'create the path keys
+                            RegKey.CreateSubKey(Value(i)).Close()     'create the path keys
                         End If
                     End If
                     LastPath = TempPath
@@ -267,6 +268,7 @@ Module TPRegistryMod
                 tpDataPath.Root = ""
                 tpDataPath.UNC = ""
 
+                RegKey.Close()
                 Return True
             End If
 
@@ -371,6 +373,7 @@ Module TPRegistryMod
         Next
 
         RegKey1.Close()
+        retv1 = True
         Return retv1
     End Function
 
