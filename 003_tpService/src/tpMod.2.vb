@@ -319,6 +319,7 @@ Partial Module tpMod
         Dim strSubFolder() As String
         Dim i As Integer
         Dim j As Integer
+        Dim k As Integer
         Dim strName As String
         Dim strDataFile As String
         Dim strDirectory As String
@@ -359,13 +360,13 @@ Partial Module tpMod
                             taTrans.Connection.ConnectionString = TPChangeDatabaseDataSource(My.Settings.tpDataConnectionString, strDataFile)
                             dtTempTrans = taTrans.GetDataByProfileIdxDateRange(pidx, BeginDate, EndDate)
                             If dtTempTrans.Rows.Count > 0 Then
-                                For i = 0 To dtTempTrans.Rows.Count - 1
+                                For k = 0 To dtTempTrans.Rows.Count - 1
                                     ' Only rows with a positive DailyTotal contribute.
-                                    If dtTempTrans.Rows(i)("DailyTotal") > 0 Then
-                                        RegTime += dtTempTrans.Rows(i)("RegularTime")
-                                        OT1 += dtTempTrans.Rows(i)("OT1Total")
-                                        OT2 += dtTempTrans.Rows(i)("OT2Total")
-                                        OT3 += dtTempTrans.Rows(i)("OT3Total")
+                                    If dtTempTrans.Rows(k)("DailyTotal") > 0 Then
+                                        RegTime += dtTempTrans.Rows(k)("RegularTime")
+                                        OT1 += dtTempTrans.Rows(k)("OT1Total")
+                                        OT2 += dtTempTrans.Rows(k)("OT2Total")
+                                        OT3 += dtTempTrans.Rows(k)("OT3Total")
                                     End If
                                 Next
                             End If
@@ -413,7 +414,7 @@ ByVal OT3Hours As Integer)
 
         If sumRegTime > OT1Hours Then
             If RegTotal + RegTime > OT1Hours Then
-                ' Once the week total also reaches OT2Hours, all of today's regular time goes to
+                ' Once the week total also reaches OT2Hours, today's time above OT1Hours goes to
                 ' OT1 first, and the OT2 step below then takes the part above OT2Hours.
                 If RegTotal + RegTime < OT2Hours Then
                     inOT1 = PosResult(RegTotal + RegTime - OT1Hours)
@@ -424,8 +425,13 @@ ByVal OT3Hours As Integer)
                         RegTime = 0
                     End If
                 Else
-                    inOT1 = RegTime
-                    RegTime = 0
+                    inOT1 = PosResult(RegTotal + RegTime - OT1Hours)
+                    If inOT1 < RegTime Then
+                        RegTime = RegTime - inOT1
+                    Else
+                        inOT1 = RegTime
+                        RegTime = 0
+                    End If
                 End If
             End If
             '   Calculate RegTime in OT2
