@@ -157,10 +157,11 @@ Partial Module tpMod
                         prevRow = dtTrans.Rows(i)
                         prevConsecRow = dtTrans.Rows(i)
 
-                        ' The boundary moves one week per row that reaches it, so after a gap of
-                        ' several weeks each following row closes another week with no days marked
-                        ' until the boundary catches up.
-                        dateStart = DateAdd(DateInterval.Day, 7, dateStart)
+                        ' The boundary moves on by whole weeks until it lies past this row, so a
+                        ' gap of several weeks closes only one week.
+                        Do
+                            dateStart = DateAdd(DateInterval.Day, 7, dateStart)
+                        Loop While DateDiff(DateInterval.Minute, dateStart, tmpDate) >= 0
                         For k = 0 To 7
                             bDefDays(k) = False
                         Next
@@ -197,20 +198,20 @@ Partial Module tpMod
                     For k = 1 To 6
                         If bDefDays(k) = False Then bRateDay = False
                     Next
+                    iRate1Max = 10080
+                    If rowOT!Rate16thDayEnable Then
+                        iRate1Max = rowOT!Rate16thDayHours
+                    End If
+                    iRate2Max = 10080
+                    If rowOT!Rate26thDayEnable Then
+                        iRate2Max = rowOT!Rate26thDayHours
+                    End If
+                    iRate3Max = 10080
+                    If rowOT!Rate36thDayEnable Then
+                        iRate3Max = rowOT!Rate36thDayHours
+                    End If
                     If bRateDay Then
                         iTotal = prevRow!DailyTotal
-                        iRate1Max = 10080
-                        If rowOT!Rate16thDayEnable Then
-                            iRate1Max = rowOT!Rate16thDayHours
-                        End If
-                        iRate2Max = 10080
-                        If rowOT!Rate26thDayEnable Then
-                            iRate2Max = rowOT!Rate26thDayHours
-                        End If
-                        iRate3Max = 10080
-                        If rowOT!Rate36thDayEnable Then
-                            iRate3Max = rowOT!Rate36thDayHours
-                        End If
 
                         If iTotal > iRate3Max Then
                             prevRow!OT3 = iTotal - iRate3Max
@@ -225,12 +226,13 @@ Partial Module tpMod
                             iTotal = iRate1Max
                         End If
                         prevRow!RegularTime = iTotal
+                    End If
 
                         'includes Sun-Fri
                         bRateDay = True
 
-                        ' In this final pass the Sunday-to-Friday check runs only when Monday to
-                        ' Saturday also qualified.
+                        ' In this final pass the Sunday-to-Friday check runs whether or not Monday
+                        ' to Saturday qualified.
                         For k = 0 To 5
                             If bDefDays(k) = False Then bRateDay = False
                         Next
@@ -251,7 +253,6 @@ Partial Module tpMod
 
                             prevConsecRow!RegularTime = iTotal
                         End If
-                    End If
                 End If
             End If
 
@@ -627,8 +628,8 @@ Partial Module tpMod
                                     If rowPrev!RegularTime >= dRegularTime Then
                                         rowPrev!RegularTime -= dRegularTime
                                     Else
+                                        dRegularTime = rowPrev!RegularTime
                                         rowPrev!RegularTime = 0
-                                        dRegularTime -= rowPrev!RegularTime
                                     End If
                                 End If
                                 rowPrev(sOTRule) += dRegularTime
@@ -643,9 +644,9 @@ Partial Module tpMod
                                 ' returns False.
                                 If Not ProcessDayPartHoliday(dRegularTime, rowPrev, rowCur, rowDays) Then
                                     If bGluePoint Then
-                                        ' The Case labels are English abbreviations, while "ddd"
-                                        ' follows the current culture's day names.
-                                        Select Case ttmpDate.ToString("ddd")
+                                        ' The Case labels are English abbreviations, and "ddd"
+                                        ' uses the invariant culture's day names to match them.
+                                        Select Case ttmpDate.ToString("ddd", System.Globalization.CultureInfo.InvariantCulture)
                                             Case "Mon"
                                                 ' Window 2 is tried only when window 1 is enabled
                                                 ' and the clock-in falls outside it; a disabled
