@@ -136,7 +136,7 @@ Partial Module tpMod
 
                                 ' t1 is the clock-in row's date, so an overnight shift is also
                                 ' tested against the windows of the day it started.
-                                dow = t1.ToString("ddd")
+                                dow = t1.ToString("ddd", System.Globalization.CultureInfo.InvariantCulture)
 
                                 'Time is batween day parts use time from this day part.
                                 If CBool(rowDayPart("Enable1" & dow)) Then
@@ -270,7 +270,7 @@ Partial Module tpMod
 
             ' A match in the second window overwrites any DPTtl set by the first window and
             ' returns at once.
-            If rowDayPart.Item("Enable2Hol") Then
+            If (RetInPrev Or RetInCur) AndAlso rowDayPart.Item("Enable2Hol") Then
 
                 If isDayPartBetweenINandOut(rowPrev.Item("Status"), rowPrev.Item("CalcAsTransDate"), rowCur.Item("Status"), rowCur.Item("CalcAsTransDate"), _
                     rowDayPart("Start2Hol"), rowDayPart.Item("End2Hol"), HolRange2, rowDayPart) Then
