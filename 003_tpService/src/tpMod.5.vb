@@ -76,8 +76,8 @@ Partial Module tpMod
                     Return True
                 End If
             ElseIf CurDate.ToString("HH:mm") = "00:00" Then ' Check if DayCross if time=00:00 DayCross
-                Dim PreDate2 As Date = PreDate.ToString("MM/dd/yyyy")
-                Dim CurDate2 As Date = CurDate.ToString("MM/dd/yyyy")
+                Dim PreDate2 As Date = PreDate.Date
+                Dim CurDate2 As Date = CurDate.Date
                 If DateDiff(DateInterval.Day, PreDate2, CurDate2) = 1 Then
                     PreDate = Format(PreDate, "HH:mm")
                     CurDate = Format(CurDate, "HH:mm")
