@@ -121,14 +121,27 @@ Partial Module tpMod
                             datFirstDay = Format(Now, "MMMM") & "1, " & Now.Year & " " & datTimePeriod.ToShortTimeString
                             datFirstDay = DateAdd(DateInterval.Day, -1, datFirstDay)
                         Else
-                            datFirstDay = Now.Month & " " & intDayFirst & ", " & Now.Year & " " & datTimePeriod.ToShortTimeString
+                            datFirstDay = Format(Now, "MMMM") & " " & intDayFirst & ", " & Now.Year & " " & datTimePeriod.ToShortTimeString
                             datFirstDay = DateAdd(DateInterval.Month, -1, datFirstDay)
                         End If
-                        datLastDay = DateAdd(DateInterval.Month, 1, datFirstDay)
+                        If intDayFirst = 0 Or intDayFirst = 99 Then
+                            datLastDay = DateAdd(DateInterval.Day, 1, datFirstDay)
+                            datLastDay = DateAdd(DateInterval.Month, 1, datLastDay)
+                            datLastDay = DateAdd(DateInterval.Day, -1, datLastDay)
+                        Else
+                            datLastDay = DateAdd(DateInterval.Month, 1, datFirstDay)
+                        End If
                         datLastDay = DateAdd(DateInterval.Minute, -1, datLastDay)
                         If DateDiff(DateInterval.Minute, datFirstDay, Now) >= 0 And DateDiff(DateInterval.Minute, datLastDay, Now) <= 0 Then
-                            datLastDay = DateAdd(DateInterval.Month, -1, datLastDay)
-                            datFirstDay = DateAdd(DateInterval.Month, -1, datFirstDay)
+                            If intDayFirst = 0 Or intDayFirst = 99 Then
+                                datLastDay = DateAdd(DateInterval.Minute, -1, datFirstDay)
+                                datFirstDay = DateAdd(DateInterval.Day, 1, datFirstDay)
+                                datFirstDay = DateAdd(DateInterval.Month, -1, datFirstDay)
+                                datFirstDay = DateAdd(DateInterval.Day, -1, datFirstDay)
+                            Else
+                                datLastDay = DateAdd(DateInterval.Month, -1, datLastDay)
+                                datFirstDay = DateAdd(DateInterval.Month, -1, datFirstDay)
+                            End If
                         End If
                 End Select
             End With
