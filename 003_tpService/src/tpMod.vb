@@ -545,6 +545,8 @@ Partial Module tpMod
 
             Next
 
+            rowTotals = drDailyTotal
+
             '/// should set this to daily total amount...
             If intStatus = 0 Or intStatus = 2 Or intStatus = 3 Then
 
