@@ -97,6 +97,7 @@ Public Class FrmMain
                     ' -536870895 becomes "E0000011". That is why the hex case below can match.
                     ' Exit code 0 gives "0x0".
                     Res = "0x" & Hex(rProcess.ExitCode)
+                    rProcess.Dispose()
 
                     Select Case Res
                         Case "0x0"
@@ -179,6 +180,7 @@ Public Class FrmMain
                     Do While Process.GetProcessesByName(PFN).Length <> 0
                         Thread.Sleep(100)
                     Loop
+                    If rProcess IsNot Nothing Then rProcess.Dispose()
                 Catch ex As Exception
                     MsgBox("Error Getting Update.", MsgBoxStyle.Exclamation)
                 End Try
