@@ -58,7 +58,7 @@ Partial Public Class DiaExtremeSetDateAndTime
         tpExtremeDateTimeSetting_F = True
     End Sub
     Private Sub DiaSetDateAndTime_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        LblNow.Text = Now.ToString("MMM d, yyyy  h:mm:ss")
+        LblNow.Text = Now.ToString("MMM d, yyyy  H:mm:ss")
         ' Avoiding AutoPlay feature of CD/DVD
         Try
             g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
@@ -73,6 +73,6 @@ Partial Public Class DiaExtremeSetDateAndTime
     End Sub
 
     Private Sub TimerCurrent_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCurrent.Tick
-        LblNow.Text = Now.ToString("MMM d, yyyy  h:mm:ss")
+        LblNow.Text = Now.ToString("MMM d, yyyy  H:mm:ss")
     End Sub
 End Class
