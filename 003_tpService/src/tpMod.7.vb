@@ -39,6 +39,7 @@ Partial Module tpMod
                             intDayDiff = .Item("WeekDefinition") - Now.DayOfWeek
                             datLastDay = DateAdd(DateInterval.Day, intDayDiff, Now)
                             datLastDay = datLastDay.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString
+                            If datLastDay > Now Then datLastDay = DateAdd(DateInterval.Day, -7, datLastDay)
                         End If
                         ' The week is 7 days ending at the boundary's cut-off. The end is pulled
                         ' back one minute so it does not overlap the next period's start.
@@ -53,6 +54,7 @@ Partial Module tpMod
                             intDayDiff = .Item("WeekDefinition") - Now.DayOfWeek
                             datLastDay = DateAdd(DateInterval.Day, intDayDiff, Now)
                             datLastDay = datLastDay.ToShortDateString & " " & .Item("TimePeriod").toShortTimeString
+                            If datLastDay > Now Then datLastDay = DateAdd(DateInterval.Day, -7, datLastDay)
                         End If
                         ' Same boundary as Weekly, but the period starts 14 days earlier.
                         datFirstDay = DateAdd(DateInterval.Day, -14, datLastDay)
