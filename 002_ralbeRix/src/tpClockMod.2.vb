@@ -126,14 +126,23 @@ Partial Module tpClockMod
                                     ' month's last day, at the TimePeriod time.
                                     dtBegin = DateAdd(DateInterval.Day, -1, dtBegin)
                                 Else
-                                    dtBegin = CType(Now.Month & " " & daystarttemp & ", " & Now.Year & " " & timestart.ToShortTimeString, Date)
+                                    dtBegin = CType(Format(Now, "MMMM") & " " & daystarttemp & ", " & Now.Year & " " & timestart.ToShortTimeString, Date)
                                 End If
-                                dtEnd = DateAdd(DateInterval.Month, 1, dtBegin)
+                                If daystarttemp = 99 Or daystarttemp = 0 Then
+                                    ' The period ends on this month's last day, not a month after the 30th.
+                                    dtEnd = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, 1, dtBegin)))
+                                Else
+                                    dtEnd = DateAdd(DateInterval.Month, 1, dtBegin)
+                                End If
                                 dtEnd = DateAdd(DateInterval.Minute, -1, dtEnd)
                                 ' If Now is outside the range, both dates move back a month. With
                                 ' DayFirst 15 and today the 10th, the period starts on last
                                 ' month's 15th.
                                 If DateDiff(DateInterval.Minute, dtBegin, Now) >= 0 And DateDiff(DateInterval.Minute, dtEnd, Now) <= 0 Then
+                                ElseIf daystarttemp = 99 Or daystarttemp = 0 Then
+                                    ' Now is past this month's last day at TimePeriod: the next period.
+                                    dtBegin = DateAdd(DateInterval.Minute, 1, dtEnd)
+                                    dtEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, 1, dtBegin))))
                                 Else
                                     dtEnd = DateAdd(DateInterval.Month, -1, dtEnd)
                                     dtBegin = DateAdd(DateInterval.Month, -1, dtBegin)

@@ -249,18 +249,29 @@ Partial Module tpMod
                             DateBegin = CDate(Format(Now, "MMMM") & "1, " & Now.Year & " " & tMonthFirst.ToShortTimeString)
                             DateBegin = DateAdd(DateInterval.Day, -1, DateBegin)
                         Else
-                            DateBegin = CDate(Now.Month & " " & mFirstDay & ", " & Now.Year & " " & tMonthFirst.ToShortTimeString)
+                            DateBegin = CDate(Format(Now, "MMMM") & " " & mFirstDay & ", " & Now.Year & " " & tMonthFirst.ToShortTimeString)
                         End If
-                        DateEnd = DateAdd(DateInterval.Month, 1, DateBegin)
+                        If mFirstDay = 99 Or mFirstDay = 0 Then
+                            ' The period ends on this month's last day, not a month after the 30th.
+                            DateEnd = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, 1, DateBegin)))
+                        Else
+                            DateEnd = DateAdd(DateInterval.Month, 1, DateBegin)
+                        End If
                         DateEnd = DateAdd(DateInterval.Minute, -1, DateEnd)
                         If DateDiff(DateInterval.Minute, DateBegin, Now) >= 0 And _
                         DateDiff(DateInterval.Minute, DateEnd, Now) <= 0 Then
                             'all good
                         Else
-                            ' If now is outside the window, both dates shift back one month. For
-                            ' example, 15 Mar to 14 Apr 23:59 becomes 15 Feb to 14 Mar 23:59.
-                            DateEnd = DateAdd(DateInterval.Month, -1, DateEnd)
-                            DateBegin = DateAdd(DateInterval.Month, -1, DateBegin)
+                            If mFirstDay = 99 Or mFirstDay = 0 Then
+                                ' Now is past this month's last day at TimePeriod: the next period.
+                                DateBegin = DateAdd(DateInterval.Minute, 1, DateEnd)
+                                DateEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, 1, DateBegin))))
+                            Else
+                                ' If now is outside the window, both dates shift back one month. For
+                                ' example, 15 Mar to 14 Apr 23:59 becomes 15 Feb to 14 Mar 23:59.
+                                DateEnd = DateAdd(DateInterval.Month, -1, DateEnd)
+                                DateBegin = DateAdd(DateInterval.Month, -1, DateBegin)
+                            End If
                         End If
                 End Select
 
