@@ -369,7 +369,9 @@ Partial Module tpMod
                         weekStartRow = dtTrans.Rows(i)
                         prevRow = dtTrans.Rows(i)
 
-                        dateStart = DateAdd(DateInterval.Day, 7, dateStart)
+                        Do
+                            dateStart = DateAdd(DateInterval.Day, 7, dateStart)
+                        Loop While DateDiff(DateInterval.Minute, dateStart, tmpDate) >= 0
                         For k = 0 To 7
                             bDefDays(k) = False
                         Next
