@@ -90,10 +90,11 @@ Module TPRegistryMod
                     If tpSubKey <> "Software" Then
                         ' In the CurrentUser branch, an access error is not caught and reaches the
                         ' caller.
+                        If R IsNot Nothing Then R.Close()
                         R = Registry.CurrentUser.OpenSubKey(tpSubKey, True)
                         If R Is Nothing Then
                             R = Registry.CurrentUser.OpenSubKey(tpParentKey, True)
-                            R.CreateSubKey(sRegPath(i))
+                            R.CreateSubKey(sRegPath(i)).Close()
                         End If
                     End If
                     tpParentKey = tpSubKey
@@ -112,10 +113,11 @@ Module TPRegistryMod
                         If sRegPath(i) = "" Then Continue For
                         tpSubKey = tpSubKey & sRegPath(i)
                         If tpSubKey <> "Software" Then
+                            If R IsNot Nothing Then R.Close()
                             R = Registry.LocalMachine.OpenSubKey(tpSubKey, True)
                             If R Is Nothing Then
                                 R = Registry.LocalMachine.OpenSubKey(tpParentKey, True)
-                                R.CreateSubKey(sRegPath(i))
+                                R.CreateSubKey(sRegPath(i)).Close()
                             End If
                         End If
                         tpParentKey = tpSubKey
@@ -415,6 +417,7 @@ GetStatus:
                 .Drive = ""
                 .Root = ""
                 .UNC = ""
+                R.Close()
                 Return True
             End If
 
@@ -506,8 +509,9 @@ GetStatus:
 
         lpBuffer = New String(CChar(" "), 260)
         cbBuffer = 260
-        ' A blank path is reported as not local.
+        ' A blank path, or a UNC path (a network share), is reported as not local.
         If P.Trim = "" Then Return False
+        If P.StartsWith("\\") Then Return False
         drive = System.IO.Path.GetPathRoot(P).Replace("\", "")
         Dim lRet As Integer
         Try
