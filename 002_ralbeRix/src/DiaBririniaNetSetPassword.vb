@@ -104,6 +104,7 @@ Public Class DiaBririniaNetSetPassword
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        fswResponse.EnableRaisingEvents = False
 
         ' Every path past validation ends here, so the dialog returns OK whether or not the
         ' password was set.

@@ -160,6 +160,7 @@ Public Class DiaBririniaNetSetUsers
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        fswResponse.EnableRaisingEvents = False
 
     End Sub
 End Class
