@@ -53,7 +53,7 @@ Public Class DiaBririniaUSBChangeSettings
     End Sub
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Nothing is saved unless both checks pass; the dialog stays open.
-        If Not IsNumeric(txtAdminPassword.Text) Then
+        If txtAdminPassword.Text Like "*[!0-9]*" Then
             MsgBox("The password must be all numeric.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
