@@ -254,7 +254,7 @@ Partial Module tpClockMod
                         sResults = MsgBox("User " & tpBririniaUser.UID & ":" & tpBririniaUser.Name & "in Bririnia Station is not in the ZalvaRex Central database!" _
                                           & vbCrLf & vbCrLf & "Do you want to cancel this operation?" _
                                           & vbCrLf & vbCrLf & "If you select 'Yes' no transactions will be imported or lost.  You can then create a profile in ZalvaRex Central with the above User ID and try importing the transactions again." _
-                                          & vbCrLf & vbCrLf & "If you select 'No' than this transaction will be ignored.", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical)
+                                          & vbCrLf & vbCrLf & "If you select 'No' than this transaction will be ignored.", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
 
                         ' Yes stops the read and returns False. No skips only this user and goes
                         ' on with the next row.
@@ -522,7 +522,7 @@ Partial Module tpClockMod
                                               & vbCrLf & "Date/Time:  " & TransEdit(2) & " " & TransEdit(3) _
                                               & vbCrLf & vbCrLf & "Do you want to cancel this operation?" _
                                               & vbCrLf & vbCrLf & "If you select 'Yes' no transactions will be imported or lost.  You can then create a profile in ZalvaRex Central with the above User ID and try importing the transactions again." _
-                                              & vbCrLf & vbCrLf & "If you select 'No' than this transaction will be ignored.", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical)
+                                              & vbCrLf & vbCrLf & "If you select 'No' than this transaction will be ignored.", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
 
                             If OptIn = vbYes Then
                                 OperationSuccess = False

@@ -308,7 +308,7 @@ Partial Module tpClockMod
                             Dim Response As Integer = CInt(MsgBox("The User ID associated with the following transaction does not match a profile in ZalvaRex Central." + vbCrLf + vbCrLf + _
                                  "User ID: " + Fields(2) + vbCrLf + "Date/Time:  " + Fields(3) + " " + Fields(4) + vbCrLf + vbCrLf + "Do you want to cancel this operation?" + vbCrLf + vbCrLf + _
                                  "If you select 'Yes' no transactions will be imported or lost.  You can then create a profile in ZalvaRex Central with the above User ID " + _
-                                 "and try importing the transactions again." + vbCrLf + vbCrLf + "If you select 'No' than this transaction will be ignored.", CType(MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, MsgBoxStyle)))
+                                 "and try importing the transactions again." + vbCrLf + vbCrLf + "If you select 'No' than this transaction will be ignored.", CType(MsgBoxStyle.Critical + MsgBoxStyle.YesNo, MsgBoxStyle)))
                             If Response = (CType(MsgBoxResult.Yes, Integer)) Then
                                 ' Returning here skips the Update at the end, so rows already
                                 ' added to dtTrans for this file are not saved.
