@@ -19,6 +19,10 @@ Public Class WizBririnia4NewStationSteps
     ''' The clock's reply file has been read and recorded.
     ''' </summary>
     Dim Done_F As Boolean = False
+    ''' <summary>
+    ''' The stick has been pulled since step 1, so a reply file found now is the clock's.
+    ''' </summary>
+    Dim Removed_F As Boolean = False
     Dim DriveLetter As String = ""
 
     ' Auto play change
@@ -133,6 +137,7 @@ Public Class WizBririnia4NewStationSteps
             ' With step 1 done, an empty drive letter means the stick was pulled to take it to the
             ' clock. Once the reply has been read, removing the stick changes nothing.
             If Done_F = False Then
+                Removed_F = True
                 lblChk2.Visible = True
                 lblStep2Text.Enabled = False
                 lblNo2.Enabled = False
@@ -151,8 +156,8 @@ Public Class WizBririnia4NewStationSteps
         ' --------------------------------------------------
         ' New station file
         ' --------------------------------------------------
-        If Done_F = False Then
-            ' Polled on every tick while the stick is in this PC; any six characters may stand
+        If Done_F = False AndAlso Removed_F Then
+            ' Polled on every tick while the stick is back in this PC; any six characters may stand
             ' between V and A.
             If Dir(DriveLetter + "V******A.TPI") <> "" Then ' Wait for file
                 ' Set before reading, so the reply is processed at most once; tpReadStationFile
