@@ -45,7 +45,7 @@ Public Class DiaExtremeSettings
             ' With an empty location list, setting SelectedIndex to 0 throws, so at least one
             ' location must exist when the record has none.
             cboxLocation.Text = XStn.Location
-            If cboxLocation.Text = "" Then
+            If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
                 cboxLocation.SelectedIndex = 0
             Else
                 cboxLocation.Text = XStn.Location
@@ -69,7 +69,7 @@ Public Class DiaExtremeSettings
             Next
 
             cboxLocation.Text = XStn.Location
-            If cboxLocation.Text = "" Then
+            If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
                 cboxLocation.SelectedIndex = 0
             Else
                 cboxLocation.Text = XStn.Location

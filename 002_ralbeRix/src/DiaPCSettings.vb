@@ -323,7 +323,7 @@ Public Class DiaPCSettings
 
 
                 If cboxLocation.Text = "" Then
-                    cboxLocation.SelectedIndex = 0
+                    If cboxLocation.Items.Count > 0 Then cboxLocation.SelectedIndex = 0
                 Else
                     cboxLocation.Text = PCstn.Location
                 End If
