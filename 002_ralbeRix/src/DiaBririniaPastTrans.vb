@@ -197,5 +197,6 @@ Public Class DiaBririniaPastTrans
 
         DiaUSB = New FrmUSBDrive
         DiaUSB.ShowDialog()
+        DiaUSB.Dispose()
     End Sub
 End Class

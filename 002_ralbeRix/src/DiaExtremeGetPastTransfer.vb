@@ -160,5 +160,6 @@ Public Class DiaExtremeGetPastTransfer
     Private Sub LLInit_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLInit.LinkClicked
         Dim dia As New FrmUSBDrive
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 End Class

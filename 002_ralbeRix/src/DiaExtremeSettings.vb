@@ -118,6 +118,7 @@ Public Class DiaExtremeSettings
             ' recorded.
             FrmMain.tmrUSBScan.Enabled = False
             Dia.ShowDialog()
+            Dia.Dispose()
             tpDriveLetter = ""
             tpUSBDriveRead_F = False
             FrmMain.tmrUSBScan.Enabled = True
@@ -149,6 +150,7 @@ Public Class DiaExtremeSettings
 
             Dim Dia2 As New DiaExtremeUSBTransferSteps
             Dia2.ShowDialog()
+            Dia2.Dispose()
         End If
     End Sub
 End Class

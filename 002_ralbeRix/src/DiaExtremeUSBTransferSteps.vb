@@ -154,5 +154,6 @@ Public Class DiaExtremeUSBTransferSteps
         Dim InitDiag As FrmUSBDrive
         InitDiag = New FrmUSBDrive
         InitDiag.ShowDialog()
+        InitDiag.Dispose()
     End Sub
 End Class

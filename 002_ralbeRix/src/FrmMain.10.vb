@@ -841,6 +841,7 @@ CancelExtremeWizard:
 
         Dim UsbDia As New DiaBririniaUSBTransferSteps
         UsbDia.ShowDialog()
+        UsbDia.Dispose()
 
     End Sub
 
@@ -852,6 +853,7 @@ CancelExtremeWizard:
         If UsbDia.DialogResult = Windows.Forms.DialogResult.OK Then
             Dim UsbDia2 As New DiaBririniaUSBTransferSteps
             UsbDia2.ShowDialog()
+            UsbDia2.Dispose()
             If tpSysInfo.Remote = False Then
                 Call GetClocksfromDatabase()
             Else

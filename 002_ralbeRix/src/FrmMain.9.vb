@@ -741,6 +741,7 @@ Partial Public Class FrmMain
             Dim dlgSteps As New DiaExtremeUSBTransferSteps
 
             dlgSteps.ShowDialog()
+            dlgSteps.Dispose()
 
         End If
 

@@ -467,5 +467,6 @@ Public Class WizBririnia4NewStationSteps
     Private Sub LLInit_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLInit.LinkClicked
         Dim Frm As New FrmUSBDrive
         Frm.ShowDialog()
+        Frm.Dispose()
     End Sub
 End Class

@@ -303,6 +303,7 @@ Public Class WizExtreme3Final
         Dim tpFrm As New FrmUSBDrive
 
         tpFrm.ShowDialog()
+        tpFrm.Dispose()
 
     End Sub
 End Class

@@ -448,6 +448,7 @@ Partial Public Class FrmMain
         If Dialog.DialogResult = DialogResult.OK Then
             Dim Dialog2 As New DiaExtremeUSBTransferSteps
             Dialog2.ShowDialog()
+            Dialog2.Dispose()
         End If
     End Sub
 
@@ -850,6 +851,7 @@ repeat:
     Private Sub mnuInitializeUSB2_Click (sender As Object, e As System.EventArgs) Handles mnuInitializeUSB2.Click
         Dim FrmUSBMenu As New FrmUSBDrive
         FrmUSBMenu.ShowDialog()
+        FrmUSBMenu.Dispose()
 
     End Sub
 
