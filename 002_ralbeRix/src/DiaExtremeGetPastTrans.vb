@@ -1,7 +1,7 @@
 Public Class DiaExtremeGetPastTrans
 
 #Region "Defines"
-    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" (ByVal lpString As String) As UInt32
+    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" Alias "RegisterWindowMessageW" (ByVal lpString As String) As UInt32
 #End Region
 
 #Region "Global Variables"

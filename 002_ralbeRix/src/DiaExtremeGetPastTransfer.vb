@@ -45,7 +45,7 @@ Public Class DiaExtremeGetPastTransfer
         Removed_F = False
     End Sub
 
-    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" _
+    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" Alias "RegisterWindowMessageW" _
     (ByVal lpString As String) As UInt32
 
 

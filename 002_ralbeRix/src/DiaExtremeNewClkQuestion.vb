@@ -1,5 +1,5 @@
 Public Class DiaExtremeNewClkQuestion
-Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" (ByVal lpString As String) As UInteger
+Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" Alias "RegisterWindowMessageW" (ByVal lpString As String) As UInteger
 
 Private g_QueryCanceLAutoPlay As UInteger = 0
 

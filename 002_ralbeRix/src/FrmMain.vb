@@ -41,7 +41,7 @@ Partial Public Class FrmMain
     ''' process that registers the same string gets the same id for the session, which is what lets
     ''' this form recognise a message sent by another process.
     ''' </summary>
-    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" (ByVal lpString As String) As UInt32
+    Private Declare Unicode Function RegisterWindowMessage Lib "user32.dll" Alias "RegisterWindowMessageW" (ByVal lpString As String) As UInt32
     ''' <summary>
     ''' The result can be IntPtr.Zero while focus is changing or when no window is active. Compare
     ''' it with this form's Handle rather than treating a zero result as this form.
