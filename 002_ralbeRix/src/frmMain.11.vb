@@ -41,6 +41,7 @@ Partial Public Class FrmMain
                            "Check to make sure that ZalvaRex Service is installed on this computer.", vbOKOnly + vbExclamation)
                 End Try
             End If
+            If P IsNot Nothing Then P.Dispose()
         Catch
         End Try
 
@@ -583,6 +584,7 @@ Partial Public Class FrmMain
             keyTPRegistry = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(strkeyTPRegistry, True)
             ' The path is saved before the clocks are reloaded from the new location.
             keyTPRegistry.SetValue("CloudPath", tpCloudPath.Root)
+            keyTPRegistry.Close()
             UpdateNetworkWithCloudiPhones()
             UpdateNetworkWithCloudaPhones()
             UpdateNetworkWithCloudExtremes()
@@ -704,6 +706,7 @@ repeat:
                 Dim strkeyTPRegistry As String = "Software\ZalvaRex Corporation\Time and Attendance IV\Cloud\"
                 keyTPRegistry = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(strkeyTPRegistry, True)
                 keyTPRegistry.SetValue("CloudPath", tpCloudPath.Root)
+                keyTPRegistry.Close()
                 fswDropBox.Path = tpCloudPath.Root
             End If
             If tpSysInfo.Remote Then
