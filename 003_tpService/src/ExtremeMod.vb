@@ -146,6 +146,8 @@ Module ExtremeMod
                                 If IsDate(tDate) Then
                                     tDate = tpAdjustforDayLightSavings(tDate, 1)
                                     dateTP = tDate
+                                Else
+                                    ErrFound = True
                                 End If
                                 ad = dateTP
                                 .Item("TransDate") = ad
@@ -176,9 +178,9 @@ Module ExtremeMod
                             If Not ErrFound Then
                                 .Item("TransType") = TPTransTypeValue.Extreme
                                 .Item("StationName") = XStn.Name
-                                ' XStn.Location must not be Nothing, since Trim is called on it. A
-                                ' blank location falls back to the profile's own location.
-                                If XStn.Location.Trim() = "" Then
+                                ' A blank or missing location falls back to the profile's own
+                                ' location.
+                                If XStn.Location Is Nothing OrElse XStn.Location.Trim() = "" Then
                                     oLoc = ""
                                     .Item("ptrLocation") = R.Item("ptrLocation")
                                 Else
