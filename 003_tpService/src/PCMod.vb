@@ -39,8 +39,7 @@ Module PCMod
     ''' <summary>
     ''' Imports one punch file from a PC clock folder and returns False when anything inside the Try
     ''' fails. If that happens before the Update below, no punch is saved and the file stays in the
-    ''' folder for the next pass. GetData runs before the Try, so its errors go to the caller
-    ''' instead.
+    ''' folder for the next pass.
     ''' </summary>
     Public Function RecordPCTransactionsFromCloud(ByVal F As String, ByVal PCstn As PCStnRec) As Boolean
         'Given a transaction file received as a message, add it to the database
@@ -80,13 +79,13 @@ Module PCMod
 
         invalidUserID = False
 
+        Try
+
         daTrans.Connection.ConnectionString = My.Settings.tpDataConnectionString
 
         dtTrans = daTrans.GetData
 
         daP.Connection.ConnectionString = My.Settings.tpDataConnectionString
-
-        Try
 
             ' -1 marks an employee with no punch in this file; only the other slots are
             ' recalculated.
