@@ -2523,12 +2523,13 @@ nogood:
         Try
             s = ""
             If File.Exists(FN) Then
-                Dim fs As FileStream = File.Open(FN, FileMode.Open)
+                Using fs As FileStream = File.Open(FN, FileMode.Open)
                 Dim zipStream As New GZipStream(fs, CompressionMode.Decompress)
                 Dim reader As New StreamReader(zipStream)
                 s = reader.ReadToEnd
                 tpReadSecureFile = s.Split(vbCr)
                 reader.Close()
+                End Using
             End If
         Catch
             tpReadSecureFile = Nothing
