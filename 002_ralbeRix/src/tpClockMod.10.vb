@@ -199,10 +199,10 @@ Partial Module tpClockMod
         NameStr = ""
         iButtonField = ""
 
-        ' Runs to one before the upper bound, so the last piece after the final line break is
-        ' skipped. A row whose second column is not numeric ends the whole read at once and
-        ' returns True.
-        For I = 0 To CR.GetUpperBound(0) - 1
+        ' Runs to the last piece, so a last line with no line break after it is read. A row whose
+        ' second column is missing or not numeric, such as the empty piece after a final line
+        ' break, ends the whole read at once and returns True.
+        For I = 0 To CR.GetUpperBound(0)
 
             SetupStr = CR(I)
             SetupStr = Trim_CRLF(SetupStr)
