@@ -564,9 +564,9 @@ Partial Module tpClockMod
             Directory.CreateDirectory(strPath)
         End If
 
-        ' The prefix is added back for the file text unless the number contains "2835". For
+        ' The prefix is added back for the file text unless the number contains "2835-". For
         ' example, "12345" is written as "2830-12345", while "2835-12345" is written unchanged.
-        If Not SN.Contains("2835") Then
+        If Not SN.Contains("2835-") Then
             SN = "2830-" & SN
         End If
 
