@@ -6,6 +6,9 @@ Public Class WizExtreme3Final
     Dim DriveLetter As String = ""
     Dim Complete_F As Boolean = False
     Dim Done_F As Boolean = False
+    ' The stick has been pulled since the setup file was written, so a reply file found now is
+    ' the clock's.
+    Dim Removed_F As Boolean = False
 
     Dim g_QueryCanceLAutoPlay As UInteger = 0
 
@@ -130,6 +133,7 @@ Public Class WizExtreme3Final
 
             If DriveLetter = "" Then
                 If Done_F = False Then
+                    Removed_F = True
                     lblChk2.Visible = True
                     lblStep2Text.Enabled = False : lblNo2.Enabled = False
                     lblStep2Bullet1.Enabled = True
@@ -142,7 +146,7 @@ Public Class WizExtreme3Final
 
                 End If
             Else
-                If Done_F = False Then
+                If Done_F = False AndAlso Removed_F Then
                     ' Dir returns only the file name, so the drive root is added in front. The TPI
                     ' pattern is tried before the XBS one.
                     tpFileName = Dir(DriveLetter & "X*****AA.TPI") 'Make sure we get the right file
