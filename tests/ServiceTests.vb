@@ -245,6 +245,22 @@ Public Class ServiceTests
         Assert.Equal(600, CInt(last("DailyTotal")))
     End Sub
 
+    ' A day that crosses both weekly limits keeps its regular time up to the first one.
+    <Fact>
+    Public Sub WeeklyOvertimeOfADayPastBothLimits()
+        Use(root)
+        Sql(root & "tpData.mdb", "UPDATE tblOvertime SET Rate1WeekEnable = 1, Rate1WeekHours = 1000, Rate2WeekEnable = 1, Rate2WeekHours = 1500")
+        Punch(root, 1, Today.AddHours(8))
+        Punch(root, 0, Today.AddHours(18))
+        Punch(root, 1, Today.AddDays(1).AddHours(6))
+        Punch(root, 0, Today.AddDays(1).AddHours(22))
+
+        Dim tot As DataRow = Totals(root)
+        Assert.Equal(1000, CInt(tot("RegularTotal")))
+        Assert.Equal(500, CInt(tot("OT1")))
+        Assert.Equal(60, CInt(tot("OT2")))
+    End Sub
+
     <Fact>
     Public Sub HolidayAndSaturdayRates()
         Use(root)
