@@ -443,6 +443,19 @@ Public Class ImportTests
         Assert.Contains("Door", Enumerable.Range(0, 40).Select(Function(i) Main.Controls.Find("lblStn" & i, True)(0).Text)) ' earlier tests' phones hold slots too
     End Sub
 
+    ' The new-clock wizard closed by its close box picks no clock kind, so no other wizard opens.
+    <Fact>
+    Public Sub NewClockWizardClosedOpensNoOtherWizard()
+        Dim closed As New List(Of String)
+        Fill = Function(form)
+                   closed.Add(form.Name)
+                   form.Close()
+                   Return True
+               End Function
+        Answering(Sub() Click("mnuClockWizard_Click"))
+        Assert.Equal({"WizWhichClocks"}, closed)
+    End Sub
+
     ' New clock wizard, Bririnia over the network: the search finds the clock, SET ALL stores it and
     ' the next page sets its date and time, each through a command file that the test answers as
     ' the service does. The date and time page hears its answer (no time-out).
