@@ -1,5 +1,5 @@
 -- tpNetwork.mdb: the time clock stations, as an SQLite database. This is the template at database
--- version 4.0: UpdatetpNetworkDatabase (tpClockMod.4.vb) brings it to the current version on the
+-- version 4.0: UpdatetpNetworkDatabase (tpClockMod.NetworkDatabase.vb) brings it to the current version on the
 -- program's first start, creating tbl4520, tblPhone and tblTap and adding the newer columns.
 -- A Yes/No column holds False where no value or Null is given, as in Jet. The one data row is the
 -- version in tblSys.
