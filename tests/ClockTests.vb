@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ' The service program runs as its own process (started under the service-manager stand-in, with
-' the registry values 001 writes and databases made from the schema scripts); the 4520 clock
+' the registry values tpServiceControl writes and databases made from the schema scripts); the 4520 clock
 ' stand-in runs in this process as its peer on 127.0.0.1.
 Public Class ClockService
     Implements IDisposable
@@ -30,7 +30,7 @@ Public Class ClockService
 
     Public Sub New()
         Dim bin As String = Path.Combine(Root, "bin")
-        Dim built As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "003_tpService", "src", "bin", "Debug", "net48"))
+        Dim built As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "tpService", "src", "bin", "Debug", "net48"))
         For Each f As String In Directory.GetFiles(built, "*", SearchOption.AllDirectories)
             Dim t As String = Path.Combine(bin, f.Substring(built.Length + 1))
             Directory.CreateDirectory(Path.GetDirectoryName(t))

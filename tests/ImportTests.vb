@@ -3,7 +3,7 @@ Imports Xunit
 Imports ralbeRix
 Imports ralbeRix.tpClockMod
 
-' Importing punches into tblTransactions through 002's own readers, on a temporary copy of the
+' Importing punches into tblTransactions through ralbeRix's own readers, on a temporary copy of the
 ' databases: one company (rounding to the nearest 15 minutes), one shift (08:00-17:00, lunch
 ' 12:00-12:30, every day; a clock-in up to 10 minutes early snaps to the start, one more than 5
 ' minutes late is late) and one profile (UserID 7, iButton 0000001A2B3C, snap-to on).
@@ -25,8 +25,8 @@ Public Class ImportTests
         Directory.CreateDirectory(Root)
         Data = Root & "tpData.mdb"
         Dim repo As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(ImportTests).Assembly.CodeBase).LocalPath), "../../../.."))
-        Sql(Data, File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpData.sql")))
-        Sql(Root & "tpNetwork.mdb", File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpNetwork.sql")))
+        Sql(Data, File.ReadAllText(Path.Combine(repo, "ralbeRix/Database/tpData.sql")))
+        Sql(Root & "tpNetwork.mdb", File.ReadAllText(Path.Combine(repo, "ralbeRix/Database/tpNetwork.sql")))
         Sql(Data, "INSERT INTO tblCompany (idxCompany, NameCompany, PayCycle, WeekDefinition, TimePeriod, RoundingType, RoundingMinutes) VALUES (1, 'Co', 'Weekly', 0, '1899-12-30 00:00:00', 1, 15);" &
             "INSERT INTO tblOvertime (idxOvertime, NameOvertime) VALUES (1, 'None');" &
             "INSERT INTO tblPayType (idxPayType, NamePayType, Hourly, ptrOvertime) VALUES (1, 'Hourly', 1, 1);" &

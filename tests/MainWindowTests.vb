@@ -34,9 +34,9 @@ Public Class MainWindowStart
         Environment.CurrentDirectory = Root
         Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Root & "svc") ' no service installed
         Dim repo As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(MainWindowTests).Assembly.CodeBase).LocalPath), "../../../.."))
-        Sql("tpData.mdb", File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpData.sql")))
+        Sql("tpData.mdb", File.ReadAllText(Path.Combine(repo, "ralbeRix/Database/tpData.sql")))
         ' the shipped template, as UpdatetpNetworkDatabase copies it beside tpData.mdb
-        Sql("tpNetwork.mdb", File.ReadAllText(Path.Combine(repo, "002_ralbeRix/Database/tpNetwork.sql")))
+        Sql("tpNetwork.mdb", File.ReadAllText(Path.Combine(repo, "ralbeRix/Database/tpNetwork.sql")))
         ' where the first start's DataLocationOptions and DiaRemoteQuestion leave the choices
         SetReg("DataPath", "0", Data)
         SetReg("Remote", "Remote", "False")

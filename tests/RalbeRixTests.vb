@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class RalbeRixTests
 
-    ' 002's connection check hands the service a command file that 003's command watcher takes:
+    ' ralbeRix's connection check hands the service a command file that tpService's command watcher takes:
     ' named "Command" & a numeric ID & ".txt", a tab-separated line with the action first.
     <Fact>
     Public Sub ConnectionCheckWritesCommandFileForService()

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Xunit
 
-' 001 ends its process on start (End), so each job runs the program itself, with the user's and
+' tpServiceControl ends its process on start (End), so each job runs the program itself, with the user's and
 ' the machine's registry (Mono keeps them under HOME and MONO_REGISTRY_PATH) in a temp folder.
 Public Class ServiceControlTests
 

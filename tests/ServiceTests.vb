@@ -3,14 +3,14 @@ Imports System.IO.Compression
 Imports Xunit
 Imports tpService
 
-' 003_tpService: the service started under the service-manager stand-in, a clock punch, cloud-folder
-' collection and the pay calculation, each on databases made from 002's schema scripts in a temp
+' tpService: the service started under the service-manager stand-in, a clock punch, cloud-folder
+' collection and the pay calculation, each on databases made from ralbeRix's schema scripts in a temp
 ' folder.
 Public Class ServiceTests
     Implements IDisposable
 
     Const Key As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
-    Shared ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "003_tpService", "src", "bin", "Debug", "net48"))
+    Shared ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "tpService", "src", "bin", "Debug", "net48"))
     Shared ReadOnly Today As Date = Date.Today
     Private ReadOnly root As String = NewData()
 
@@ -19,7 +19,7 @@ Public Class ServiceTests
     End Sub
 
     ' A folder with tpData.mdb and tpNetwork.mdb (the build's templates, tpNetwork brought to the
-    ' current version by 002 as on its first start), the cloud folders, and one hourly employee:
+    ' current version by ralbeRix as on its first start), the cloud folders, and one hourly employee:
     ' UserID 7, iButton 0000000A1B2C, shift 08:00-17:00 (snap-in 15 min after, late after 5 min),
     ' exact 15-minute rounding, a weekly pay period that starts today.
     Private Shared Function NewData() As String
@@ -111,7 +111,7 @@ Public Class ServiceTests
     End Sub
 
     ' Registers the service's program and starts it under the service-manager stand-in, with the
-    ' values that 001 writes in a registry of its own (Mono's values.xml) and no display, as a service
+    ' values that tpServiceControl writes in a registry of its own (Mono's values.xml) and no display, as a service
     ' has none; runs the job, then stops the service with command 199 if the job has not.
     Private Shared Sub WithService(ByVal root As String, ByVal autoCollect As Boolean, ByVal job As Action(Of Object, Func(Of String)))
         Dim key As String = root & "reg/LocalMachine/software/zalvarex corporation/time and attendance iv"

@@ -3,13 +3,13 @@ Imports Xunit
 Imports ralbeRix
 Imports ralbeRix.tpClockMod
 
-' 002's station settings, network functions, service, system settings and PC licence, each opened
+' ralbeRix's station settings, network functions, service, system settings and PC licence, each opened
 ' as the main window's handlers open them, on databases and a cloud folder made in a temp folder.
 Public Class SettingsTests
     Implements IDisposable
 
     Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "Settings" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "002_ralbeRix", "src", "bin", "Debug", "net48"))
+    Private ReadOnly Bin As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "ralbeRix", "src", "bin", "Debug", "net48"))
     ' The texts of the message boxes the code showed; each is answered with its default button.
     Private ReadOnly Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50, .Enabled = True}
@@ -216,7 +216,7 @@ Public Class SettingsTests
     End Sub
 
     ' Job 4: the status poll reads the service manager's state; auto-collect on and off sends 128
-    ' and 129 to the running service and keeps the choice where 001 copies it from; the log shows
+    ' and 129 to the running service and keeps the choice where tpServiceControl copies it from; the log shows
     ' the service's log file and Clear empties it.
     <Fact>
     Public Sub ServicePollAutoCollectAndLog()
@@ -402,7 +402,7 @@ Public Class SettingsTests
         Assert.Empty(Messages)
     End Sub
     ' Job 2: a network function hands the service a command file named by the clock's serial and
-    ' waits for the answer file; here the test plays the service's part (003 takes
+    ' waits for the answer file; here the test plays the service's part (tpService takes
     ' Command<serial>.txt and answers in <serial>Response.txt). On SUCCESS the new name is stored.
     <Fact>
     Public Sub NetworkSetNameSendsTheCommandAndStoresTheNameOnSuccess()

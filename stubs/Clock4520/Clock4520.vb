@@ -1,6 +1,6 @@
 ' Stand-in for the 4520 network clock (a device that can't be had here). It listens on this
 ' machine for the service's discovery (UDP 30303) and commands (UDP 30304), answers them in the
-' formats that 003's BririniaMod reads and writes, keeps its own users and punches in memory, and
+' formats that tpService's BririniaMod reads and writes, keeps its own users and punches in memory, and
 ' sends punches and queries (70:-75:) as a clock does, from lines typed on stdin:
 '   punch <status 0-3> <user id> [yyyy-MM-dd HH:mm]    hours <user id>    settings
 '   ibutton <user id> <16 hex digits>    trans    users    quit

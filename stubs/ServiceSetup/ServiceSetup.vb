@@ -1,4 +1,4 @@
-' Stand-in for the service's setup program "ZalvaRex Service Setup.exe", which 002 runs from
+' Stand-in for the service's setup program "ZalvaRex Service Setup.exe", which ralbeRix runs from
 ' "<its folder>\ZalvaRex Service Installation\" with no arguments. It registers the service's
 ' program with the service-manager stand-in (stubs/ServiceProcess, state folder
 ' $SERVICEPROCESS_STATE) under the service name "ZalvaRex Service": the program named by the

@@ -1,5 +1,5 @@
-' Stand-in for the update programs "ZalvaRexServiceUpdater.exe" (run by 004 beside the service's
-' program) and "tpUpdateChecker.exe" (run by 002 from the folder above its own). Both builds
+' Stand-in for the update programs "ZalvaRexServiceUpdater.exe" (run by PriveVio beside the service's
+' program) and "tpUpdateChecker.exe" (run by ralbeRix from the folder above its own). Both builds
 ' read two appSettings from their .exe.config:
 '   Program      the installed program, a file name looked for beside the updater or below it
 '   UpdateFolder the local update folder holding the newer copy under the same file name

@@ -495,7 +495,7 @@ Module tpCloudWizardMod
     End Function
 
     ''' <summary>
-    ''' Writes where tpGetServiceAutoCloudCollect, 001 and the service read it, creating the key first if needed.
+    ''' Writes where tpGetServiceAutoCloudCollect, tpServiceControl and the service read it, creating the key first if needed.
     ''' </summary>
     Public Sub tpSetServiceAutoCloudCollect(ByVal V As Boolean)
 

@@ -1,8 +1,8 @@
-' Module TPUtilityMod: the members that 002 calls through TPUtilityMod, or unqualified, and that no file
-' of the first commit holds. Those that 003_tpService holds under the same name are written here from
-' 003's code (BririniaMod: the enums and records, TPOnTime, TPRound, TPGENPRIMARYKEY,
+' Module TPUtilityMod: the members that ralbeRix calls through TPUtilityMod, or unqualified, and that no file
+' of the first commit holds. Those that tpService holds under the same name are written here from
+' tpService's code (BririniaMod: the enums and records, TPOnTime, TPRound, TPGENPRIMARYKEY,
 ' TPResolveSnapTo2, TPResolveOnTime2, TPDateBetween, TPChangeDatabaseDataSource; ExtremeMod:
-' Trim_CRLF); the others are written from their callers in 002.
+' Trim_CRLF); the others are written from their callers in ralbeRix.
 Module TPUtilityMod
     Structure tpRemoteUser_Rec
         Dim Status As Integer
@@ -64,7 +64,7 @@ Module TPUtilityMod
         TP_In = TPStatus.ClockIn
     End Enum
     ' Transaction types of the USB transaction files: event punches come from the keypad, demand
-    ' punches from an iButton (as 003 sets them for the same clock's network punches).
+    ' punches from an iButton (as tpService sets them for the same clock's network punches).
     ' ProfileType of a profile that FrmProfile adds.
     Enum KntProfileType
         Member = 0
@@ -611,7 +611,7 @@ Module TPUtilityMod
 
     ''' <summary>
     ''' Writes a command for the service: file "Command" &amp; SN &amp; ".txt" in the command folder, one
-    ''' line of tab-separated fields, the action first (read by 003's fswCommand_Changed).
+    ''' line of tab-separated fields, the action first (read by tpService's fswCommand_Changed).
     ''' </summary>
     Function tpWriteNetCommandFile(ByVal SN As String, ByVal Command As String) As Boolean
         Try
@@ -676,7 +676,7 @@ Module TPUtilityMod
 
     ''' <summary>
     ''' One employee line of a clock's setup file: ID enabled (1/0), user ID, iButton (16 digits) and
-    ''' the quoted name, as 003 sends users to the clock and tpReadBririniaSetupFile reads them back.
+    ''' the quoted name, as tpService sends users to the clock and tpReadBririniaSetupFile reads them back.
     ''' </summary>
     Function tpEmployeeSetupLine(ByVal IDEnable As Boolean, ByVal UID As Integer, ByVal IB As String, ByVal Name As String) As String
         If IB Is Nothing OrElse IB.Length <> 16 Then IB = "0000000000000000"

@@ -101,7 +101,7 @@ Public Class tpService
     Friend WithEvents tmrAckTimeOut As New System.Timers.Timer(9000)
 
     ''' <summary>
-    ''' Reads the paths and flags that 001 copies to HKLM, points the databases at the data folder,
+    ''' Reads the paths and flags that tpServiceControl copies to HKLM, points the databases at the data folder,
     ''' loads the stations, opens the UDP clients and starts the server thread, the timers, the
     ''' command-file watcher and, on a local install, cloud collection.
     ''' </summary>
