@@ -76,11 +76,6 @@ Public Class WizBririnia4NewStationSteps
     ' Purpose	        :   Display wizard steps
     '                       Read driver status.  If the bririnia clock is drive is present create the 
     '                       station file if it exists.
-    '
-    ' Change log        :	Date      Description
-    '                   :   06/10/07  Corrected bug 247.
-    '                       05/06/08  Corrected bug 525  
-    '                       10/04/10  Corrected bug 798
     ' --------------------------------------------------------------------------------------------------------
     Private Sub tmrDrive_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrDrive.Tick
         Dim Line As String
