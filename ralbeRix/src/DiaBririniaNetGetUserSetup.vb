@@ -88,10 +88,10 @@ TRY_AGAIN:
 
                     'Does not get here unless the timer expires
                     pBar.Visible = False
-                    Dim tpIdiot As Integer = MsgBox("The Bririnia Service didn't respond.  The service is not running, this particular clock is not connected or there was a communication.  " & vbCrLf & vbCrLf & _
+                    Dim tpAnswer As Integer = MsgBox("The Bririnia Service didn't respond.  The service is not running, this particular clock is not connected or there was a communication.  " & vbCrLf & vbCrLf & _
                                                     "Do you want to try again?", _
                                                     MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                    If tpIdiot = vbYes Then
+                    If tpAnswer = vbYes Then
                         GoTo TRY_AGAIN
                     End If
                     Me.Close()
@@ -102,7 +102,6 @@ TRY_AGAIN:
 
                     If tpExtractResponse(tpFileName, "GET NUMBER OF USERS", tpMsg) Then
 
-                        tpMsg = tpMsg
                         ' Strips the label and status words so only the count remains: "Number of
                         ' Users: 25 SUCCESS" leaves " 25 ", which IsNumeric and Val both accept.
                         tpMsg = tpMsg.Replace("Number of Users:", "")
@@ -126,10 +125,10 @@ TRY_AGAIN:
 
                         pBar.Visible = False
 
-                        Dim tpIdiot As Integer = MsgBox("The Bririnia Service didn't respond.  The service is not running, this particular clock is not connected or there was a communication.  " & vbCrLf & vbCrLf & _
+                        Dim tpAnswer As Integer = MsgBox("The Bririnia Service didn't respond.  The service is not running, this particular clock is not connected or there was a communication.  " & vbCrLf & vbCrLf & _
                                                         "Do you want to try again?", _
                                                         MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                        If tpIdiot = vbYes Then
+                        If tpAnswer = vbYes Then
                             GoTo TRY_AGAIN
                         Else
                             Me.Close()
@@ -181,10 +180,10 @@ TRY_AGAIN:
                     pBar.Visible = False
                     lblProgress.Text = "Updating was unsuccessful!"
                     lblProgress.ForeColor = Color.Red
-                    Dim tpIdiot As Integer = MsgBox("Communication failed with the Bririnia Clock!  Updating user iButtons was not completed." & vbCrLf & vbCrLf & _
+                    Dim tpAnswer As Integer = MsgBox("Communication failed with the Bririnia Clock!  Updating user iButtons was not completed." & vbCrLf & vbCrLf & _
                                                     "Do you want to try again?", _
                                                     MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
-                    If tpIdiot = vbYes Then
+                    If tpAnswer = vbYes Then
                         ' A retry starts again from GET NUMBER OF USERS through the startup timer.
                         tmrStartup.Enabled = True
                         Exit Sub

@@ -733,11 +733,11 @@ Partial Public Class FrmMain
 
 
     Private Sub cmnuSetDateTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuSetDateTime.Click
-        Dim dlgBob As New DiaExtremeSetDateAndTime
+        Dim dlgSetDateTime As New DiaExtremeSetDateAndTime
 
-        dlgBob.ShowDialog()
+        dlgSetDateTime.ShowDialog()
 
-        If dlgBob.DialogResult = Windows.Forms.DialogResult.OK Then
+        If dlgSetDateTime.DialogResult = Windows.Forms.DialogResult.OK Then
             Dim dlgSteps As New DiaExtremeUSBTransferSteps
 
             dlgSteps.ShowDialog()

@@ -24,9 +24,9 @@ Partial Public Class FrmMain
 
         Select Case ClockStns(ClkIndex).Type
             Case "iPhone"
-                Dim [Cstr] As String = tpCloudPath.iPhonePath + "\iP" + ClockStns(ClkIndex).Number
+                Dim PhoneFolder As String = tpCloudPath.iPhonePath + "\iP" + ClockStns(ClkIndex).Number
 
-                Dirs = If(Directory.Exists([Cstr]), Directory.GetDirectories([Cstr]), New String() {})
+                Dirs = If(Directory.Exists(PhoneFolder), Directory.GetDirectories(PhoneFolder), New String() {})
 
                 Dim Files() As String
 
@@ -63,9 +63,9 @@ Partial Public Class FrmMain
                 UpdateNetworkWithCloudiPhones()
 
             Case "Android"
-                Dim [CStr] As String = tpCloudPath.aPhonePath + "\aP" + ClockStns(ClkIndex).Number
-                Dim iPath As String = [CStr]
-                Dirs = If(Directory.Exists([CStr]), Directory.GetFiles([CStr]), New String() {})
+                Dim PhoneFolder As String = tpCloudPath.aPhonePath + "\aP" + ClockStns(ClkIndex).Number
+                Dim iPath As String = PhoneFolder
+                Dirs = If(Directory.Exists(PhoneFolder), Directory.GetFiles(PhoneFolder), New String() {})
 
                 Dim Fn As String
 
@@ -151,9 +151,9 @@ Partial Public Class FrmMain
             Case "XBlue Android"
 
 
-                Dim [CStr] As String = tpCloudPath.aXPhonePath + "\aP" + ClockStns(ClkIndex).Number
+                Dim PhoneFolder As String = tpCloudPath.aXPhonePath + "\aP" + ClockStns(ClkIndex).Number
 
-                Dirs = If(Directory.Exists([CStr]), Directory.GetDirectories([CStr]), New String() {})
+                Dirs = If(Directory.Exists(PhoneFolder), Directory.GetDirectories(PhoneFolder), New String() {})
 
                 Dim Files() As String
 
@@ -197,9 +197,9 @@ Partial Public Class FrmMain
                 UpdateNetworkWithCloudaXPhones()
 
             Case "XBlue iPhone"
-                Dim [Cstr] As String = tpCloudPath.iXPhonePath + "\iP" + ClockStns(ClkIndex).Number
+                Dim PhoneFolder As String = tpCloudPath.iXPhonePath + "\iP" + ClockStns(ClkIndex).Number
 
-                Dirs = If(Directory.Exists([Cstr]), Directory.GetDirectories([Cstr]), New String() {})
+                Dirs = If(Directory.Exists(PhoneFolder), Directory.GetDirectories(PhoneFolder), New String() {})
 
                 Dim Files() As String
 

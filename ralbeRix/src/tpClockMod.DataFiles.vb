@@ -628,20 +628,20 @@ NxtFile:
     ' returns array of strings from secure file
     ' Version 3003
     Public Function tpReadSecureFile(ByVal FN As String) As String()
-        Dim [CStr] As String
+        Dim FileText As String
 
         tpReadSecureFile = Nothing
         Try
-            [CStr] = ""
+            FileText = ""
             If File.Exists(FN) Then
                 Using FS As FileStream = File.Open(FN, FileMode.Open)
                 Using CS As New GZipStream(FS, CompressionMode.Decompress)
                 Using SR As New StreamReader(CS)
-                [CStr] = SR.ReadToEnd
+                FileText = SR.ReadToEnd
                 ' This splits on Cr only, so every line after the first keeps its leading Lf.
                 ' Nothing is returned when the file is missing or cannot be read or decompressed,
                 ' and callers must allow for that.
-                tpReadSecureFile = [CStr].Split(ControlChars.Cr)
+                tpReadSecureFile = FileText.Split(ControlChars.Cr)
                 SR.Close()
                 End Using
                 End Using
