@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' The parts of the generated alvovexNetwork DataSet that its slices (alvovexNetwork.Designer.vb and
-' alvovexNetwork.2-9.Designer.vb) lack: the event handler delegates, the end of tblBioDataTable, the
+' the alvovexNetwork.Tables*, TableTapAndRow2634 and Rows2634To2700 pieces) lack: the event handler delegates, the end of tblBioDataTable, the
 ' whole tblComputerDataTable, the start of tblPhoneDataTable, the EnableLocation column of tbl2830
 ' and tbl4520 (added by UpdatetpNetworkDatabase), the Row classes and the RowChangeEvent classes.
 Partial Public Class alvovexNetwork
