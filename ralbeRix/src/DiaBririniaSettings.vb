@@ -91,8 +91,7 @@ Public Class DiaBririniaSettings
         End If
 
         cboxLocation.Text = VStn.Location
-        ' With no saved location the first entry is chosen, which needs at least one location in
-        ' the list.
+        ' With no saved location the first entry is chosen, if the list has one.
         If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
             cboxLocation.SelectedIndex = 0
         Else

@@ -42,8 +42,7 @@ Public Class DiaExtremeSettings
                 cboxLocation.Items.Add(dt.Rows(i).Item("NameLocation"))
             Next
 
-            ' With an empty location list, setting SelectedIndex to 0 throws, so at least one
-            ' location must exist when the record has none.
+            ' With no saved location the first entry is chosen, if the list has one.
             cboxLocation.Text = XStn.Location
             If cboxLocation.Text = "" AndAlso cboxLocation.Items.Count > 0 Then
                 cboxLocation.SelectedIndex = 0
