@@ -476,12 +476,13 @@ Module BririniaMod
         Dim s As String = Nothing
         Dim NewDataFlag As Boolean = False
         Dim ClockReading As String = ""
+        Dim EP As New IPEndPoint(System.Net.IPAddress.Any, 0)
 
-        Try
-            Do While KeepRunning
-                r = BririniaUDP.UDPClient.Receive(BririniaUDP.EP)
+        Do While KeepRunning
+            Try
+                r = BririniaUDP.UDPClient.Receive(EP)
                 s = Encoding.UTF8.GetString(r)
-                DetermineConnection(BririniaUDP.EP.Address.ToString)
+                DetermineConnection(EP.Address.ToString)
                 Cmd = s.Substring(0, 3)
                 Select Case Cmd
                     Case "70:"
@@ -567,7 +568,7 @@ Module BririniaMod
                                     End If
                                     ClockStr = "40:" & ClockStr
                                     Pbyte = Encoding.ASCII.GetBytes(ClockStr)
-                                    BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, BririniaUDP.EP)
+                                    BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, EP)
                                     RecStr = ClockStr
                                 End If
                             End If
@@ -576,14 +577,14 @@ Module BririniaMod
                         If tpRemote_F Then
                             If RecordBririniaTransToCloud(s) Then
                                 Pbyte = Encoding.ASCII.GetBytes("41:")
-                                BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, BririniaUDP.EP)
+                                BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, EP)
                                 Ack71_F = True
                                 AckStr &= "71:" & "+"
                             End If
                         Else
                             If RecordBririniaTransaction(s) Then
                                 Pbyte = Encoding.ASCII.GetBytes("41:")
-                                BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, BririniaUDP.EP)
+                                BririniaUDP.UDPClient.Send(Pbyte, Pbyte.Length, EP)
                                 Ack71_F = True
                                 AckStr &= "71:" & "+"
                             End If
@@ -644,7 +645,7 @@ Module BririniaMod
                                 Dim Tempstr As String
                                 Tempstr = "72:"
                                 Dim Gstr As Byte() = Encoding.ASCII.GetBytes(Tempstr)
-                                BririniaUDP.UDPClient.Send(Gstr, Gstr.Length, BririniaUDP.EP)
+                                BririniaUDP.UDPClient.Send(Gstr, Gstr.Length, EP)
                             Catch ex As Exception
                                 WritetpActivityFile("ServerThread: " & ex.Message, True)
                             End Try
@@ -655,11 +656,10 @@ Module BririniaMod
                     Case "99:"
                 End Select
 
-            Loop
-
-        Catch ex As Exception
-            WritetpActivityFile("ServerThread: " & ex.Message, True)
-        End Try
+            Catch ex As Exception
+                WritetpActivityFile("ServerThread: " & ex.Message, True)
+            End Try
+        Loop
     End Sub
 
     Function SetBririniaInfo(ByVal V() As String) As Boolean

@@ -208,8 +208,10 @@ Public Class tpService
         Try
 
             If thdUDPServer.isAlive = True Then
-                ' Closing both clients before Abort releases any blocking receive in the server
-                ' thread. The empty Catch also covers a thread that was never started.
+                ' KeepRunning False ends the server thread's loop, and closing both clients before
+                ' Abort releases its blocking receive. The empty Catch also covers a thread that
+                ' was never started.
+                KeepRunning = False
                 BririniaUDP.UDPClient.Close()
                 GlobalUDP.UDPClient.Close()
                 thdUDPServer.abort()
