@@ -297,6 +297,23 @@ Public Class ClockMessageTests
         Assert.Equal("0", S.Sql("tpData.mdb", "SELECT COUNT(*) FROM tblTransactions WHERE TransDate LIKE '" & S.Today & " 10:00%';"))
     End Sub
 
+    ' A packet too short to read is passed over; a punch that cannot be saved stays on the clock,
+    ' which sends it again.
+    <Fact>
+    Public Sub BadPacketIsPassedOverAndAnUnsavedPunchIsNotAcknowledged()
+        Dim n As Integer = S.Received("41:")
+        C.Send("7")
+        S.Sql("tpData.mdb", "ALTER TABLE tblTransactions RENAME TO tblTransactionsGone;")
+        Dim p As String = C.Punch("1", "9", S.Today & " 11:00")
+        Dim answered As Boolean = ClockService.WaitFor(Function() S.Received("41:") > n, 3)
+        S.Sql("tpData.mdb", "ALTER TABLE tblTransactionsGone RENAME TO tblTransactions;")
+        Assert.False(answered)
+        Assert.Contains(p, C.Punches)
+        C.Send(p)
+        Assert.True(Acked(n + 1))
+        Assert.Equal("1", S.Sql("tpData.mdb", "SELECT COUNT(*) FROM tblTransactions WHERE ptrProfile = 101 AND TransDate LIKE '" & S.Today & " 11:00%';"))
+    End Sub
+
     <Fact>
     Public Sub BlankIButtonLeavesTheStoredOne()
         S.Sql("tpData.mdb", "UPDATE tblProfile SET iButtonCS = '11', iButton = '222222222222', iButtonFamily = '33' WHERE UserID = 7;")

@@ -865,9 +865,8 @@ Module BririniaMod
             If Directory.Exists(BririniaFileName) Then
                 BririniaFileName = Path.Combine(BririniaFileName, TransFileName)
                 File.AppendAllText(BririniaFileName, VTran)
+                Return True
             End If
-
-            Return True
 
         Catch ex As Exception
             WritetpActivityFile("RecordBririniaTransToCloud: Error Message: " & ex.Message, True)
@@ -1039,7 +1038,7 @@ nogood:
 
         Catch ex As Exception
             WritetpActivityFile("RecordBririniaTranaction: ERROR: " & ex.Message, True)
-            Return True
+            Return False
         End Try
 
     End Function
