@@ -228,6 +228,25 @@ Public Class ServiceTests
         Assert.Equal(120, CInt(Sql(root & "tpData.mdb", "SELECT RegularTotal FROM tblTotals").Rows(0)(0)))
     End Sub
 
+    ' A Bririnia cloud file whose punch fails to save stays for the next pass; a line that is no
+    ' punch does not hold it back.
+    <Fact>
+    Public Sub BririniaCloudFileStaysUntilItsPunchIsSaved()
+        Use(root)
+        BririniaMod.VPath = root & "cloud/ZalvaRex_Bririnia"
+        Properties(root & "cloud/ZalvaRex_Bririnia/V001234", "NAME: Back Door")
+        Dim f As String = root & "cloud/ZalvaRex_Bririnia/V001234/V001234-0007-1N.CSV"
+        File.WriteAllText(f, "/" & vbCrLf & "1,0007," & Today.ToString("yyyy-MM-dd") & ",09:00,1,0000000000000000" & vbCrLf)
+        Sql(root & "tpData.mdb", "ALTER TABLE tblTransactions RENAME TO tblTransactionsGone")
+        GetBririniaTransFromCloud()
+        Sql(root & "tpData.mdb", "ALTER TABLE tblTransactionsGone RENAME TO tblTransactions")
+        Assert.True(File.Exists(f))
+
+        GetBririniaTransFromCloud()
+        Assert.False(File.Exists(f))
+        Assert.Equal("Back Door", Sql(root & "tpData.mdb", "SELECT StationName FROM tblTransactions").Rows(0)(0))
+    End Sub
+
     <Fact>
     Public Sub DailyThenWeeklyOvertime()
         Use(root)

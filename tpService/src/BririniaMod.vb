@@ -1104,6 +1104,8 @@ NoGood:
         A = Packet.Split(",")
 
         Try
+            ' A line that is not a punch is passed over; only a failure to save it returns False.
+            If A.Length < 4 OrElse Not IsNumeric(A(0)) Then GoTo nogood
 
             Dim dr As DataRow
             dr = dbtrans.NewRow
@@ -1214,10 +1216,10 @@ NoGood:
 
 
 nogood:
-
+            Return True
 
         Catch ex As Exception
-
+            WritetpActivityFile("RecordBririniaTransactionFromCloud: ERROR: " & ex.Message, True)
         End Try
 
     End Function
@@ -2714,6 +2716,7 @@ nogood:
         Dim Vx As Integer
         Dim Trans() As String
         Dim n As Integer
+        Dim Stored As Boolean
 
         Try
 
@@ -2729,10 +2732,13 @@ nogood:
                     For Vx = 0 To VF.GetUpperBound(0)
                         If IsBririniaDataFile(VF(Vx)) Then
                             Trans = File.ReadAllLines(VF(Vx))
+                            Stored = True
                             For n = 0 To Trans.GetUpperBound(0)
-                                RecordBririniaTransactionFromCloud(Trans(n), VR.LogicalName)
+                                ' A line that fails to save keeps the file for the next pass,
+                                ' where the duplicate check skips the lines already saved.
+                                If Not RecordBririniaTransactionFromCloud(Trans(n), VR.LogicalName) Then Stored = False
                             Next
-                            File.Delete(VF(Vx))
+                            If Stored Then File.Delete(VF(Vx))
                         End If
                     Next
                 End If
