@@ -2227,7 +2227,7 @@ nogood:
         Dim FC As Integer
 
         Try
-            Files = Directory.GetFiles(dbPath, "*.CSV")
+            Files = Directory.GetFiles(tpCloudPath, "*.CSV")
             PacketNum = Files.Length
 
             AckStr = ""
