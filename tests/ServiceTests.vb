@@ -172,6 +172,13 @@ Public Class ServiceTests
 
                                      sc.ExecuteCommand(199)
                                      WaitFor(Function() status() = "Stopped")
+
+                                     ' STOPCommand.txt ends the service and is used up, so the next start runs on.
+                                     sc.Start()
+                                     WaitFor(Function() status() = "Running")
+                                     File.WriteAllText(root & "svc/Bririnia/Service/Command/STOPCommand.txt", "stop")
+                                     WaitFor(Function() status() = "Stopped")
+                                     Assert.False(File.Exists(root & "svc/Bririnia/Service/Command/STOPCommand.txt"))
                                  End Sub)
     End Sub
 

@@ -423,9 +423,10 @@ Public Class tpService
 
         WritetpActivityFile("File Command Watcher: Entered", False)
 
-        ' The STOPCommand.txt file ends the whole process at once through End, without running
-        ' OnStop and before any other command file is read or deleted.
+        ' The STOPCommand.txt file is deleted and ends the whole process at once through End,
+        ' without running OnStop and before any other command file is read or deleted.
         If IO.File.Exists(IO.Path.Combine(CommPath, "STOPCommand.txt")) Then
+            IO.File.Delete(IO.Path.Combine(CommPath, "STOPCommand.txt"))
             End
         End If
 
