@@ -410,6 +410,9 @@ Public Class tpService
         TimeOut_F = True
     End Sub
 
+    ' One file write can raise several Changed events on pool threads; they are handled one at a
+    ' time, so a later one finds the file already run and deleted.
+    <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)>
     Private Sub fswCommand_Changed(ByVal sender As Object, ByVal e As FileSystemEventArgs) Handles fswCommand.Changed
 
         Dim Files() As String
