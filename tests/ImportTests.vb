@@ -217,7 +217,7 @@ Public Class ImportTests
         tpCloudPath.ExtremePath = Root & "Extreme"
         tpDriveLetter = ""
         Directory.CreateDirectory(Root & "Extreme/X12345")
-        File.WriteAllLines(Root & "Extreme/X12345/X1234500.DAT", ExtremeFile("261215170200", "261215170200"))
+        File.WriteAllLines(Root & "Extreme/X12345/X1234500.DAT", ExtremeFile("261215170200", "261215170200").Concat({""}))
         ClockStns(0) = New ClockRec With {.Name = "Dock", .Location = "", .Number = "2830-12345", .Type = "Extreme"}
 
         Dim shown = Answering(Sub() Click("cmnuGetExtremeTrans_Click"))

@@ -216,7 +216,7 @@ Public Class ServiceTests
         Properties(cloud & "ZalvaRex_Bririnia/V001234", "NAME: Back Door")
         File.WriteAllText(cloud & "ZalvaRex_Bririnia/V001234/V001234-0007-1N.CSV", "1,0007," & day & ",09:00,1,0000000000000000" & vbCrLf)
         Properties(cloud & "ZalvaRex_Extreme/X1234567", "NAME: Dock" & vbLf & "LOCATION: ")
-        File.WriteAllText(cloud & "ZalvaRex_Extreme/X1234567/X1234567.DAT", Today.ToString("MMddyy") & "1000000000000A1B2C" & vbCrLf)
+        File.WriteAllText(cloud & "ZalvaRex_Extreme/X1234567/X1234567.DAT", vbCrLf & Today.ToString("MMddyy") & "1000000000000A1B2C" & vbCrLf)
         Properties(cloud & "ZalvaRex_PC/pcDESK", "CLOCK NAME: Desk" & vbLf & "LOCATION: ")
         File.WriteAllText(cloud & "ZalvaRex_PC/pcDESK/Trans-pcDESK-1.csv", "1,7," & day & " 11:00" & vbCrLf)
         Properties(cloud & "ZalvaRex_Tap/tap5678", "NAME: Lobby" & vbLf & "LOCATION: ")

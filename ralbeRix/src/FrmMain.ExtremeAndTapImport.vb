@@ -102,8 +102,10 @@ Partial Public Class FrmMain
                             Buffer = Temp(TP)
                             Buffer = Trim_CRLF(Buffer)
 
-                            ' Substring throws on a line shorter than 3 characters, which ends the
-                            ' import through the outer Catch with nothing saved.
+                            ' A blank line is skipped. Substring throws on a line of one or two
+                            ' characters, which ends the import through the outer Catch with
+                            ' nothing saved.
+                            If Buffer = "" Then Continue For
                             Sep = Buffer.Substring(2, 1)
 
                             ' Lines containing ':' are skipped without being counted as valid,

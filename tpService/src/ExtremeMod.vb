@@ -105,8 +105,9 @@ Module ExtremeMod
                     R0 = dTrans.NewRow : ErrFound = False
                     With R0
                         strRec = LineArray(i) : strRec = Trim_CRLF(strRec)
-                        ' Lines containing a colon are not punch records and are skipped.
-                        If InStr(strRec, ":") = 0 Then
+                        ' Blank lines and lines containing a colon are not punch records and are
+                        ' skipped.
+                        If InStr(strRec, ":") = 0 AndAlso strRec <> "" Then
                             ' A 22-character record has no seconds field, so the user tag starts
                             ' at index 10. Any other length is read with seconds at 10 and the tag
                             ' at 12.
@@ -137,8 +138,6 @@ Module ExtremeMod
                                 End Try
                             End If
 
-                            ' An empty line throws here, outside any inner Try, so the whole file
-                            ' is abandoned and stays in place.
                             iStatus = DetermineStatus(strRec)
                             .Item("Status") = iStatus
                             Try
