@@ -302,6 +302,20 @@ Public Class ImportTests
         Assert.Empty(Directory.GetFiles(dir))
     End Sub
 
+    ' Bririnia, from a USB stick on a local install: the file is read as a Bririnia data file.
+    <Fact>
+    Public Sub BririniaUsbFileIsImported()
+        File.WriteAllText(Root & "V001234.TPD", "1,7," & Date.Today.ToString("yyyy-MM-dd") & ",07:55" & vbCrLf)
+        taBririnia.InsertBririnia("Door", "4520-001234", "Co", "", "1.0", "", "127.0.0.1", "255.0.0.0", "00:00:00:00:00:00", "", False, "", False, False, 0, False, "", False)
+        ClockStns(0) = New ClockRec With {.Name = "Door", .Location = "", .Number = "4520-001234", .Type = "Bririnia", .Visible = True}
+        Dim msg As String = "", transfer As Boolean, import As Boolean
+
+        Answering(Sub() Main.ProcessBririniaUSBFile(Root & "V001234.TPD", msg, transfer, import))
+
+        Assert.True(import)
+        Assert.Equal({"1," & Today("07:55:00") & "," & Today("08:00:00") & ",0,0,-1000000,1,Door"}, Punches())
+    End Sub
+
     ' Rounding of the company's minutes: exact to the nearest (a half rounds down), in forward and
     ' out back, all forward, all back, none.
     <Fact>

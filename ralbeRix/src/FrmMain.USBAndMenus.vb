@@ -391,7 +391,7 @@ Partial Public Class FrmMain
                         pnlProgress.Visible = True
                         pnlProgress.BringToFront()
 
-                        tpReadExtremeDataFile(FS, n)
+                        tpReadBririniaDataFile(FS, tmpBririnia)
 
                         pnlProgress.Visible = False
                         MsgStr = MsgStr & "    " & tmpBririnia.Name & vbCrLf
