@@ -346,6 +346,18 @@ Public Class MainWindowViewTests
         RightClick(Main.dgvClocks.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "Bob Android").Index)
         Assert.True(Main.cmnuPhoneRightClick.Visible)
         Main.cmnuPhoneRightClick.Close()
+
+        ' with an earlier slot hidden, the last station's row is still the one that turns red
+        Dim last As Integer = Array.FindLastIndex(ClockStns, Function(c) c.Visible)
+        ClockStns(0).Visible = False
+        ClockStns(last).NoOfTrans = 2
+        Main.DisplayClocks()
+        ClockStns(0).Visible = True
+        ClockStns(last).NoOfTrans = 0
+        For Each r As DataGridViewRow In Main.dgvClocks.Rows
+            Assert.Equal(If(CInt(r.Cells(0).Value) = last, Color.Red, Color.Empty), r.DefaultCellStyle.ForeColor)
+        Next
+        Main.DisplayClocks()
     End Sub
 
     Private Sub RightClick(row As Integer)

@@ -39,6 +39,7 @@ Partial Public Class FrmMain
         'Display the clocks
         Dim NumRows As Object
         Dim NumRows2 As Object
+        Dim RowIdx As Integer
         If tpClockMod.tpSysInfo.View = "List" Then
 
             'Disable all icons and labels
@@ -60,8 +61,8 @@ Partial Public Class FrmMain
                 ' 0 to 39.
                 If tpClockMod.ClockStns(i).Visible = True Then
 
-                    ' Column 0 holds the slot index i, not the row position.
-                    dgvClocks.Rows.Add(i, tpClockMod.ClockStns(i).idx, tpClockMod.ClockStns(i).Type, _
+                    ' Column 0 holds the slot index i, not the row position, which RowIdx holds.
+                    RowIdx = dgvClocks.Rows.Add(i, tpClockMod.ClockStns(i).idx, tpClockMod.ClockStns(i).Type, _
                     tpClockMod.ClockStns(i).Name, tpClockMod.ClockStns(i).Number, tpClockMod.ClockStns(i).Location, _
                     tpClockMod.ClockStns(i).NoOfTrans)
 
@@ -70,8 +71,8 @@ Partial Public Class FrmMain
                         NumRows.Font = New Font(dgvClocks.Font, FontStyle.Bold)
                         ' This style replaces any earlier one on the row, so pending punches and
                         ' evaluation or expired names both give bold red text.
-                        dgvClocks.Rows(i).DefaultCellStyle = NumRows
-                        dgvClocks.Rows(i).DefaultCellStyle.ForeColor = Color.Red
+                        dgvClocks.Rows(RowIdx).DefaultCellStyle = NumRows
+                        dgvClocks.Rows(RowIdx).DefaultCellStyle.ForeColor = Color.Red
                     End If
 
                     ' Matching is on the display name text. In icon view only "Expired" turns the
@@ -79,8 +80,8 @@ Partial Public Class FrmMain
                     If tpClockMod.ClockStns(i).Name.Contains("Evaluation") Or tpClockMod.ClockStns(i).Name.Contains("Expired") Then
                         NumRows2 = New DataGridViewCellStyle
                         NumRows2.Font = New Font(dgvClocks.Font, FontStyle.Bold)
-                        dgvClocks.Rows(i).DefaultCellStyle = NumRows2
-                        dgvClocks.Rows(i).DefaultCellStyle.ForeColor = Color.Red
+                        dgvClocks.Rows(RowIdx).DefaultCellStyle = NumRows2
+                        dgvClocks.Rows(RowIdx).DefaultCellStyle.ForeColor = Color.Red
                     End If
 
                 End If
