@@ -241,6 +241,10 @@ Public Class SettingsTests
             File.Delete(Path.Combine(state, "status"))
             Handler(main, "tmrServiceStatus_Tick")
             Assert.Equal("Stopped", Control(Of Label)(main, "lblServiceStatus").Text)
+            ' a service no longer installed is not running either
+            File.Delete(Path.Combine(state, "program"))
+            Handler(main, "mnuEnableCloudAutoCollection_Click")
+            Assert.Equal({"The ZalvaRex Service must be running in order to make this change."}, Messages.ToArray())
 
             tpSysInfo.ServicePath = Root
             File.WriteAllText(Path.Combine(Root, "tpServiceLog.txt"), "Command: REFRESH was received.")

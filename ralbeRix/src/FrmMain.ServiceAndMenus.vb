@@ -606,9 +606,13 @@ Partial Public Class FrmMain
 
     Private Sub mnuEnableCloudAutoCollection_Click (sender As Object, e As System.EventArgs) _
                                     Handles mnuEnableCloudAutoCollection.Click
-        SC.Refresh()
-
-        Dim status As String = SC.Status.ToString
+        Dim status As String = ""
+        ' A service that is not installed throws here and counts as not running.
+        Try
+            SC.Refresh()
+            status = SC.Status.ToString
+        Catch
+        End Try
 
         ' The toggle is only allowed while the service runs, because it must receive the command.
         If status = "Running" Then
