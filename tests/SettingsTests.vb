@@ -259,6 +259,78 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ' The service set-up on a local install, with the machine's settings unchanged, points the
+    ' command and answer folders at the data folder that it saves as the service's.
+    <Fact>
+    Public Sub ServiceSetupUsesTheDataFolderForTheServiceFolders()
+        Dim state As String = Path.Combine(Root, "state", "ZalvaRex Service")
+        Directory.CreateDirectory(state)
+        File.WriteAllText(Path.Combine(state, "program"), Path.Combine(Bin, "ralbeRix.exe"))
+        File.WriteAllText(Path.Combine(state, "status"), "Running " & Process.GetCurrentProcess().Id)
+        Dim oldState As String = Environment.GetEnvironmentVariable("SERVICEPROCESS_STATE")
+        Dim restore As Action = Keep("LanriLin")
+        Dim machine As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\")
+        Dim names() As String = {"DataPath", "CloudPath", "ManagementCloudEnabled"}
+        Dim saved() As Object = names.Select(Function(n) machine.GetValue(n)).ToArray()
+        Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", Path.Combine(Root, "state"))
+        Try
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin").DeleteValue("ServicePath", False)
+            machine.SetValue("DataPath", TPRegistryMod.TPDataPath.Root)
+            machine.SetValue("CloudPath", tpCloudPath.Root)
+            machine.SetValue("ManagementCloudEnabled", "False")
+            Dim main As FrmMain = MainWindow()
+            Assert.True(main.SetuptpBririniaService())
+            main.tmrServiceStatus.Enabled = False
+            Assert.Equal(Path.Combine(Root, "Bririnia\Service\Command\"), tpSysInfo.NetCommandPath)
+            Assert.True(Directory.Exists(Path.Combine(Root, "Bririnia", "Service", "Response")))
+        Finally
+            Environment.SetEnvironmentVariable("SERVICEPROCESS_STATE", oldState)
+            restore()
+            For i As Integer = 0 To 2
+                If saved(i) Is Nothing Then machine.DeleteValue(names(i), False) Else machine.SetValue(names(i), saved(i))
+            Next
+        End Try
+    End Sub
+
+    ' The first start's data folder question, cancelled, ends the login, with or without a remote
+    ' choice saved.
+    <Fact>
+    Public Sub CancelledDataFolderQuestionEndsTheLogin()
+        Dim restore As Action = Keep("Remote\")
+        Dim database As String = TPRegistryMod.TPDataPath.Database
+        Try
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\Remote\").DeleteValue("Remote", False)
+            TPRegistryMod.TPDataPath.Database = ""
+            Answers(GetType(DataLocationOptions)) = Sub(f) Click(f, "Cancel_Button")
+            Assert.False(MainWindow().TPGetLogin())
+        Finally
+            TPRegistryMod.TPDataPath.Database = database
+            restore()
+        End Try
+    End Sub
+
+    ' A new cloud location: a blank name or one already taken keeps the dialog open; a new one is
+    ' made with its password file.
+    <Fact>
+    Public Sub NewLocationRefusesABlankOrTakenName()
+        Dim restore As Action = Keep("Remote\")
+        Try
+            Directory.CreateDirectory(Path.Combine(tpCloudPath.Root, "SETUP", "LOCATIONS", "Main"))
+            Dim dialog As DiaNewLocation = Opened(New DiaNewLocation)
+            Click(dialog, "btnNext")
+            Control(Of TextBox)(dialog, "txtLocationName").Text = "main"
+            Click(dialog, "btnNext")
+            Assert.Equal({"Invalid Location Name.", "Location Main already exists."}, Messages.ToArray())
+            Assert.Equal(DialogResult.None, dialog.DialogResult)
+            Control(Of TextBox)(dialog, "txtLocationName").Text = "Yard"
+            Click(dialog, "btnNext")
+            Assert.Equal(DialogResult.OK, dialog.DialogResult)
+            Assert.True(File.Exists(Path.Combine(tpCloudPath.Root, "SETUP", "LOCATIONS", "Yard", "DWP")))
+        Finally
+            restore()
+        End Try
+    End Sub
+
     ' Job 3: each kind of clock is removed from the right-click menu: its row goes from
     ' tpNetwork.mdb and its cloud folder from the cloud.
     <Fact>

@@ -21,6 +21,7 @@ Public Class DiaNewLocation
 
         If txtLocationName.Text.Trim = "" Then
             MsgBox("Invalid Location Name.", MsgBoxStyle.Information)
+            DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
 
@@ -45,6 +46,7 @@ Public Class DiaNewLocation
                 ' Names are matched against the trimmed input, ignoring letter case.
                 If String.Equals(txtLocationName.Text.Trim, Path.GetFileName(lasTemp(i)), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox("Location " & Path.GetFileName(lasTemp(i)) & " already exists.", MsgBoxStyle.Information)
+                    DialogResult = Windows.Forms.DialogResult.None
                     Exit Sub
                 End If
             Next

@@ -27,6 +27,9 @@ Partial Public Class FrmMain
                     If tpSysInfo.ServicePath.Trim <> TPDataPath.Root Then
                         CreateRegistryPathKeys("Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin", "CurrentUser")
                         tpSetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\LanriLin", "ServicePath", TPDataPath.Root)
+                        tpSysInfo.ServicePath = TPDataPath.Root
+                        tpSysInfo.NetCommandPath = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Service\Command\")
+                        tpSysInfo.NetResponsePath = Path.Combine(tpSysInfo.ServicePath, "Bririnia\Service\Response\")
                     End If
 
                     Dim WPrevDataPath As String = ""

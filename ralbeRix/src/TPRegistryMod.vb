@@ -239,9 +239,8 @@ Module TPRegistryMod
             Return True
         End If
 
-        ' Only the "Remote" value is removed and the key is kept. DeleteValue throws if the value
-        ' is not present.
-        Call R.DeleteValue("Remote")
+        ' Only the "Remote" value is removed and the key is kept; a missing value is no error.
+        Call R.DeleteValue("Remote", False)
         Call R.Close()
         Return True
 
